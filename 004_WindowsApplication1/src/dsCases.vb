@@ -1,0 +1,2 @@
+Partial Class dsCases
+End Class

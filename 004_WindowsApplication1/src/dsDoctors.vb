@@ -1,0 +1,3 @@
+Partial Class dsDoctors
+
+End Class

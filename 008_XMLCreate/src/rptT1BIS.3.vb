@@ -1,0 +1,4 @@
+Partial Public Class rptT1BIS
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
