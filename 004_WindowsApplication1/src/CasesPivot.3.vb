@@ -260,6 +260,7 @@ Partial Public Class CasesPivot
             ' Fill docking lets the loaded grid take the whole client area. Grids hidden earlier
             ' keep their data bound.
             ActivePivot.Dock = DockStyle.Fill
+            ActivePivot.BringToFront()
         End If
 
         If errorcounter > 0 Then
