@@ -2,7 +2,7 @@
 # Builds Enterprise.sln and runs every test assembly under Mono and Xvfb; exits non-zero on any failure.
 set -uo pipefail
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=C.UTF-8
 dotnet restore Enterprise.sln || exit 1
 dotnet build Enterprise.sln --no-restore -c Debug -nologo -clp:ErrorsOnly || exit 1
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
