@@ -13,9 +13,9 @@ for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   [ $rc -eq 0 ] || status=1
   totals=$(echo "$out" | grep -E '^\s+[^ ]+\s+Total: ' | tail -1)
   t=$(echo "$totals" | sed -nE 's/.*Total: ([0-9]+).*/\1/p'); f=$(echo "$totals" | sed -nE 's/.*Failed: ([0-9]+).*/\1/p')
-  e=$(echo "$totals" | sed -nE 's/.*Errors: ([0-9]+).*/\1/p')
+  e=$(echo "$totals" | sed -nE 's/.*Errors: ([0-9]+).*/\1/p'); k=$(echo "$totals" | sed -nE 's/.*Skipped: ([0-9]+).*/\1/p')
   [ -n "$t" ] || { status=1; echo "no test result from $dll"; continue; }
-  passed=$((passed + t - ${f:-0})); failed=$((failed + ${f:-0} + ${e:-0}))
+  passed=$((passed + t - ${f:-0} - ${k:-0})); failed=$((failed + ${f:-0} + ${e:-0}))
 done
 echo "$passed passed, $failed failed"
 exit $status
