@@ -208,8 +208,8 @@ Partial Public Class MainCode
             If itemParts(6).Length > 0 Then nRow.BMetaforeas = itemParts(6)
             If itemParts(7).Length > 0 Then nRow.BEthnikothtaMetaforikouMesou = itemParts(7)
             If itemParts(8).Length > 0 Then nRow.BXwraProeleushs = itemParts(8)
-            If itemParts(9).Length > 0 Then nRow.PToposFortwshs = itemParts(9)
-            If itemParts(10).Length > 0 Then nRow.PToposEkfortwshs = itemParts(10)
+            If itemParts(9).Length > 0 Then nRow.BToposFortwshs = itemParts(9)
+            If itemParts(10).Length > 0 Then nRow.BToposEkfortwshs = itemParts(10)
             If itemParts(11).Length > 0 Then nRow.BHmeromhniaAfixhs = New Date(itemParts(11).Substring(0, 4), itemParts(11).Substring(4, 2), itemParts(11).Substring(6, 2))
             If itemParts(12).Length > 0 Then nRow.BDhlwthentesStixoi = itemParts(12)
             If itemParts(13).Length > 0 Then nRow.BSunolikhPosothta = itemParts(13)
@@ -294,6 +294,8 @@ Partial Public Class MainCode
                 ' LineId counts the 0101 records from 1 and is separate from the line number read
                 ' from field 2.
                 dRow.LineId = p
+                ' Every 0101 record is a goods line (LineType 0), which the DX315A converter selects.
+                dRow.LineType = 0
                 ' Each 0101 record needs at least 3 fields. The rest are optional.
                 If itemParts(2).Length > 0 Then dRow.DAuxwnArithmosStixou = itemParts(2)
                 If itemParts.Length > 3 Then

@@ -378,8 +378,8 @@ Partial Public Class MainCode
         If doc.T1_Sealings.Rows.Count > 0 Then
             Dim sealingsRow As docIE15B.SEALSINFORow
             sealingsRow = docIE15B.SEALSINFO.NewSEALSINFORow
-            ' The count comes from the row collection, while each seal ID below gets a running
-            ' number from 1.
+            ' The count comes from the row collection. The seal IDs below are tied to this row
+            ' through SealsNumber (relation SEALSINFO_SEALSID), so they carry the same number.
             sealingsRow.SealsNumber = doc.T1_Sealings.Rows.Count
             docIE15B.SEALSINFO.AddSEALSINFORow(sealingsRow)
             Dim numSeals As Integer = 0
@@ -392,7 +392,6 @@ Partial Public Class MainCode
                 sealIDRow.SealsIdentityLNG = CheckLanguage(sealRow.SealNr)
                 ' Every seal ID hangs off the single SEALSINFO row created above.
                 sealIDRow.SEALSINFORow = sealingsRow
-                sealIDRow.SealsNumber = numSeals
                 docIE15B.SEALSID.AddSEALSIDRow(sealIDRow)
             Next
         End If

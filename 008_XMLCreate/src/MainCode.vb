@@ -22,6 +22,8 @@ Imports XMLCreate.gr.gsis.www2
 
 
 Imports XMLCreate.gr.gsis.www21
+Imports RequestState = XMLCreate.gr.gsis.www2.RequestState
+Imports ReasonCode = XMLCreate.gr.gsis.www2.ReasonCode
 
 Partial Public Class MainCode
     Dim PropertyTag As String = "XMLTAG"
@@ -535,7 +537,7 @@ done:
             Case ReasonCode.RoleError
                 reason = "Το παρόν υποσύστημα δεν συνδέετεαι με τον παρόν ρόλο (RoleError)"
 
-            Case ReasonCode.RulesConditionsError
+            Case ReasonCode.RulesConditionasError
                 reason = "Βρέθηκαν σφάλματα στους κανόνες του μηνύματος (RulesConditionasError)"
 
             Case ReasonCode.SpecificDBError

@@ -7,7 +7,7 @@ Partial Public Class docTF15A
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddGOODS_PRODUCEDDOCUMENTSCERTIFICATESRow(ByVal parentGOODSITEMRowByGOODSITEM_GOODS_PRODUCEDDOCUMENTSCERTIFICATES As GOODSITEMRow, ByVal DocumentType As String, ByVal DocumentReference As String, ByVal DocumentReferenceLNG As String, ByVal AdditionalInfo As String, ByVal AdditionalInfoLNG As String) As GOODS_PRODUCEDDOCUMENTSCERTIFICATESRow
+        Public Overloads Function AddGOODS_PRODUCEDDOCUMENTSCERTIFICATESRow(ByVal parentGOODSITEMRowByGOODSITEM_GOODS_PRODUCEDDOCUMENTSCERTIFICATES As GOODSITEMRow, ByVal DocumentType As String, ByVal DocumentReference As String, ByVal DocumentReferenceLNG As String, ByVal AdditionalInfo As String, ByVal AdditionalInfoLNG As String) As GOODS_PRODUCEDDOCUMENTSCERTIFICATESRow
             Dim rowGOODS_PRODUCEDDOCUMENTSCERTIFICATESRow As GOODS_PRODUCEDDOCUMENTSCERTIFICATESRow = CType(Me.NewRow,GOODS_PRODUCEDDOCUMENTSCERTIFICATESRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, DocumentType, DocumentReference, DocumentReferenceLNG, AdditionalInfo, AdditionalInfoLNG}
             If (Not (parentGOODSITEMRowByGOODSITEM_GOODS_PRODUCEDDOCUMENTSCERTIFICATES) Is Nothing) Then

@@ -21,7 +21,7 @@ Partial Public Class rptEDESecurity
 
     End Sub
 
-    Private Sub xrSpecialMentions_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xrSpecialMentions_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrSpecialMentions.BeforePrint
 
         Dim lstSpecialMention As New List(Of String)
 

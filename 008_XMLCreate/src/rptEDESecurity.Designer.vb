@@ -1,6 +1,165 @@
 Partial Class rptEDESecurity
     Inherits DevExpress.XtraReports.UI.XtraReport
 
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
+    Friend WithEvents xrTaxTable As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow5 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrTaxID1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxBaseValue1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPercent1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxNetValue1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPayment1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow6 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrTaxID2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxBaseValue2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPercent2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxNetValue2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPayment2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow7 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrTaxID3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxBaseValue3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPercent3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxNetValue3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPayment3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow9 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrTaxID4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxBaseValue4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPercent4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxNetValue4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPayment4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow10 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrTaxID5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxBaseValue5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPercent5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxNetValue5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPayment5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow11 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrTaxID6 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxBaseValue6 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPercent6 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxNetValue6 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPayment6 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow12 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrTaxID7 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxBaseValue7 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPercent7 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxNetValue7 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxPayment7 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow8 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell13 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell16 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell17 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrTaxNetValueSum As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell8 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrCargoValueTable As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow13 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow1 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrCurr1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrCurrValue1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrCurrRate1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrNetValue1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow2 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrCurr2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrCurrValue2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrCurrRate2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrnetValue2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow3 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrCurr3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrCurrValue3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrCurrRate3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrNetValue3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableRow4 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents xrSum As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell14 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell15 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrNetValueSum As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents xrMsgReceiver As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel61 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel60 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel59 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel58 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel57 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel56 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel55 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrWarehouse As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel53 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel52 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel50 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel49 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel48 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel47 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrPreviousDocument As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel46 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel45 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel44 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel43 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel42 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel41 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel40 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel39 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel38 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel37 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel36 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel35 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel34 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrLocationOfGoods As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel32 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel31 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel30 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel29 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel28 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel27 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel26 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel25 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel23 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel14 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents xrContainerized As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel21 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel20 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel18 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel17 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel16 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel15 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel13 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel11 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel10 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel12 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel6 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel9 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel8 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel7 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
+
     'NOTE: The following procedure is required by the DevExpress Report Designer
     'It can be modified using the DevExpress Report Designer.  
     'Do not modify it using the code editor.

@@ -26,7 +26,7 @@ Partial Public Class rptEDESecurity
     Public Sub ConfigureReport(ByVal ParamArray initValues() As Object)
     End Sub
 
-    Private Sub xrContainerized_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xrContainerized_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrContainerized.BeforePrint
         ' Only the first operation row is read. An empty table throws here, and so does a DBNull
         ' flag passed to Convert.ToBoolean.
         If Convert.ToBoolean(DocEDE1.EDE_Operation.Rows(0).Item("Containerized")) Then
@@ -36,7 +36,7 @@ Partial Public Class rptEDESecurity
         End If
     End Sub
 
-    Private Sub xrWarehouse_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xrWarehouse_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrWarehouse.BeforePrint
 
         ' The dotted saving-warehouse code needs all three parts. If any part is empty, the name
         ' is printed, or the ID when the name is empty too.
@@ -67,7 +67,7 @@ Partial Public Class rptEDESecurity
 
     End Sub
 
-    Private Sub xrPreviousDocument_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xrPreviousDocument_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrPreviousDocument.BeforePrint
         With DocEDE1.EDE_Cargoes(0)
             ' With no previous documents the field is blank. With more than one, the fixed text
             ' "00200" is printed instead of any reference.
@@ -156,7 +156,7 @@ Partial Public Class rptEDESecurity
         End With
     End Sub
 
-    Private Sub xrMsgReceiver_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xrMsgReceiver_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrMsgReceiver.BeforePrint
         ' This follows the same 4-character rule as the previous-document office: the "GR00"
         ' prefix, otherwise the code as stored.
         If DocEDE1.EDE_Operation(0).MsgReceiver.Length = 4 Then
@@ -166,7 +166,7 @@ Partial Public Class rptEDESecurity
         End If
     End Sub
 
-    Private Sub xrCargoValueTable_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xrCargoValueTable_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrCargoValueTable.BeforePrint
         'EDE_CargoValue
 
         Dim ValueCount As Integer
@@ -240,7 +240,7 @@ Partial Public Class rptEDESecurity
 
     End Sub
 
-    Private Sub xrTaxTable_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xrTaxTable_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrTaxTable.BeforePrint
         'EDE_TaxCharges
 
         Dim TaxCount As Integer
@@ -324,7 +324,7 @@ Partial Public Class rptEDESecurity
 
     End Sub
 
-    Private Sub xrLocationOfGoods_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub xrLocationOfGoods_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrLocationOfGoods.BeforePrint
         With DocEDE1.EDE_Operation(0)
 
             ' The first non-empty of key, name and authorized location wins. If all three are

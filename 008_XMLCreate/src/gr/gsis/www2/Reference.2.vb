@@ -177,6 +177,10 @@ Namespace gr.gsis.www2
         TechnicalProblem
         Failure
         Other
+        AuthenticationError
+        DBError
+        ODNoStatus
+        SpecificDBError
     End Enum
     
     ''' <summary>
@@ -196,6 +200,8 @@ Namespace gr.gsis.www2
         InvalidSignature
         IncompleteResults
         WrongState
+        InvalidInput
+        MaxLimitStatus
     End Enum
     
     ''' <summary>

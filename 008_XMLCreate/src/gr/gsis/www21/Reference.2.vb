@@ -76,8 +76,8 @@ Namespace gr.gsis.www21
     End Enum
     
     ''' <summary>
-    ''' Same members and XML namespace as ReasonCode in www2, but a separate type. Convert between
-    ''' the two by name.
+    ''' Same XML namespace as ReasonCode in www2, but a separate type. Convert between the two by
+    ''' name.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.233"),  _
      System.SerializableAttribute(),  _
@@ -102,6 +102,11 @@ Namespace gr.gsis.www21
         TechnicalProblem
         Failure
         Other
+        WrongUserCredentials
+        GeneralError
+        NoUserAuthorization
+        OutputError
+        ServiceCodeError
     End Enum
     
     ''' <summary>
@@ -120,6 +125,8 @@ Namespace gr.gsis.www21
         InvalidSignature
         IncompleteResults
         WrongState
+        InvalidXml
+        TooManyFound
     End Enum
     
     ''' <summary>

@@ -1,0 +1,92 @@
+Imports XMLCreate
+
+' A T1 / T2L transit declaration file (recognised by its 0005 record) turned into its XML
+' message through MainCode.LoadDiskDirectly: T1 gives IE015B (root CC015B), T2L gives TF015A.
+' AnsweredDialogs types a temporary path into the save dialog, cancels the upload question and
+' reads and closes the feedback window of a refused file.
+Public Class TransitToXmlTests
+    Implements IDisposable
+
+    Private ReadOnly outDir As String = Path.Combine(Path.GetTempPath(), "xmlcreate-t1-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dialogs As New AnsweredDialogs With {.MessageButton = "Cancel"}
+
+    Public Sub New()
+        Directory.CreateDirectory(outDir)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        dialogs.Dispose()
+        Directory.Delete(outDir, True)
+    End Sub
+
+    Private Function Convert(file As String) As XElement
+        dialogs.SavePath = Path.Combine(outDir, Path.ChangeExtension(file, ".xml"))
+        Call New MainCode().LoadDiskDirectly(Path.Combine(Path.GetDirectoryName(GetType(TransitToXmlTests).Assembly.Location), "Transit", file))
+        Return If(IO.File.Exists(dialogs.SavePath), XDocument.Load(dialogs.SavePath).Root, Nothing)
+    End Function
+
+    <Fact>
+    Public Sub T1FileGivesIE015B()
+        Dim x = Convert("t1.txt")
+        Assert.Equal("CC015B", x.Name.LocalName)
+        Assert.Equal("SENDER", x.Element("MesSenMES3").Value)
+        Assert.Equal("1234", x.Element("MesRecMES6").Value)
+        Assert.Equal("24GR1234T10000", x.Element("MesIdeMES19").Value)
+        Dim head = x.Element("HEAHEA")
+        Assert.Equal("24GR1234T10000021", head.Element("RefNumHEA4").Value)
+        Assert.Equal("T1", head.Element("TypOfDecHEA24").Value)
+        Assert.Equal("20240115", head.Element("DecDatHEA383").Value)
+        Assert.Equal("1500.5", head.Element("TotGroMasHEA307").Value)
+        Assert.Equal("1", head.Element("ConIndHEA96").Value)
+        Assert.Equal("GR123456789", x.Element("TRAPRIPC1").Element("TINPC159").Value)
+        Assert.Equal("EXPORTER SA", x.Element("TRACONCO1").Element("NamCO17").Value)
+        Assert.Equal("123456789", x.Element("TRACONCO1").Element("TINCO159").Value)
+        Assert.Equal("KUNDE GMBH", x.Element("TRACONCE1").Element("NamCE17").Value)
+        Assert.Equal("GR001234", x.Element("CUSOFFDEPEPT").Element("RefNumEPT1").Value)
+        Assert.Equal("DE004455", x.Element("CUSOFFDESEST").Element("RefNumEST1").Value)
+        Assert.Equal("20240120", x.Element("CUSOFFTRARNS").Element("ArrTimTRACUS085").Value)
+        ' Both seals of the file are written under the one seals group that counts them.
+        Assert.Equal("2", x.Element("SEAINFSLI").Element("SeaNumSLI2").Value)
+        Assert.Equal({"SEAL-001", "SEAL-002"}, x.Element("SEAINFSLI").Elements("SEAIDSID").Select(Function(s) s.Element("SeaIdeSID1").Value))
+        Dim guarantee = x.Element("GUAGUA")
+        Assert.Equal("1", guarantee.Element("GuaTypGUA1").Value)
+        Assert.Equal("GRN-0001", guarantee.Element("GUAREFREF").Element("GuaRefNum400").Value)
+        Assert.Equal({"CH", "NO"}, guarantee.Element("GUAREFREF").Elements("VALLIMNONECLIM").Select(Function(c) c.Element("NotValForOthConPLIM2").Value))
+        Dim item = x.Elements("GOOITEGDS").Single()
+        Assert.Equal("MARKS 1 COMPUTERS", item.Element("GooDesGDS23").Value)
+        Assert.Equal("8471300000", item.Element("ComCodTarCodGDS10").Value)
+        Assert.Equal("1400.25", item.Element("NetMasGDS48").Value)
+        Assert.Equal("PREV-REF-7", item.Element("PREADMREFAR2").Element("PreDocRefAR26").Value)
+        Assert.Equal("INV-1", item.Element("PRODOCDC2").Element("DocRefDC23").Value)
+        Assert.Equal("DG0", item.Element("SPEMENMT2").Element("AddInfCodMT23").Value)
+        Assert.Equal("CONT1234567", item.Element("CONNR2").Element("ConNumNR21").Value)
+        Assert.Equal("2", item.Element("PACGS2").Element("NumOfPacGS24").Value)
+        Assert.Equal({"Να γινει upload ;"}, dialogs.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub T2LFileGivesTF015A()
+        Dim x = Convert("t2l.txt")
+        Assert.Equal("TF015A", x.Name.LocalName)
+        Assert.Equal("TF015A", x.Element("MesTypMES20").Value)
+        Assert.Equal("24GR1234TL0000022", x.Element("HEAHEA").Element("RefNumHEA4").Value)
+        Assert.Equal("T2L", x.Element("HEAHEA").Element("TypOfDecHEA24").Value)
+        Assert.Equal("GR123456789", x.Element("TRADEC").Element("TINTDE1").Value)
+        Assert.Equal("BROKER STREET 1", x.Element("TRADEC").Element("StrAndNumTDE1").Value)
+        Assert.Equal("EXPORTER SA", x.Element("TRACONCO1").Element("NamCO17").Value)
+        Dim item = x.Elements("GOOITEGDS").Single()
+        Assert.Equal("T2L", item.Element("DecTypGDS15").Value)
+        Assert.Equal("MARKS 1 COMPUTERS", item.Element("GooDesGDS23").Value)
+        Assert.Equal("PREV-REF-7", item.Element("PREADMREFAR2").Element("PreDocRefAR26").Value)
+        Assert.Equal("INV-1", item.Element("PRODOCDC2").Element("DocRefDC23").Value)
+    End Sub
+
+    ' The total number of items in the 0005 record is required: the loader refuses the file
+    ' with the feedback window, and no XML is written.
+    <Fact>
+    Public Sub FileWithoutTotalItemsIsRefused()
+        Assert.Null(Convert("t1_noitems.txt"))
+        Assert.Contains("LoadT1FromDisk", dialogs.FeedbackText)
+        Assert.Contains("συνολικο αριθμό ειδών", dialogs.FeedbackText)
+    End Sub
+End Class
