@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Data
 Imports System.IO
 Imports System.Text
 Imports System.Globalization

@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 Imports WindowsApplication9
 
 ' Looks VAT numbers up through the real form and its button, against the GsisRegistry stand-in

@@ -1,7 +1,5 @@
-Imports System.Data
 Imports System.IO
 Imports System.Text.RegularExpressions
-Imports System.Windows.Forms
 Imports Xunit
 
 Public Class MainTests

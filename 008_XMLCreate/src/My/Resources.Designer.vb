@@ -7,7 +7,6 @@
 Option Strict On
 Option Explicit On
 
-Imports System
 
 Namespace My.Resources
 

@@ -2,7 +2,6 @@
 ' barcodes through ZXing.Net, watermark) and shows them in a WinForms window that can print them.
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
-Imports System.Windows.Forms
 Imports DevExpress.XtraPrinting
 
 Namespace DevExpress.XtraReports.UI
