@@ -1,52 +1,11 @@
-Imports XMLCreate
-
 ' Form1's main job, a declaration text file turned into its XML message: each file goes through
 ' MainCode.LoadDiskDirectly (the "load disk" job without the open dialog). The save dialog that
-' frmDialog opens is answered here with a path in a temporary folder, and the XML written there
-' is read back.
+' frmDialog opens is answered with a path in a temporary folder, and the XML written there is
+' read back (DiskFileTests). These routes ask no question: no message box opens.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class EdeToXmlTests
-    Implements IDisposable
-
-    Private ReadOnly outDir As String = Path.Combine(Path.GetTempPath(), "xmlcreate-ede-" & Guid.NewGuid().ToString("N"))
-    Private WithEvents answerer As New Timer With {.Interval = 100}
-    Private saveAs As String
-    Private feedback As String
-
-    Public Sub New()
-        Directory.CreateDirectory(outDir)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        answerer.Dispose()
-        Directory.Delete(outDir, True)
-    End Sub
-
-    ' Mono's save dialog ("Save As") gets the output path typed into its file-name box and Save
-    ' clicked; the feedback window that a refused file opens is read and closed.
-    Private Sub Answer(sender As Object, e As EventArgs) Handles answerer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If TypeOf f Is frmFeedBack Then
-                feedback = f.Controls.Find("edtRejection", True)(0).Text
-                f.Close()
-            ElseIf f.Text = "Save As" Then
-                f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.EndsWith(".xml")).Text = saveAs
-                f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-            End If
-        Next
-    End Sub
-
-    Private Function Convert(file As String) As XDocument
-        saveAs = Path.Combine(outDir, Path.ChangeExtension(file, ".xml"))
-        answerer.Start()
-        Try
-            Call New MainCode().LoadDiskDirectly(Path.Combine(Path.GetDirectoryName(GetType(EdeToXmlTests).Assembly.Location), "Ede", file))
-        Finally
-            answerer.Stop()
-        End Try
-        Return If(IO.File.Exists(saveAs), XDocument.Load(saveAs), Nothing)
-    End Function
+    Inherits DiskFileTests
 
     ' DocumentType 12 with procedure 10 gives EA15A, 12 with 40 gives IA15A; another type gives
     ' 515A for procedure 10 and ID15A for 40.
@@ -57,7 +16,7 @@ Public Class EdeToXmlTests
     <InlineData("ede_id15a.txt", "ID15A", "ID15A", "24GR1234ID0000020", "MARKS 1 COMPUTERS", 2, "150")>
     Public Sub EachRouteWritesItsMessageFromTheFile(file As String, root As String, messageType As String, lrn As String,
                                                    goods As String, countries As Integer, tax As String)
-        Dim x = Convert(file).Root
+        Dim x = Convert("Ede", file)
         Assert.Equal(root, x.Name.LocalName)
         Assert.Equal(messageType, x.Element("MesTypMES20").Value)
         Assert.Equal("SENDER", x.Element("MesSenMES3").Value)
@@ -75,13 +34,15 @@ Public Class EdeToXmlTests
         Assert.Equal(tax, String.Concat(item.Elements("CALTAXGOD").Select(Function(t) t.Element("AmoOfTaxTCL1").Value)))
         Assert.Equal(countries, x.Elements("ITI").Count())
         Assert.Equal("GR987654321", x.Element("TRAREP").Element("TINTRE1").Value)
+        Assert.Empty(dialogs.Messages)
     End Sub
 
     ' The declaration header record (3116) must reach field 59: a shorter one is refused by the
     ' loader with the feedback window, and no XML is written.
     <Fact>
     Public Sub FileWithTooShortRecordsIsRefused()
-        Assert.Null(Convert("ede_short.txt"))
-        Assert.Contains("LoadEDEFromDisk", feedback)
+        Assert.Null(Convert("Ede", "ede_short.txt"))
+        Assert.Contains("LoadEDEFromDisk", dialogs.FeedbackText)
+        Assert.Empty(dialogs.Messages)
     End Sub
 End Class

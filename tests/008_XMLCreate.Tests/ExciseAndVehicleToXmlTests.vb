@@ -1,29 +1,9 @@
-Imports XMLCreate
-
 ' An excise declaration file (0108 record) becomes an EF15 message and a vehicle declaration
 ' file (0126 records) a VA15 message, through MainCode.LoadDiskDirectly. AnsweredDialogs types a
 ' temporary path into the save dialog, cancels the upload question and reads and closes the
 ' feedback window of a refused file.
 Public Class ExciseAndVehicleToXmlTests
-    Implements IDisposable
-
-    Private ReadOnly outDir As String = Path.Combine(Path.GetTempPath(), "xmlcreate-efk-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly dialogs As New AnsweredDialogs With {.MessageButton = "Cancel"}
-
-    Public Sub New()
-        Directory.CreateDirectory(outDir)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        dialogs.Dispose()
-        Directory.Delete(outDir, True)
-    End Sub
-
-    Private Function Convert(file As String) As XElement
-        dialogs.SavePath = Path.Combine(outDir, Path.ChangeExtension(file, ".xml"))
-        Call New MainCode().LoadDiskDirectly(Path.Combine(Path.GetDirectoryName(GetType(ExciseAndVehicleToXmlTests).Assembly.Location), "Excise", file))
-        Return If(IO.File.Exists(dialogs.SavePath), XDocument.Load(dialogs.SavePath).Root, Nothing)
-    End Function
+    Inherits DiskFileTests
 
     Private Shared Function E(parent As XElement, name As String) As XElement
         Return parent.Elements().Single(Function(x) x.Name.LocalName = name)
@@ -31,7 +11,7 @@ Public Class ExciseAndVehicleToXmlTests
 
     <Fact>
     Public Sub ExciseFileGivesEF15()
-        Dim x = Convert("efk.txt")
+        Dim x = Convert("Excise", "efk.txt")
         Assert.Equal("EF15A", x.Name.LocalName)
         Dim head = E(x, "Header")
         Assert.Equal("SENDER", E(head, "MessageSender").Value)
@@ -66,7 +46,7 @@ Public Class ExciseAndVehicleToXmlTests
 
     <Fact>
     Public Sub VehicleFileGivesVA15()
-        Dim x = Convert("dao.txt")
+        Dim x = Convert("Excise", "dao.txt")
         Assert.Equal("VA15A", x.Name.LocalName)
         Assert.Equal("SENDER", E(E(x, "Header"), "MessageSender").Value)
         Dim reg = E(E(x, "Body"), "VehicleArrivalDeclarationRegistration")
@@ -89,7 +69,7 @@ Public Class ExciseAndVehicleToXmlTests
     ' vehicle table refuses: the feedback window opens and no XML is written.
     <Fact>
     Public Sub UnknownVehicleKindIsRefused()
-        Assert.Null(Convert("dao_unknownkind.txt"))
+        Assert.Null(Convert("Excise", "dao_unknownkind.txt"))
         Assert.Contains("CarKindKey", dialogs.FeedbackText)
     End Sub
 End Class

@@ -3,21 +3,10 @@ Imports XMLCreate
 ' The two other kinds of file the "load disk" job takes: a cargo manifest (its 0100 record) becomes
 ' a DX315A message through MainCode.LoadDiskDirectly, and a monthly customer/supplier summary
 ' (first line actor_afm=...) becomes the GSIS packages through MainCode.LoadMYFSalesDisk. The
-' warehouse question, the save dialog and the upload question are answered by the test.
+' warehouse question is answered by the test, the save dialog and the upload question by
+' DiskFileTests.
 Public Class ManifestAndMyfTests
-    Implements IDisposable
-
-    Private ReadOnly workDir As String = Path.Combine(Path.GetTempPath(), "xmlcreate-dcl-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly dialogs As New AnsweredDialogs()
-
-    Public Sub New()
-        Directory.CreateDirectory(workDir)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        dialogs.Dispose()
-        Directory.Delete(workDir, True)
-    End Sub
+    Inherits DiskFileTests
 
     ' Message header, manifest header (field 29 the manifest number) and three goods lines, the
     ' second in containers (CN).
@@ -30,14 +19,9 @@ Public Class ManifestAndMyfTests
 
     <Fact>
     Public Sub ManifestBecomesDX315AWithoutItsContainerLine()
-        Dim file = Path.Combine(workDir, "manifest.txt")
-        IO.File.WriteAllText(file, Manifest)
+        IO.File.WriteAllText(Path.Combine(outDir, "manifest.txt"), Manifest)
         dialogs.InputText = "12345678901"
-        dialogs.SavePath = Path.Combine(workDir, "manifest.xml")
-        dialogs.MessageButton = "Cancel"
-        Call New MainCode().LoadDiskDirectly(file)
-
-        Dim x = XDocument.Load(dialogs.SavePath).Root
+        Dim x = Convert(outDir, "manifest.txt")
         Assert.Equal("DX315A", x.Name.LocalName)
         Assert.Equal("SENDERCO", x.Element("MesSenMES3").Value)
         Assert.Equal("GR001234", x.Element("MesRecMES6").Value)
@@ -77,9 +61,9 @@ Public Class ManifestAndMyfTests
 
     <Fact>
     Public Sub MyfTotalsSplitIntoRevenuesExpensesCashRegistersAndOtherExpenses()
-        Dim file = Path.Combine(workDir, "myf.txt")
+        Dim file = Path.Combine(outDir, "myf.txt")
         IO.File.WriteAllText(file, Myf)
-        dialogs.SavePath = Path.Combine(workDir, "myf.xml")
+        dialogs.SavePath = Path.Combine(outDir, "myf.xml")
         Call New MainCode().LoadMYFSalesDisk(file, "myf.xml")
 
         Dim package = XDocument.Load(dialogs.SavePath).Root.Element("package")

@@ -1,33 +1,13 @@
-Imports XMLCreate
-
 ' A T1 / T2L transit declaration file (recognised by its 0005 record) turned into its XML
 ' message through MainCode.LoadDiskDirectly: T1 gives IE015B (root CC015B), T2L gives TF015A.
 ' AnsweredDialogs types a temporary path into the save dialog, cancels the upload question and
 ' reads and closes the feedback window of a refused file.
 Public Class TransitToXmlTests
-    Implements IDisposable
-
-    Private ReadOnly outDir As String = Path.Combine(Path.GetTempPath(), "xmlcreate-t1-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly dialogs As New AnsweredDialogs With {.MessageButton = "Cancel"}
-
-    Public Sub New()
-        Directory.CreateDirectory(outDir)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        dialogs.Dispose()
-        Directory.Delete(outDir, True)
-    End Sub
-
-    Private Function Convert(file As String) As XElement
-        dialogs.SavePath = Path.Combine(outDir, Path.ChangeExtension(file, ".xml"))
-        Call New MainCode().LoadDiskDirectly(Path.Combine(Path.GetDirectoryName(GetType(TransitToXmlTests).Assembly.Location), "Transit", file))
-        Return If(IO.File.Exists(dialogs.SavePath), XDocument.Load(dialogs.SavePath).Root, Nothing)
-    End Function
+    Inherits DiskFileTests
 
     <Fact>
     Public Sub T1FileGivesIE015B()
-        Dim x = Convert("t1.txt")
+        Dim x = Convert("Transit", "t1.txt")
         Assert.Equal("CC015B", x.Name.LocalName)
         Assert.Equal("SENDER", x.Element("MesSenMES3").Value)
         Assert.Equal("1234", x.Element("MesRecMES6").Value)
@@ -66,7 +46,7 @@ Public Class TransitToXmlTests
 
     <Fact>
     Public Sub T2LFileGivesTF015A()
-        Dim x = Convert("t2l.txt")
+        Dim x = Convert("Transit", "t2l.txt")
         Assert.Equal("TF015A", x.Name.LocalName)
         Assert.Equal("TF015A", x.Element("MesTypMES20").Value)
         Assert.Equal("24GR1234TL0000022", x.Element("HEAHEA").Element("RefNumHEA4").Value)
@@ -85,7 +65,7 @@ Public Class TransitToXmlTests
     ' with the feedback window, and no XML is written.
     <Fact>
     Public Sub FileWithoutTotalItemsIsRefused()
-        Assert.Null(Convert("t1_noitems.txt"))
+        Assert.Null(Convert("Transit", "t1_noitems.txt"))
         Assert.Contains("LoadT1FromDisk", dialogs.FeedbackText)
         Assert.Contains("συνολικο αριθμό ειδών", dialogs.FeedbackText)
     End Sub
