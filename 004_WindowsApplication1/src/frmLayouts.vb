@@ -25,6 +25,8 @@ Public Class frmLayouts
     Public PivotType As Integer
     Public SelectedLayoutFile As String
     Public SelectedAction As String = ""
+    ' Every row read from Layouts.xml at load, of all pivot types.
+    Private mDataSet As dsLayouts
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
         Dim FileName As String
         Dim Guid As Guid
@@ -91,18 +93,19 @@ Public Class frmLayouts
         Dim LayoutsFile As String
         LayoutsFile = Application.StartupPath & "\Layouts.xml"
 
-        ' FileMode.Create truncates Layouts.xml, so afterwards it holds exactly the rows in
-        ' DsLayouts1.
+        ' FileMode.Create truncates Layouts.xml, so it is written back with the rows in DsLayouts1
+        ' and the other pivot types' rows read at load.
         Dim MyStream As New System.IO.FileStream(LayoutsFile, System.IO.FileMode.Create)
         Dim MyXMLTextWriter As New System.Xml.XmlTextWriter(MyStream, System.Text.Encoding.Unicode)
 
-        DsLayouts1.WriteXml(MyXMLTextWriter)
+        Dim AllLayouts As DataSet = DsLayouts1.Copy
+        AllLayouts.Merge(mDataSet.Layouts.Select("PivotType <> " & PivotType))
+        AllLayouts.WriteXml(MyXMLTextWriter)
         MyXMLTextWriter.Close()
     End Function
 
 
     Private Sub frmLayouts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim mDataSet As dsLayouts
         Dim mFileName As String
         Dim RowNew As dsLayouts.LayoutsRow
         Dim RowOld As dsLayouts.LayoutsRow

@@ -144,45 +144,54 @@ Public Class CasesPivotTests
     End Sub
 
     <Fact>
-    Public Sub ASavedLayoutAppliesAgainAndCanBeRemoved()
+    Public Sub LayoutsOfTwoGridsApplyAfterARestartAndAreRemovedApart()
         Dim layouts = Path.Combine(Application.StartupPath, "Layouts.xml")
         Dim kept As Byte() = If(File.Exists(layouts), File.ReadAllBytes(layouts), Nothing)
         File.Delete(layouts)
+        ' Create: the layout dialog asks for a name and the grid's layout is written to a new file.
+        Dim create = Sub(f As Form, name As String)
+                         OnDialog(Sub(dlg)
+                                      OnDialog(Sub(ask)
+                                                   Descendants(ask).OfType(Of TextBox).Single().Text = name
+                                                   ask.AcceptButton.PerformClick()
+                                               End Sub)
+                                      Descendants(dlg).OfType(Of Button).Single(Function(b) b.Text = "Δημιουργία").PerformClick()
+                                  End Sub)
+                         ClickMenu(f, "Προβολή", "Layout")
+                     End Sub
         Try
             Dim frm = Open("ledger.xml")
             Dim original = Shown(frm)
-            ' Create: the layout dialog asks for a name and the grid's layout is written to a new file.
-            OnDialog(Sub(dlg)
-                         OnDialog(Sub(ask)
-                                      Descendants(ask).OfType(Of TextBox).Single().Text = "Accounts by month"
-                                      ask.AcceptButton.PerformClick()
-                                  End Sub)
-                         Descendants(dlg).OfType(Of Button).Single(Function(b) b.Text = "Δημιουργία").PerformClick()
-                     End Sub)
-            ClickMenu(frm, "Προβολή", "Layout")
+            create(frm, "Accounts by month")
+            frm.LoadData(Path.Combine(DataDir, "par.xml"))
+            create(frm, "Par by customer")
+            ' Each grid's layout is kept as a row of its own pivot type, with its own file.
             Dim saved As New DataSet
             saved.ReadXml(layouts)
-            Dim row = saved.Tables("Layouts").Rows.Cast(Of DataRow).Single()
-            Assert.Equal({"2", "Accounts by month"}, {CStr(row("PivotType")), CStr(row("LayoutName"))})
-            Assert.True(File.Exists(CStr(row("LayoutFile"))))
+            Dim rows = saved.Tables("Layouts").Rows.Cast(Of DataRow).OrderBy(Function(r) CStr(r("PivotType"))).ToArray()
+            Assert.Equal({"2|Accounts by month", "4|Par by customer"}, rows.Select(Function(r) r("PivotType") & "|" & r("LayoutName")))
+            Assert.All(rows, Sub(r) Assert.True(File.Exists(CStr(r("LayoutFile")))))
 
-            ' The user drags the account name out of the rows; applying the saved layout brings it back.
+            ' After a restart the user drags the account name out of the rows; applying the saved layout brings it back.
+            frm = Open("ledger.xml")
             ShownPivot(frm).Fields.Cast(Of PivotGridField).Single(Function(f) f.Name = "fieldAccountName01").Area = PivotArea.FilterArea
             Assert.Equal("30|1|150.50|20|130.50", Shown(frm)(1))
             OnDialog(Sub(dlg) Descendants(dlg).OfType(Of Button).Single(Function(b) b.Text = "Εφαρμογή").PerformClick())
             ClickMenu(frm, "Προβολή", "Layout")
             Assert.Equal(original, Shown(frm))
 
-            ' Remove deletes the row and its layout file.
+            ' Remove deletes the ledger's row and its layout file; the Par grid's layout stays.
             OnDialog(Sub(dlg)
                          Descendants(dlg).OfType(Of Button).Single(Function(b) b.Text = "Διαγραφή").PerformClick()
                          dlg.Close()
                      End Sub)
             ClickMenu(frm, "Προβολή", "Layout")
-            Assert.False(File.Exists(CStr(row("LayoutFile"))))
+            Assert.False(File.Exists(CStr(rows(0)("LayoutFile"))))
             saved = New DataSet
             saved.ReadXml(layouts)
-            Assert.Equal(0, If(saved.Tables("Layouts") Is Nothing, 0, saved.Tables("Layouts").Rows.Count))
+            Assert.Equal({"Par by customer"}, saved.Tables("Layouts").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("LayoutName"))))
+            Assert.True(File.Exists(CStr(rows(1)("LayoutFile"))))
+            File.Delete(CStr(rows(1)("LayoutFile")))
         Finally
             If kept Is Nothing Then File.Delete(layouts) Else File.WriteAllBytes(layouts, kept)
         End Try
