@@ -105,8 +105,8 @@ Partial Public Class MainCode
             oEFK_Operation.DeclarationTypeA = "COM"
 
             If myentity(11).Length > 0 Then oEFK_Operation.CurrencyID = myentity(11)
-            If myentity(14).Length > 0 : oEFK_Operation.DepartureVesselName = myentity(15) : End If
-            If myentity(15).Length > 0 : oEFK_Operation.DepartureVesselFlag = myentity(14) : End If
+            If myentity(15).Length > 0 : oEFK_Operation.DepartureVesselName = myentity(15) : End If
+            If myentity(14).Length > 0 : oEFK_Operation.DepartureVesselFlag = myentity(14) : End If
             If myentity(16).Length > 0 : oEFK_Operation.CountryOfDestinationCode = myentity(16) : End If
             If myentity(17).Length > 0 : oEFK_Operation.DeliveryTerms = myentity(17) : End If
             If myentity(18).Length > 0 : oEFK_Operation.CountryOfDispatchCode = myentity(18) : End If

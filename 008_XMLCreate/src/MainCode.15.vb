@@ -337,9 +337,7 @@ Partial Public Class MainCode
     Private Function AllowNumberOfPackages(ByVal PackingCode As String) As Boolean
 
         Select Case PackingCode
-            ' The listed codes fall out of the Select and reach Return True.
             Case "VQ", "VG", "VL", "VY", "VR", "VO", "NE", "NF", "NG"
-            Case Else
                 Return False
         End Select
         Return True

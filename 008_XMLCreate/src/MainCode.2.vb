@@ -480,7 +480,7 @@ Partial Public Class MainCode
                         End If
 
                         goodsPackagesRow.KindOfPackages = .PackingCode
-                        ' Quantity may go to packages, pieces, both or neither, as decided per
+                        ' Quantity may go to packages, pieces or neither, as decided per
                         ' packing code by the two checks.
                         If AllowNumberOfPackages(Convert.ToString(!PackingCode)) Then
                             goodsPackagesRow.NumberOfPackages = .Quantity

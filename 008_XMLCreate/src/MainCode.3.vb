@@ -628,7 +628,7 @@ Partial Public Class MainCode
 
                         itemPack.KindOfPackages = .PackingCode
 
-                        ' The quantity goes to packages, pieces, both or neither, depending on
+                        ' The quantity goes to packages, pieces or neither, depending on
                         ' what the packing code allows.
                         If AllowNumberOfPackages(Convert.ToString(.Item("PackingCode"))) Then
                             itemPack.NumberOfPackages = ToInteger(.Item("Quantity"))

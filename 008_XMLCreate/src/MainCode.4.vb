@@ -26,7 +26,7 @@ Partial Public Class MainCode
                 rowMsg.MessageIdentification = .MessageIdentification
                 ' The correlation identifier repeats the message identification.
                 rowMsg.CorrelationIdentifier = .MessageIdentification
-                rowMsg.MessageType = "ID15A"
+                rowMsg.MessageType = "IA15A"
                 rowMsg.TestIndicator = "0"
                 docMsg.MESSAGE.AddMESSAGERow(rowMsg)
             End With
@@ -336,7 +336,7 @@ Partial Public Class MainCode
                         End If
                         rowPackagesMain.MarksAndNumberOfPackagesLNG = CheckLanguage(rowPackagesMain.MarksAndNumberOfPackages)
                         rowPackagesMain.KindOfPackages = .PackingCode
-                        ' The same Quantity can fill both NumberOfPackages and NumberOfPieces,
+                        ' The same Quantity can fill NumberOfPackages, NumberOfPieces or neither,
                         ' depending on what the packing code allows.
                         If AllowNumberOfPackages(Convert.ToString(.Item("PackingCode"))) Then rowPackagesMain.NumberOfPackages = ToInteger(.Item("Quantity"))
                         If AllowNumberOfPieces(Convert.ToString(.Item("PackingCode"))) Then rowPackagesMain.NumberOfPieces = ToInteger(.Item("Quantity"))

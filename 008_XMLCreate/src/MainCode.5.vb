@@ -474,6 +474,7 @@ Partial Public Class MainCode
                     guaranteeNonValidECRow = docIE15B.GUARANTEENONVALIDEC.NewGUARANTEENONVALIDECRow
                     guaranteeNonValidECRow.NotValidForEC = IIf(ToBoolean(guarRow.Item("NotValidForEC")), 1, 0)
                     guaranteeNonValidECRow.GUARANTEESRowParent = guaranteesRow
+                    docIE15B.GUARANTEENONVALIDEC.AddGUARANTEENONVALIDECRow(guaranteeNonValidECRow)
                     guaranteesRow.GuaranteeReferenceSeqNr = guaranteesRow.GuaranteeReferenceSeqNr
                     guaranteesRow.GuaranteeTypeSeqNr = guaranteesRow.GuaranteeTypeSeqNr
                     guaranteesRow.T1ID = guaranteesRow.T1ID
@@ -712,7 +713,7 @@ Partial Public Class MainCode
                     goodsPckg.MarksAndNumberOfPackagesLNG = CheckLanguage(goodsPckg.MarksAndNumberOfPackages)
                     goodsPckg.KindOfPackages = .PackingCode
                     ' Both checks depend only on the packing code and are independent. The same
-                    ' Quantity can land in NumberOfPackages, in NumberOfPieces, in both or in
+                    ' Quantity can land in NumberOfPackages, in NumberOfPieces or in
                     ' neither.
                     If AllowNumberOfPackages(Convert.ToString(.Item("PackingCode"))) Then goodsPckg.NumberOfPackages = ToInteger(.Item("Quantity"))
                     If AllowNumberOfPieces(Convert.ToString(.Item("PackingCode"))) Then goodsPckg.NumberOfPieces = ToInteger(.Item("Quantity"))

@@ -389,7 +389,7 @@ Partial Public Class MainCode
                         rowGOODS_PACKAGES.MarksAndNumberOfPackagesLNG = CheckLanguage(rowGOODS_PACKAGES.MarksAndNumberOfPackages)
 
                         rowGOODS_PACKAGES.KindOfPackages = .PackingCode
-                        ' The same Quantity can fill packages, pieces, both or neither, depending
+                        ' The same Quantity can fill packages, pieces or neither, depending
                         ' on what the packing code allows.
                         If AllowNumberOfPackages(Convert.ToString(.Item("PackingCode"))) Then rowGOODS_PACKAGES.NumberOfPackages = ToInteger(.Item("Quantity"))
                         If AllowNumberOfPieces(Convert.ToString(.Item("PackingCode"))) Then rowGOODS_PACKAGES.NumberOfPieces = ToInteger(.Item("Quantity"))

@@ -453,7 +453,6 @@ Partial Public Class MainCode
                         Else
                             rCCCD.Item("Address") = "-"
                         End If
-                        rCCCD.RowID = rETDCO.RowID
                         docEF.ComplementaryConsigneesContactDetails.AddComplementaryConsigneesContactDetailsRow(rCCCD)
                     End If
                 Next

@@ -2706,6 +2706,7 @@ Partial Public Class docEDE
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnEdeID, Me.columnCargoSeqNr}, true))
             Me.columnEdeID.AllowDBNull = false
             Me.columnCargoSeqNr.AllowDBNull = false
+            Me.columnConsignorCountryID.DefaultValue = CType("GR",String)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

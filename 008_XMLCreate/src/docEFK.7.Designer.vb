@@ -672,6 +672,7 @@ Partial Public Class docEFK
             MyBase.Columns.Add(Me.columnObligeeIdentification)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnEFKID}, true))
             Me.columnEFKID.AllowDBNull = false
+            Me.columnDepartureVesselFlag.DefaultValue = CType("",String)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3024,7 +3025,7 @@ Partial Public Class docEFK
             MyBase.Columns.Add(Me.columnConsigneeName)
             Me.columnConsigneeAddress = New Global.System.Data.DataColumn("ConsigneeAddress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnConsigneeAddress)
-            Me.columnExceptionBeneficiaryFlag = New Global.System.Data.DataColumn("ExceptionBeneficiaryFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnExceptionBeneficiaryFlag = New Global.System.Data.DataColumn("ExceptionBeneficiaryFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExceptionBeneficiaryFlag)
             Me.columnOwnershipPercentage = New Global.System.Data.DataColumn("OwnershipPercentage", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOwnershipPercentage)
@@ -3143,10 +3144,10 @@ Partial Public Class docEFK
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ExceptionBeneficiaryFlag() As Boolean
+        Public Property ExceptionBeneficiaryFlag() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableEFK_Consignees.ExceptionBeneficiaryFlagColumn),Boolean)
+                    Return CType(Me(Me.tableEFK_Consignees.ExceptionBeneficiaryFlagColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ExceptionBeneficiaryFlag' in table 'EFK_Consignees' is DBNull.", e)
                 End Try

@@ -8,17 +8,18 @@ Public Class EdeToXmlTests
     Inherits DiskFileTests
 
     ' DocumentType 12 with procedure 10 gives EA15A, 12 with 40 gives IA15A; another type gives
-    ' 515A for procedure 10 and ID15A for 40.
+    ' 515A for procedure 10 and ID15A for 40. The 515A and ID15A files give their item its own
+    ' exporter (consignor special mention 00200), whose country the loader leaves unset.
     <Theory>
-    <InlineData("ede_515a.txt", "CC515A", "CC515A", "24GR1234EX0000017", "COMPUTERS", 2, "")>
-    <InlineData("ede_ea15a.txt", "EA15A", "EA15A", "24GR1234EA0000018", "MARKS 1 COMPUTERS", 0, "150")>
-    <InlineData("ede_ia15a.txt", "IA15A", "ID15A", "24GR1234IA0000019", "MARKS 1 COMPUTERS", 0, "150")>
-    <InlineData("ede_id15a.txt", "ID15A", "ID15A", "24GR1234ID0000020", "MARKS 1 COMPUTERS", 2, "150")>
-    Public Sub EachRouteWritesItsMessageFromTheFile(file As String, root As String, messageType As String, lrn As String,
+    <InlineData("ede_515a.txt", "CC515A", "GR111222333 GR", "24GR1234EX0000017", "COMPUTERS", 2, "")>
+    <InlineData("ede_ea15a.txt", "EA15A", "", "24GR1234EA0000018", "MARKS 1 COMPUTERS", 0, "150")>
+    <InlineData("ede_ia15a.txt", "IA15A", "", "24GR1234IA0000019", "MARKS 1 COMPUTERS", 0, "150")>
+    <InlineData("ede_id15a.txt", "ID15A", "GR111222333 GR", "24GR1234ID0000020", "MARKS 1 COMPUTERS", 2, "150")>
+    Public Sub EachRouteWritesItsMessageFromTheFile(file As String, root As String, itemExporter As String, lrn As String,
                                                    goods As String, countries As Integer, tax As String)
         Dim x = Convert("Ede", file)
         Assert.Equal(root, x.Name.LocalName)
-        Assert.Equal(messageType, x.Element("MesTypMES20").Value)
+        Assert.Equal(root, x.Element("MesTypMES20").Value)
         Assert.Equal("SENDER", x.Element("MesSenMES3").Value)
         Assert.Equal(lrn, x.Element("HEAHEA").Element("RefNumHEA4").Value)
         Assert.Equal("20240115", x.Element("HEAHEA").Element("DecDatHEA383").Value)
@@ -31,6 +32,8 @@ Public Class EdeToXmlTests
         Assert.Equal("84713000", item.Element("COMCODGODITM").Element("ComNomCMD1").Value)
         Assert.Equal("INV-1", item.Element("PRODOCDC2").Element("DocRefDC23").Value)
         Assert.Equal("MARKS 1", item.Element("PACGS2").Element("MarNumOfPacGS21").Value)
+        Assert.Equal("2", item.Element("PACGS2").Element("NumOfPacGS24").Value)
+        Assert.Equal(itemExporter, String.Concat(item.Elements("TRACONCO2").Select(Function(e) e.Element("TINCO259").Value & " " & e.Element("CouCO225").Value)))
         Assert.Equal(tax, String.Concat(item.Elements("CALTAXGOD").Select(Function(t) t.Element("AmoOfTaxTCL1").Value)))
         Assert.Equal(countries, x.Elements("ITI").Count())
         Assert.Equal("GR987654321", x.Element("TRAREP").Element("TINTRE1").Value)

@@ -25,10 +25,15 @@ Public Class ExciseAndVehicleToXmlTests
         Assert.Equal("2024-01-15", E(decl, "CalculationOfTaxesDate").Value)
         Assert.Equal("0", E(decl, "DocumentState").Value)
         Assert.Equal("1000.5", E(decl, "InvoiceAmount").Value)
+        ' Field 15 (the vehicle) is filled and field 14 (its flag) empty.
         Assert.Equal("ABC1234", E(E(decl, "DeliveryDetails"), "TransportVehicleIdentificationNumber").Value)
         Assert.Equal("ELA0012340000", E(E(reg, "ExciseTaxesDeclarationConsignor"), "TaxOrVehicleWarehouseReference").Value)
         Assert.Equal("GR00001234567", E(E(reg, "ExciseTaxesObligee"), "ObligeeIdentification").Value)
-        Assert.Equal("987654321", E(E(reg, "ExciseTaxesDeclarationConsignee"), "ConsigneeIdentification").Value)
+        Dim consignee = E(reg, "ExciseTaxesDeclarationConsignee")
+        Assert.Equal("987654321", E(consignee, "ConsigneeIdentification").Value)
+        ' A warehouse consignee (type 3) lists each 0109 record with its own contact details.
+        Assert.Equal({"1 ALPHA", "0 GAMMA"}, consignee.Elements().Where(Function(c) c.Name.LocalName = "ComplementaryConsignees").
+                     Select(Function(c) E(c, "ExemptionBeneficiaryFlag").Value & " " & E(E(c, "ComplementaryConsignees"), "LastNames").Value))
         Dim row = E(reg, "ExciseTaxesRow")
         Assert.Equal("2204217900", E(row, "TaricCode").Value)
         Assert.Equal("MARKS 9", E(row, "SymbolNumbers").Value)

@@ -32,6 +32,7 @@ Public Class TransitToXmlTests
         Assert.Equal("1", guarantee.Element("GuaTypGUA1").Value)
         Assert.Equal("GRN-0001", guarantee.Element("GUAREFREF").Element("GuaRefNum400").Value)
         Assert.Equal({"CH", "NO"}, guarantee.Element("GUAREFREF").Elements("VALLIMNONECLIM").Select(Function(c) c.Element("NotValForOthConPLIM2").Value))
+        Assert.Equal("1", guarantee.Element("GUAREFREF").Element("VALLIMECVLE").Element("NotValForECVLE1").Value)
         Dim item = x.Elements("GOOITEGDS").Single()
         Assert.Equal("MARKS 1 COMPUTERS", item.Element("GooDesGDS23").Value)
         Assert.Equal("8471300000", item.Element("ComCodTarCodGDS10").Value)
