@@ -9,13 +9,22 @@ Public Class frmConfigure
         If System.IO.File.Exists(ConfigFile) Then
             DsConfiguration1.ReadXml(ConfigFile)
         End If
-        ' Bound after reading: Mono's grid does not show rows read into an already bound table.
-        dgConfig.DataSource = DsConfiguration1.Config
+        ' The grid holds copies of the rows, not a binding: under Mono a bound grid commits a blank
+        ' row on entering its new row and drops what is typed into the next one.
+        For Each c As DataColumn In DsConfiguration1.Config.Columns
+            dgConfig.Columns.Add(c.ColumnName, c.ColumnName)
+        Next
+        For Each r As DataRow In DsConfiguration1.Config.Rows
+            dgConfig.Rows.Add(r.ItemArray)
+        Next
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         dgConfig.EndEdit()
-        Me.BindingContext(DsConfiguration1.Config).EndCurrentEdit()
+        DsConfiguration1.Config.Clear()
+        For Each r As DataGridViewRow In dgConfig.Rows
+            If Not r.IsNewRow Then DsConfiguration1.Config.Rows.Add(r.Cells(0).Value, r.Cells(1).Value)
+        Next
         DsConfiguration1.WriteXml(ConfigFile)
         Me.Close()
     End Sub

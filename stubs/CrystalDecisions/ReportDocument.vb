@@ -121,11 +121,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Dim index As Integer = 0
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
+                        ' Drawn in points, which Mono's printer surface uses whatever the PageUnit says;
+                        ' the margins are in hundredths of an inch.
+                        e.Graphics.PageUnit = GraphicsUnit.Point
                         Dim area = e.MarginBounds
                         Dim lineHeight As Single = CSng(area.Height / LinesPerPage)
                         Dim lines = order(index)
                         For i As Integer = 0 To lines.Count - 1
-                            e.Graphics.DrawString(lines(i), font, Brushes.Black, area.Left, area.Top + i * lineHeight)
+                            e.Graphics.DrawString(lines(i), font, Brushes.Black, area.Left * 0.72F, (area.Top + i * lineHeight) * 0.72F)
                         Next
                         index += 1
                         e.HasMorePages = index < order.Count

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Text.RegularExpressions
 Imports Xunit
 
 Public Class MainTests
@@ -45,44 +44,74 @@ Public Class MainTests
         Assert.Matches("Smith Ltd +8", text)
     End Sub
 
-    ' Needs the CUPS queue PDF (printer-driver-cups-pdf), which writes each job to ~/PDF.
+    ' Needs the CUPS queue PDF (printer-driver-cups-pdf), which writes each job to ~/PDF, and
+    ' pdftotext (poppler-utils, which cups brings).
     <Fact>
-    Public Sub PrintSendsTheGivenNumberOfCopiesToThePrinter()
+    Public Sub PrintPutsEveryRowAndPageFooterOnEachCopy()
+        Dim rows = Enumerable.Range(1, 70).Select(Function(i) String.Format("R{0:00} +{0}\b", i)).ToArray()
+        Dim xmlFile = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml")
+        File.WriteAllText(xmlFile, File.ReadAllText(Path.Combine(DataDir, "orders.xml")).Replace("<rptParameters>",
+            String.Concat(Enumerable.Range(1, 70).Select(Function(i) String.Format("<Order><Customer>R{0:00}</Customer><Amount>{0}</Amount></Order>", i))) & "<rptParameters>"))
         Dim outDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Directory.CreateDirectory(outDir)
         Dim before = Directory.GetFiles(outDir, "*.pdf")
-        Assert.Equal(0, RunMain(DataDir, Nothing, "orders.xml", "Orders", "-d", "PDF", "2"))
+        Assert.Equal(0, RunMain(DataDir, Nothing, xmlFile, "Orders", "-d", "PDF", "2"))
 
-        Dim pages As Integer = 0
+        Dim pdf As String = Nothing
         Dim deadline = DateTime.Now.AddSeconds(60)
-        Do While pages = 0 AndAlso DateTime.Now < deadline
+        Do While pdf Is Nothing AndAlso DateTime.Now < deadline
             Threading.Thread.Sleep(500)
-            For Each pdf In Directory.GetFiles(outDir, "*.pdf").Except(before)
-                Dim content = File.ReadAllText(pdf, Text.Encoding.GetEncoding(28591))
-                If content.TrimEnd().EndsWith("%%EOF") Then pages = Regex.Matches(content, "/Type\s*/Page[^s]").Count
-            Next
+            pdf = Directory.GetFiles(outDir, "*.pdf").Except(before).FirstOrDefault(Function(f) File.ReadAllText(f, Text.Encoding.GetEncoding(28591)).TrimEnd().EndsWith("%%EOF"))
         Loop
-        Assert.Equal(2, pages)
+        Dim pdftotext = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim pages = pdftotext.StandardOutput.ReadToEnd().Split(ChrW(12)).Where(Function(p) p.Trim() <> "").ToArray()
+        ' Not collated: each page twice before the next.
+        Assert.Equal(4, pages.Length)
+        Assert.Equal(pages(0), pages(1))
+        Assert.Equal(pages(2), pages(3))
+        Assert.Matches("Page 1 of 2\s*$", pages(0))
+        Assert.Matches("(?s)Period: 2024-03.*?" & String.Join(".*?", rows) & ".*?Page 2 of 2\s*$", pages(0) & pages(2))
+    End Sub
+
+    ' Enters a row into the grid's new row as a user does: a click on each cell, then typing.
+    Shared Sub TypeRow(ByVal grid As DataGridView, ByVal ParamArray values() As String)
+        grid.CurrentCell = grid(0, grid.NewRowIndex)
+        Dim row = grid.CurrentCell.RowIndex
+        For c As Integer = 0 To values.Length - 1
+            grid.CurrentCell = grid(c, row)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = values(c)
+        Next
     End Sub
 
     <Fact>
-    Public Sub ConfigureAddsADatasetAndKeepsTheSavedOnes()
+    Public Sub ConfigureSavesEntriesTypedIntoTheGridAndKeepsTheSavedOnes()
         Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
         Directory.CreateDirectory(dir)
         File.Copy(Path.Combine(DataDir, "xmlReporting.cfg"), Path.Combine(dir, "xmlReporting.cfg"))
-        Dim shownRows As Integer = 0
+        Dim shownRows As Integer = 0, failure As Exception = Nothing
         Dim rc = RunMain(dir, Sub(f)
                                   Dim grid = CType(f.Controls.Find("dgConfig", True)(0), DataGridView)
                                   shownRows = grid.Rows.Count - 1
-                                  CType(grid.DataSource, DataTable).Rows.Add("Invoices", "invoices.rpt")
-                                  CType(f.Controls.Find("btnSave", True)(0), Button).PerformClick()
+                                  ' A failure is kept for the assert below rather than left to the program's message box.
+                                  Try
+                                      TypeRow(grid, "Invoices", "invoices.rpt")
+                                      TypeRow(grid, "Stock", "stock.rpt")
+                                      CType(f.Controls.Find("btnSave", True)(0), Button).PerformClick()
+                                  Catch ex As Exception
+                                      failure = ex
+                                      f.Close()
+                                  End Try
                               End Sub, "-c")
+        Assert.Null(failure)
         Assert.Equal(0, rc)
         Assert.Equal(1, shownRows)
         Dim cfg As New XMLReporting.dsConfiguration
         cfg.ReadXml(Path.Combine(dir, "xmlReporting.cfg"))
+        Assert.Equal(3, cfg.Config.Rows.Count)
         Assert.Equal("orders.rpt", cfg.Config.FindByDataset("Orders").Report)
         Assert.Equal("invoices.rpt", cfg.Config.FindByDataset("Invoices").Report)
+        Assert.Equal("stock.rpt", cfg.Config.FindByDataset("Stock").Report)
     End Sub
 
     <Fact>
