@@ -46,6 +46,7 @@ Module modMain
 		If ans.Length > 0 Then
 			Try
 				ansfilepath = Application.StartupPath + "\answer.txt"
+				File.Delete(ansfilepath)
 				FileOpen(1, ansfilepath, OpenMode.Binary, OpenAccess.Default, OpenShare.LockReadWrite, 1)
 				FilePut(1, ans)
 			Finally

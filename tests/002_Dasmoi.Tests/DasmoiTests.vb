@@ -32,8 +32,10 @@ Public Class DasmoiTests
     Private Shared ReadOnly AnswerPath As String = Path.Combine(Application.StartupPath, "answer.txt")
 
     ' The program writes answer.txt in the ANSI code page of the culture, Greek (1253) where it is used.
+    ' Each test starts with no answer.txt; runs within a test keep it.
     Public Sub New(ByVal server As TaricServerFixture)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("el-GR")
+        File.Delete(AnswerPath)
     End Sub
 
     ' Runs the real modMain.Main; each window it opens (the page window, a message box) is closed once
@@ -49,7 +51,6 @@ Public Class DasmoiTests
                     End If
                 Next
             End Sub
-        File.Delete(AnswerPath)
         AddHandler Application.Idle, closer
         Try
             Reflection.Assembly.Load("Dasmoi").GetType("Dasmoi.modMain").GetMethod("Main").Invoke(Nothing, New Object() {New String() {arg}})
@@ -62,11 +63,18 @@ Public Class DasmoiTests
     <Theory>
     <InlineData("1:0101210000~GR", " 0 %|0101  Άλογα, γαϊδούρια, μουλάρια και βορδόνια, ζωντανά|0101 21  Αναπαραγωγής καθαρής φυλής|0101 21 00 00  Αναπαραγωγής καθαρής φυλής")>
     <InlineData("1:0101291000~GR", " 11,5 %|0101  Άλογα, γαϊδούρια, μουλάρια και βορδόνια, ζωντανά|0101 29  Άλλα|0101 29 10  Για σφαγή")>
-    <InlineData("1:0101299999~GR", "Not Found")>
     Public Sub LookupWritesDutyAndDescriptionsToAnswerFile(ByVal arg As String, ByVal expected As String)
         Dim shown = RunMain(arg)
         Assert.Equal(New String() {"frmWeb"}, shown.ToArray())
         Assert.Equal(expected.Replace("|", vbCrLf), File.ReadAllText(AnswerPath, Text.Encoding.GetEncoding(1253)))
+    End Sub
+
+    ' answer.txt holds only the latest answer: a short one replaces a longer one whole.
+    <Fact>
+    Public Sub NotFoundAfterLongAnswerLeavesOnlyNotFound()
+        RunMain("1:0101210000~GR")
+        Assert.Equal(New String() {"frmWeb"}, RunMain("1:0101299999~GR").ToArray())
+        Assert.Equal("Not Found", File.ReadAllText(AnswerPath, Text.Encoding.GetEncoding(1253)))
     End Sub
 
     <Fact>
