@@ -112,10 +112,14 @@ Partial Public Class MainCode
                 mvReq.messageType = "IA15"
             ElseIf (MessageType = gr.gsis.www2.MessageType.EMCS_EF15) Then
                 mvReq.messageType = "EF15"
+            ElseIf (MessageType = gr.gsis.www2.MessageType.EMCS_VA15) Then
+                mvReq.messageType = "VA15"
             ElseIf (MessageType = gr.gsis.www2.MessageType.NCTS_IE015) Then
                 mvReq.messageType = "IE015"
             ElseIf (MessageType = gr.gsis.www2.MessageType.NCTS_TF015) Then
                 mvReq.messageType = "TF015"
+            ElseIf (MessageType = gr.gsis.www2.MessageType.DCL_DX315) Then
+                mvReq.messageType = "DX315"
             End If
 
 
@@ -276,6 +280,9 @@ Partial Public Class MainCode
             ElseIf (MessageType = gr.gsis.www2.MessageType.NCTS_TF015) Then
                 req.messageType = "TF016"
                 domain = gr.gsis.www21.Domains.NCTS
+            ElseIf (MessageType = gr.gsis.www2.MessageType.DCL_DX315) Then
+                req.messageType = "DX316"
+                domain = gr.gsis.www21.Domains.DCL
             End If
 
             req.domain = domain

@@ -180,6 +180,7 @@ done:
     Private Sub UploadXml(ByVal xmlpath As String, ByVal MessageType As MessageType)
 
         Dim context As Microsoft.Web.Services3.SoapContext
+        XMLFilePath = xmlpath
 
         Try
 
@@ -251,8 +252,8 @@ done:
         Catch ex As Exception
 
             Dim frmFeedBack As New frmFeedBack
-            ' AsciiFilePath and XMLFilePath hold whatever this instance last loaded or chose,
-            ' so they may refer to an earlier file.
+            ' AsciiFilePath holds whatever this instance last loaded, so it may refer to an
+            ' earlier file.
             frmFeedBack.Init(ex.Message & vbNewLine & ex.StackTrace, Nothing, Me.AsciiFilePath, XMLFilePath)
             frmFeedBack.ShowDialog()
 
@@ -420,6 +421,9 @@ done:
         ElseIf Type = "TF015" Then
             messtype = MessageType.NCTS_TF015
             subsystem = Domains.NCTS
+        ElseIf Type = "DX315" Then
+            messtype = MessageType.DCL_DX315
+            subsystem = Domains.DCL
         End If
 
 
@@ -697,8 +701,8 @@ Done:
 
     Private Function CreateOutputFileName(ByVal InputFileName As String)
         ' This drops the folder and keeps the base name. For example, "C:\in\decl01.txt"
-        ' becomes "decl01.xml". It also sets XMLFilePath, which the feedback forms later
-        ' display.
+        ' becomes "decl01.xml". It also sets XMLFilePath, which UploadXml replaces with the
+        ' path the file was saved to.
         XMLFilePath = System.IO.Path.GetFileNameWithoutExtension(InputFileName) & ".xml"
         Return XMLFilePath
     End Function

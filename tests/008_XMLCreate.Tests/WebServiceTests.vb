@@ -4,14 +4,16 @@ Imports XMLCreate
 
 ' Form1's web jobs against the customs and feedback stand-in (stubs/CustomsServices), which each
 ' test starts on a free port with its own data folder: submit (the file picked in the Open dialog),
-' retrieve (the LRN typed into the InputBox, the message type Form1 shows first) and frmFeedBack's
-' feedback post.
+' "Load file" with its upload, retrieve (the LRN typed into the InputBox, the message type picked in
+' Form1's list) and frmFeedBack's feedback post, which reaches the stand-in as a proxy (its address
+' is written in the code).
 Public Class WebServiceTests
     Implements IDisposable
 
     Private ReadOnly workDir As String = Path.Combine(Path.GetTempPath(), "xmlcreate-web-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly oldDir As String = Environment.CurrentDirectory
     Private ReadOnly servers As New List(Of Process)
+    Private ReadOnly oldProxy As IWebProxy = WebRequest.DefaultWebProxy
     Private ReadOnly dialogs As AnsweredDialogs
 
     Public Sub New()
@@ -25,6 +27,7 @@ Public Class WebServiceTests
         Settings("WLUSERID") = "wluser"
         Settings("WLPASSWORD") = "wlpass"
         PointServicesAt(StartServer(0, "main"))
+        WebRequest.DefaultWebProxy = New WebProxy(Settings("XMLCreate_gr_gsis_www3_TimeService").ToString().Replace("icisnet/TimeService", ""))
         dialogs = New AnsweredDialogs()
     End Sub
 
@@ -35,6 +38,7 @@ Public Class WebServiceTests
             p.WaitForExit()
         Next
         Settings.Reload()
+        WebRequest.DefaultWebProxy = oldProxy
         Environment.CurrentDirectory = oldDir
         Directory.Delete(workDir, True)
     End Sub
@@ -87,9 +91,11 @@ Public Class WebServiceTests
         Return If(File.Exists(f), File.ReadAllText(f), "")
     End Function
 
-    Private Shared Sub Click(button As String)
+    Private Shared Sub Click(button As String, Optional messageType As String = "[IE515]")
         Using f As New Form1()
             f.Show()
+            Dim types = CType(f.Controls.Find("edtMessageType", True).Single(), ComboBox)
+            types.SelectedItem = types.Items.Cast(Of String)().Single(Function(t) t.StartsWith(messageType))
             CType(f.Controls.Find(button, True).Single(), Button).PerformClick()
         End Using
     End Sub
@@ -101,9 +107,9 @@ Public Class WebServiceTests
         Click("bntSubmit")
     End Sub
 
-    Private Sub Retrieve(lrn As String)
+    Private Sub Retrieve(lrn As String, messageType As String)
         dialogs.InputText = lrn
-        Click("btnRetriveXML")
+        Click("btnRetriveXML", messageType)
     End Sub
 
     <Theory>
@@ -126,39 +132,51 @@ Public Class WebServiceTests
         Assert.Equal("", DataFile("messages.xml"))
     End Sub
 
-    <Fact>
-    Public Sub RetrievingAnAcceptedLrnShowsItsMrn()
-        Submit("<CC515A><HEAHEA><RefNumHEA4>24GR1234EX0000017</RefNumHEA4></HEAHEA></CC515A>")
+    <Theory>
+    <InlineData("<CC515A><HEAHEA><RefNumHEA4>24GR1234EX0000017</RefNumHEA4></HEAHEA></CC515A>", "[IE515]", "24GR1234EX0000017")>
+    <InlineData("<ns2:VA15A xmlns:ns2=""urn:va""><LocalReferenceNumber>VA24GR1234000031</LocalReferenceNumber></ns2:VA15A>", "[VA15]", "VA24GR1234000031")>
+    <InlineData("<DX315A><HEAHEA><RefNumHEA4>MF/2024/00031</RefNumHEA4></HEAHEA></DX315A>", "[DX315]", "MF/2024/00031")>
+    Public Sub RetrievingAnAcceptedLrnShowsItsMrn(xml As String, messageType As String, lrn As String)
+        Submit(xml)
         Dim mrn = Text.RegularExpressions.Regex.Match(DataFile("messages.xml"), "mrn=""(\w+)""").Groups(1).Value
         Assert.Equal(18, mrn.Length)
-        Retrieve("24GR1234EX0000017")
+        Retrieve(lrn, messageType)
         Assert.Equal("MRN: " & mrn, dialogs.Messages.Last())
     End Sub
 
     ' With no MRN for the LRN, the rejection message's FUNERRER1 errors show in frm516.
-    <Fact>
-    Public Sub RetrievingAnUnknownLrnShowsTheRejectionErrors()
-        Retrieve("24GR1234EX0000099")
+    <Theory>
+    <InlineData("[IE515]", "15 No IE515 message with this LRN was received")>
+    <InlineData("[DX315]", "15 No DX315 message with this LRN was received")>
+    Public Sub RetrievingAnUnknownLrnShowsTheRejectionErrors(messageType As String, shown As String)
+        Retrieve("24GR1234EX0000099", messageType)
         Assert.Contains("NothingFound", dialogs.Messages.Single())
-        Assert.Equal({"15 No IE515 message with this LRN was received"}, dialogs.RejectionErrors)
+        Assert.Equal({shown}, dialogs.RejectionErrors)
     End Sub
 
-    ' The feedback service's address is written in the code: the post reaches the stand-in as a proxy.
+    ' "Load file" saves the message into another folder and uploads it; the feedback form posts
+    ' the file that was saved.
+    <Fact>
+    Public Sub LoadedFileIsUploadedAndTheFeedbackPostCarriesIt()
+        dialogs.OpenPath = Path.Combine(Path.GetDirectoryName(GetType(WebServiceTests).Assembly.Location), "Transit", "t1.txt")
+        dialogs.SavePath = Path.Combine(Directory.CreateDirectory(Path.Combine(workDir, "out")).FullName, "t1.xml")
+        dialogs.PostFeedback = True
+        Click("btnLoadEDEDisk")
+        Assert.Contains("επιτυχής (ok)", dialogs.FeedbackText)
+        Assert.Equal({"Να γινει upload ;"}, dialogs.Messages)
+        Dim notes = XDocument.Parse(DataFile("feedback.xml")).Root.Element("post").Element("Notes").Value
+        Assert.Contains(XDocument.Load(dialogs.SavePath).Root.Element("HEAHEA").Element("RefNumHEA4").ToString(), notes)
+    End Sub
+
     <Fact>
     Public Sub FeedbackPostReachesTheStandInAndClosesTheForm()
         Dim ascii = Path.Combine(workDir, "manifest.txt")
         File.WriteAllText(ascii, "0100~MANIFEST LINE")
-        Dim oldProxy = WebRequest.DefaultWebProxy
-        WebRequest.DefaultWebProxy = New WebProxy(Settings("XMLCreate_gr_gsis_www3_TimeService").ToString().Replace("icisnet/TimeService", ""))
-        Try
-            Using f As New frmFeedBack()
-                f.Init("Rejected: no warehouse", Nothing, ascii, "")
-                dialogs.PostFeedback = True
-                Assert.Equal(DialogResult.OK, f.ShowDialog())
-            End Using
-        Finally
-            WebRequest.DefaultWebProxy = oldProxy
-        End Try
+        Using f As New frmFeedBack()
+            f.Init("Rejected: no warehouse", Nothing, ascii, "")
+            dialogs.PostFeedback = True
+            Assert.Equal(DialogResult.OK, f.ShowDialog())
+        End Using
         Dim posts = XDocument.Parse(DataFile("feedback.xml")).Root.Elements("post").Single()
         Assert.Equal("GR094000000", posts.Attribute("CompanyVAT").Value)
         Assert.Contains("Rejected: no warehouse", posts.Element("Notes").Value)
