@@ -267,8 +267,6 @@ Partial Class Form1
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.WarehouseIDDataGridViewTextBoxColumn, Me.WarehouseType, Me.WarehouseDateDataGridViewTextBoxColumn, Me.WarehouseCustom})
-        Me.DataGridView1.DataMember = "XMLConfiguration"
-        Me.DataGridView1.DataSource = Me.DsConfiguration1
         Me.DataGridView1.Location = New System.Drawing.Point(9, 27)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(453, 150)
@@ -291,6 +289,7 @@ Partial Class Form1
         Me.WarehouseDateDataGridViewTextBoxColumn.DataPropertyName = "WarehouseDate"
         Me.WarehouseDateDataGridViewTextBoxColumn.HeaderText = "Ημ/νια Αδειας"
         Me.WarehouseDateDataGridViewTextBoxColumn.Name = "WarehouseDateDataGridViewTextBoxColumn"
+        Me.WarehouseDateDataGridViewTextBoxColumn.ValueType = GetType(Date)
         '
         'WarehouseCustom
         '

@@ -50,7 +50,14 @@ Public Class Form1
         My.Settings.Item("T2LDocument") = edtT2LDocument.Text
 
 
-        ' The warehouse grid rows are written to their own file, apart from My.Settings.
+        ' The warehouse grid rows are written to their own file, apart from My.Settings. A row
+        ' with no warehouse code is left out; a code typed twice keeps its last row.
+        DsConfiguration1.XMLConfiguration.Clear()
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            If Convert.ToString(row.Cells(0).Value) <> "" Then
+                DsConfiguration1.XMLConfiguration.LoadDataRow({row.Cells(0).Value, row.Cells(1).Value, row.Cells(2).Value, row.Cells(3).Value}, True)
+            End If
+        Next
         DsConfiguration1.WriteXml(xmlConfigFile)
         My.Settings.Save()
 
@@ -74,6 +81,11 @@ Public Class Form1
             Dim LReader As New StreamReader(xmlConfigFile)
             DsConfiguration1.ReadXml(LReader)
             LReader.Close()
+            ' The grid is not bound to DsConfiguration1: under Mono a bound grid commits blank
+            ' rows and mixes up the rows typed into its new row.
+            For Each row As DataRow In DsConfiguration1.XMLConfiguration.Rows
+                DataGridView1.Rows.Add(row.ItemArray)
+            Next
 
             edtMessageType.Items.Clear()
             edtMessageType.BeginUpdate()

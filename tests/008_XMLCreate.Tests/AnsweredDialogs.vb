@@ -51,7 +51,7 @@ Public Class AnsweredDialogs
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 buttons.First(Function(b) b.Text = MessageButton).PerformClick()
             ElseIf (f.Text = "Open" AndAlso OpenPath IsNot Nothing) OrElse (f.Text = "Save As" AndAlso SavePath IsNot Nothing) Then
-                f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.EndsWith(".xml") OrElse c.Text = "*.txt").Text = If(f.Text = "Open", OpenPath, SavePath)
+                f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.EndsWith(".xml") OrElse c.Text.EndsWith(".txt")).Text = If(f.Text = "Open", OpenPath, SavePath)
                 buttons.First(Function(b) b.Text = If(f.Text = "Open", "Open", "Save")).PerformClick()
             ElseIf f.Modal AndAlso f.Controls.OfType(Of TextBox)().Count() = 1 AndAlso InputText IsNot Nothing Then
                 f.Controls.OfType(Of TextBox)().Single().Text = InputText

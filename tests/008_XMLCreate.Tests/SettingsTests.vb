@@ -1,9 +1,9 @@
 Imports System.Configuration
 Imports XMLCreate
 
-' The window's own jobs: the settings and the warehouse grid that Form1 saves ("save warehouse
-' settings") and shows again on the next start, and the credentials and service addresses that
-' frmSettings saves. Each test puts My.Settings back to its defaults afterwards.
+' The window's own jobs: the settings that frmSettings and Form1 save and that a new start of the
+' program shows again, and the warehouses typed into Form1's grid, which Form1 shows again and
+' MainCode looks up.
 Public Class SettingsTests
     Implements IDisposable
 
@@ -22,7 +22,7 @@ Public Class SettingsTests
         Directory.Delete(workDir, True)
     End Sub
 
-    ' My.Settings of the program, read again from what Save wrote.
+    ' My.Settings of the program in this process, which Form1's save button saves.
     Private Shared ReadOnly Property Settings As ApplicationSettingsBase
         Get
             Return CType(GetType(Form1).Assembly.GetType("XMLCreate.My.MySettings").GetProperty("Default").GetValue(Nothing), ApplicationSettingsBase)
@@ -33,62 +33,120 @@ Public Class SettingsTests
         Return f.Controls.Find(name, True).Single()
     End Function
 
+    ' What the user types into frmSettings and Form1, by box.
+    Private Shared ReadOnly Typed As New Dictionary(Of String, String) From {
+        {"edtwsUserID", "ws-user"}, {"edtwsPassword", "ws-secret"}, {"edtTraderID", "EL123456789"},
+        {"edtwlUserID", "wl-user"}, {"edtWlPassword", "wl-secret"},
+        {"edtMessageProcessUrl", "http://127.0.0.1:9/process"}, {"edtMessageRetrieveUrl", "http://127.0.0.1:9/retrieve"},
+        {"edtTimeServiceURL", "http://127.0.0.1:9/time"},
+        {"edtDeclarationPlace", "ΠΕΙΡΑΙΑΣ"}, {"edtInFolderPath", "/data/in"}, {"edtOutFolderPath", "/data/out"},
+        {"edtT2LSignature", "Γ. ΠΑΠΑΔΟΠΟΥΛΟΣ"}, {"edtT2LDocument", "T2L-7"}, {"chkPrintOnSave", "True"}}
+
+    ' Starts XMLCreate.exe from its Main, with its own config file, in an application domain of its
+    ' own: a new start of the program. Once Form1 shows, the settings window is opened with Form1's
+    ' button and both windows are read (Seen); on the first start Typed is typed in and each window
+    ' saved, on a later one both are closed.
+    Private Function StartProgram(first As Boolean) As Dictionary(Of String, String)
+        Dim here = Path.GetDirectoryName(GetType(SettingsTests).Assembly.Location)
+        Dim program = AppDomain.CreateDomain("XMLCreate", Nothing, New AppDomainSetup With {
+            .ApplicationBase = here, .ConfigurationFile = Path.Combine(here, "XMLCreate.exe.config")})
+        Try
+            program.SetData("first", first)
+            program.DoCallBack(AddressOf AnswerWhenIdle)
+            program.ExecuteAssembly(Path.Combine(here, "XMLCreate.exe"))
+            Return CType(program.GetData("seen"), Dictionary(Of String, String))
+        Finally
+            AppDomain.Unload(program)
+        End Try
+    End Function
+
+    Private Shared ReadOnly Seen As New Dictionary(Of String, String)
+    Private Shared settingsOpened As Boolean
+
+    Private Shared Sub AnswerWhenIdle()
+        AddHandler Application.Idle, AddressOf Answer
+    End Sub
+
+    Private Shared Sub Answer(sender As Object, e As EventArgs)
+        Dim main = Application.OpenForms("Form1")
+        If Application.OpenForms("frmSettings") IsNot Nothing Then
+            Fill(Application.OpenForms("frmSettings"), "btnOK")
+        ElseIf main IsNot Nothing AndAlso Not settingsOpened Then
+            settingsOpened = True
+            CType(Box(main, "TabControl1"), TabControl).SelectedIndex = 1
+            CType(Box(main, "btnSettings"), Button).PerformClick()
+            Fill(main, "btnSaveWHSettings")
+        End If
+    End Sub
+
+    Private Shared Sub Fill(f As Form, saveButton As String)
+        Dim first = CBool(AppDomain.CurrentDomain.GetData("first"))
+        For Each c In Typed.Keys.SelectMany(Function(name) f.Controls.Find(name, True))
+            Dim check = TryCast(c, CheckBox)
+            Seen(c.Name) = If(check Is Nothing, c.Text, check.Checked.ToString())
+            If first AndAlso check Is Nothing Then c.Text = Typed(c.Name)
+            If first AndAlso check IsNot Nothing Then check.Checked = True
+        Next
+        AppDomain.CurrentDomain.SetData("seen", Seen)
+        If first Then CType(Box(f, saveButton), Button).PerformClick() Else f.Close()
+    End Sub
+
+    ' The user's typing of a row into the grid: each cell of the new row clicked and typed into,
+    ' the last one left.
+    Private Shared Sub TypeRow(grid As DataGridView, ParamArray values As String())
+        Dim row = grid.NewRowIndex
+        For i = 0 To values.Length - 1
+            grid.CurrentCell = grid(i, row)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = values(i)
+        Next
+        grid.EndEdit()
+    End Sub
+
+    ' Two warehouses typed into Form1's grid and saved show on the next Form1, and Form1's load
+    ' job finds them: an excise file with no header line takes the office and type of the warehouse
+    ' its licence names.
     <Fact>
-    Public Sub SavedSettingsAndWarehouseRowsShowOnANewForm1()
+    Public Sub WarehousesTypedIntoTheGridAreSavedAndFound()
         Using f As New Form1()
             f.Show()
             CType(Box(f, "TabControl1"), TabControl).SelectedIndex = 1
-            Box(f, "edtDeclarationPlace").Text = "ΠΕΙΡΑΙΑΣ"
-            Box(f, "edtInFolderPath").Text = "/data/in"
-            Box(f, "edtOutFolderPath").Text = "/data/out"
-            Box(f, "edtT2LSignature").Text = "Γ. ΠΑΠΑΔΟΠΟΥΛΟΣ"
-            Box(f, "edtT2LDocument").Text = "T2L-7"
             Dim grid = CType(Box(f, "DataGridView1"), DataGridView)
-            CType(grid.DataSource, DataSet).Tables(grid.DataMember).Rows.Add("0042", "A", New Date(2020, 5, 1), "1234")
+            TypeRow(grid, "0042", "A", "2020-05-01", "1234")
+            TypeRow(grid, "0077", "B", "2021-06-02", "5678")
+            TypeRow(grid, "") ' a click into the new row, left empty: no warehouse
             CType(Box(f, "btnSaveWHSettings"), Button).PerformClick()
-            Assert.False(f.Visible)
         End Using
-        Settings.Reload()
-        Using f As New Form1()
+        ' The excise sample without its header line, its 0108 record naming licence 0077.
+        Dim here = Path.GetDirectoryName(GetType(SettingsTests).Assembly.Location)
+        File.WriteAllLines("efk.txt", File.ReadAllLines(Path.Combine(here, "Excise", "efk.txt")).Skip(1).Select(
+            Function(line) If(line.StartsWith("0108~"), String.Join("~", line.Split("~"c).Select(Function(v, i) If(i = 57, "0077", v))), line)))
+        Using f As New Form1(), dialogs As New AnsweredDialogs With {
+            .MessageButton = "Cancel", .OpenPath = Path.GetFullPath("efk.txt"), .SavePath = Path.GetFullPath("efk.xml"), .InputText = "GR00001234567"}
             f.Show()
-            Assert.Equal("ΠΕΙΡΑΙΑΣ", Box(f, "edtDeclarationPlace").Text)
-            Assert.Equal("/data/in", Box(f, "edtInFolderPath").Text)
-            Assert.Equal("/data/out", Box(f, "edtOutFolderPath").Text)
-            Assert.False(CType(Box(f, "chkPrintOnSave"), CheckBox).Checked)
-            Assert.Equal("Γ. ΠΑΠΑΔΟΠΟΥΛΟΣ", Box(f, "edtT2LSignature").Text)
-            Assert.Equal("T2L-7", Box(f, "edtT2LDocument").Text)
             Dim grid = CType(Box(f, "DataGridView1"), DataGridView)
-            Dim row = CType(grid.DataSource, DataSet).Tables(grid.DataMember).Rows.Cast(Of DataRow)().Single()
-            Assert.Equal({"0042", "A", "1234"}, {CStr(row("WarehouseID")), CStr(row("WarehouseType")), CStr(row("WarehouseCustom"))})
-            Assert.Equal(New Date(2020, 5, 1), CDate(row("WarehouseDate")))
-            Assert.Equal("[IE515] ΕΔΕ Εξαγωγής", Box(f, "edtMessageType").Text)
+            Assert.Equal({"0042 A 2020-05-01 1234", "0077 B 2021-06-02 5678"}, grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(
+                Function(r) String.Join(" ", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) If(TypeOf c.Value Is Date, CDate(c.Value).ToString("yyyy-MM-dd"), Convert.ToString(c.Value))))))
+            CType(Box(f, "btnLoadEDEDisk"), Button).PerformClick()
             f.Close()
         End Using
+        Assert.Equal("ELB0056780077", XDocument.Load("efk.xml").Descendants().Single(Function(x) x.Name.LocalName = "TaxOrVehicleWarehouseReference").Value)
     End Sub
 
     <Fact>
-    Public Sub SettingsWindowSavesWhatWasTyped()
-        Dim typed = New Dictionary(Of String, String) From {
-            {"edtwsUserID", "ws-user"}, {"edtwsPassword", "ws-secret"}, {"edtTraderID", "EL123456789"},
-            {"edtwlUserID", "wl-user"}, {"edtWlPassword", "wl-secret"},
-            {"edtMessageProcessUrl", "http://127.0.0.1:9/process"}, {"edtMessageRetrieveUrl", "http://127.0.0.1:9/retrieve"},
-            {"edtTimeServiceURL", "http://127.0.0.1:9/time"}}
-        Using f As New frmSettings()
-            f.Show()
-            For Each kv In typed
-                Box(f, kv.Key).Text = kv.Value
-            Next
-            CType(Box(f, "btnOK"), Button).PerformClick()
-        End Using
-        Settings.Reload()
-        Assert.Equal("ws-user", CStr(Settings("WSUSERID")))
-        Assert.Equal("http://127.0.0.1:9/process", CStr(Settings("XMLCreate_gr_gsis_www2_MessageProcessorService")))
-        Using f As New frmSettings()
-            f.Show()
-            For Each kv In typed
-                Assert.Equal(kv.Value, Box(f, kv.Key).Text)
-            Next
-            f.Close()
-        End Using
+    Public Sub SavedSettingsShowAfterARestart()
+        Dim oldData = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+        ' The user settings go under XDG_DATA_HOME: here the test's folder.
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", workDir)
+        Try
+            Dim firstStart = StartProgram(True)
+            Assert.Equal("http://127.0.0.1:8015/icisnet/MessageProcessorService", firstStart("edtMessageProcessUrl"))
+            Assert.Equal("http://127.0.0.1:8015/icisnet/MovementRetrievalService", firstStart("edtMessageRetrieveUrl"))
+            Assert.Equal("http://127.0.0.1:8015/icisnet/TimeService", firstStart("edtTimeServiceURL"))
+            Assert.Equal("", firstStart("edtwsUserID"))
+            Assert.Equal(Typed, StartProgram(False))
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", oldData)
+        End Try
     End Sub
 End Class
