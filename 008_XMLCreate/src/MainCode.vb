@@ -734,6 +734,9 @@ Done:
 
                         If fd.OutPutFileName.Trim.Length > 0 Then
                             CreateXML(doc515A, fd.OutPutFileName)
+                            If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+                                UploadXml(fd.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.ECS_EA15)
+                            End If
                         End If
 
                     End If
@@ -749,6 +752,9 @@ Done:
 
                         If fd.OutPutFileName.Trim.Length > 0 Then
                             CreateXML(doc515A, fd.OutPutFileName)
+                            If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+                                UploadXml(fd.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.IMP_IA15)
+                            End If
                         End If
 
                     End If
@@ -768,6 +774,9 @@ Done:
                         fd.Show()
                         If fd.OutPutFileName.Trim.Length > 0 Then
                             CreateXML(doc515A, fd.OutPutFileName)
+                            If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+                                UploadXml(fd.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.ECS_IE515)
+                            End If
                         End If
                     End If
 
@@ -781,6 +790,9 @@ Done:
                         fd.Show()
                         If fd.OutPutFileName.Trim.Length > 0 Then
                             CreateXML(docID, fd.OutPutFileName)
+                            If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+                                UploadXml(fd.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.IMP_ID15)
+                            End If
                         End If
 
                     End If

@@ -1,7 +1,7 @@
 ' Form1's main job, a declaration text file turned into its XML message: each file goes through
 ' MainCode.LoadDiskDirectly (the "load disk" job without the open dialog). The save dialog that
 ' frmDialog opens is answered with a path in a temporary folder, and the XML written there is
-' read back (DiskFileTests). These routes ask no question: no message box opens.
+' read back (DiskFileTests). Each route then asks the upload question, declined here.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class EdeToXmlTests
@@ -37,7 +37,7 @@ Public Class EdeToXmlTests
         Assert.Equal(tax, String.Concat(item.Elements("CALTAXGOD").Select(Function(t) t.Element("AmoOfTaxTCL1").Value)))
         Assert.Equal(countries, x.Elements("ITI").Count())
         Assert.Equal("GR987654321", x.Element("TRAREP").Element("TINTRE1").Value)
-        Assert.Empty(dialogs.Messages)
+        Assert.Equal({"Να γινει upload ;"}, dialogs.Messages)
     End Sub
 
     ' The declaration header record (3116) must reach field 59: a shorter one is refused by the

@@ -156,10 +156,12 @@ Public Class WebServiceTests
 
     ' "Load file" saves the message into another folder and uploads it; the feedback form posts
     ' the file that was saved.
-    <Fact>
-    Public Sub LoadedFileIsUploadedAndTheFeedbackPostCarriesIt()
-        dialogs.OpenPath = Path.Combine(Path.GetDirectoryName(GetType(WebServiceTests).Assembly.Location), "Transit", "t1.txt")
-        dialogs.SavePath = Path.Combine(Directory.CreateDirectory(Path.Combine(workDir, "out")).FullName, "t1.xml")
+    <Theory>
+    <InlineData("Transit", "t1.txt")>
+    <InlineData("Ede", "ede_515a.txt")>
+    Public Sub LoadedFileIsUploadedAndTheFeedbackPostCarriesIt(folder As String, file As String)
+        dialogs.OpenPath = Path.Combine(Path.GetDirectoryName(GetType(WebServiceTests).Assembly.Location), folder, file)
+        dialogs.SavePath = Path.Combine(Directory.CreateDirectory(Path.Combine(workDir, "out")).FullName, "decl.xml")
         dialogs.PostFeedback = True
         Click("btnLoadEDEDisk")
         Assert.Contains("επιτυχής (ok)", dialogs.FeedbackText)
