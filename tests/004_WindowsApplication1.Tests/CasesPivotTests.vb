@@ -216,17 +216,42 @@ Public Class CasesPivotTests
         End Try
     End Sub
 
+    ' Needs the CUPS queue PDF, the default printer, which writes each job to ~/PDF, and pdftotext.
     <Fact>
-    Public Sub PrintOpensAPreviewOfTheShownPivot()
-        Dim frm = Open("doctors.xml")
+    Public Sub PrintOpensAPreviewWhoseDocumentPrintsEveryRowOfTheShownPivot()
+        ' 120 accounts: more rows than one page holds.
+        Dim ledger = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml")
+        File.WriteAllText(ledger, "<Ledger>" & String.Concat(Enumerable.Range(1, 120).Select(Function(i) String.Format(
+            "<LedgerTable><AccountCode01>{0}</AccountCode01><AccountName01>A{0}</AccountName01><EntryDate>2023-01-10T00:00:00</EntryDate><Debit>{0}</Debit><Credit>0</Credit></LedgerTable>", i))) & "</Ledger>")
+        Dim frm = Open(ledger)
+        Dim outDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Directory.CreateDirectory(outDir)
+        Dim before = Directory.GetFiles(outDir, "*.pdf")
         Dim preview As PrintPreviewDialog = Nothing
+        ' Mono's preview window has no working Print button, and may leave its own print controller on the
+        ' document; so the document is printed to the printer as that button would.
         OnDialog(Sub(dlg)
                      preview = TryCast(dlg, PrintPreviewDialog)
+                     If preview IsNot Nothing Then
+                         preview.Document.PrintController = New Drawing.Printing.StandardPrintController()
+                         preview.Document.Print()
+                     End If
                      dlg.Close()
                  End Sub)
         ClickMenu(frm, "Αρχείο", "Εκτύπωση")
         Assert.NotNull(preview)
-        Assert.NotNull(preview.Document)
+
+        Dim pdf As String = Nothing
+        Dim deadline = DateTime.Now.AddSeconds(60)
+        Do While pdf Is Nothing AndAlso DateTime.Now < deadline
+            Thread.Sleep(500)
+            pdf = Directory.GetFiles(outDir, "*.pdf").Except(before).FirstOrDefault(Function(f) File.ReadAllText(f, Text.Encoding.GetEncoding(28591)).TrimEnd().EndsWith("%%EOF"))
+        Loop
+        Dim pdftotext = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", "-q -layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim printed = pdftotext.StandardOutput.ReadToEnd().Split({ControlChars.Lf, ControlChars.FormFeed}).
+            Select(Function(l) Text.RegularExpressions.Regex.Replace(l, "\s", "")).Where(Function(l) l <> "").ToArray()
+        ' Each row on a line of its own, in the grid's order, after the header (cut to what fits its columns).
+        Assert.Equal(Shown(frm).Skip(1).Select(Function(l) l.Replace("|", "").Replace(" ", "")), printed.Skip(1))
     End Sub
 
 End Class

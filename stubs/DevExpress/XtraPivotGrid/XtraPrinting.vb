@@ -59,14 +59,19 @@ Namespace DevExpress.XtraPrinting
         End Sub
 
         Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+            ' Mono places text in the surface's own units whatever the PageUnit says: points on a printer,
+            ' pixels (the margins' hundredths of an inch) in a preview.
+            Dim k As Single = If(CType(sender, PrintDocument).PrintController.IsPreview, 1, 0.72F)
+            If k < 1 Then e.Graphics.PageUnit = GraphicsUnit.Point
+            Dim m As New RectangleF(e.MarginBounds.X * k, e.MarginBounds.Y * k, e.MarginBounds.Width * k, e.MarginBounds.Height * k)
             Using font As New Font(FontFamily.GenericSansSerif, 8)
                 Dim cols As Integer = If(lines.Count > 0, lines(0).Length, 0)
-                Dim width As Single = e.MarginBounds.Width / Math.Max(cols, 1)
-                Dim y As Single = e.MarginBounds.Top
+                Dim width As Single = m.Width / Math.Max(cols, 1)
+                Dim y As Single = m.Top
                 Dim h As Single = font.GetHeight(e.Graphics) + 2
-                While nextLine < lines.Count AndAlso y + h <= e.MarginBounds.Bottom
+                While nextLine < lines.Count AndAlso y + h <= m.Bottom
                     For c As Integer = 0 To lines(nextLine).Length - 1
-                        Dim cell As New RectangleF(e.MarginBounds.Left + c * width, y, width, h)
+                        Dim cell As New RectangleF(m.Left + c * width, y, width, h)
                         e.Graphics.DrawString(lines(nextLine)(c), font, Brushes.Black, cell)
                     Next
                     y += h
