@@ -228,13 +228,13 @@ Public Class CasesPivotTests
         Directory.CreateDirectory(outDir)
         Dim before = Directory.GetFiles(outDir, "*.pdf")
         Dim preview As PrintPreviewDialog = Nothing
-        ' Mono's preview window has no working Print button, and may leave its own print controller on the
-        ' document; so the document is printed to the printer as that button would.
+        ' Presses the preview's Print button, the first on its toolbar.
         OnDialog(Sub(dlg)
                      preview = TryCast(dlg, PrintPreviewDialog)
                      If preview IsNot Nothing Then
-                         preview.Document.PrintController = New Drawing.Printing.StandardPrintController()
-                         preview.Document.Print()
+                         Dim bar = Descendants(dlg).OfType(Of ToolBar).Single()
+                         GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                             Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
                      End If
                      dlg.Close()
                  End Sub)

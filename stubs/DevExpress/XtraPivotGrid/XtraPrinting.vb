@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.XtraPrinting: a PrintableComponentLink that lays the pivot grid's shown
-' table out as text pages and opens them in the WinForms print preview.
+' table out as text pages and opens them in the WinForms print preview, whose Print button prints them.
 Imports System.Drawing.Printing
 Imports DevExpress.XtraPivotGrid
 
@@ -54,8 +54,22 @@ Namespace DevExpress.XtraPrinting
 
         Public Sub ShowPreviewDialog()
             Using dlg As New PrintPreviewDialog With {.Document = CreatePrintDocument()}
+                ' Mono's preview only writes "do print here" for its Print button (the toolbar's first),
+                ' so that button prints the shown document to the default printer here.
+                Dim bar = dlg.Controls.OfType(Of ToolBar).First()
+                AddHandler bar.ButtonClick, Sub(s As Object, e As ToolBarButtonClickEventArgs)
+                                                If e.Button Is bar.Buttons(0) Then Print(dlg.Document)
+                                            End Sub
                 dlg.ShowDialog()
             End Using
+        End Sub
+
+        Private Shared Sub Print(ByVal doc As PrintDocument)
+            ' The preview leaves its own controller on the document; a standard one sends the pages to the printer.
+            Dim previewController = doc.PrintController
+            doc.PrintController = New StandardPrintController()
+            doc.Print()
+            doc.PrintController = previewController
         End Sub
 
         Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
