@@ -32,7 +32,7 @@ Module modMain
         Process.Start(Argv)
 	End Sub
 	Private Sub Dasmoi(ByVal argv As String())
-		Dim ans As String, ansfilepath As String
+		Dim ans As String = "", ansfilepath As String
 		' Parts(0) is the goods code and Parts(1) the country id.
 		Dim Parts = FixDelimiters(argv, "~"c)
 		If Parts.Length >= 2 Then
@@ -87,9 +87,13 @@ Module modMain
 
         MyWebRequest.Timeout = 20000
         MyWebResponse = MyWebRequest.GetResponse()
-        myStream = MyWebResponse.GetResponseStream()
-        sr = New StreamReader(myStream)
-        Return sr.ReadToEnd()
+        Try
+            myStream = MyWebResponse.GetResponseStream()
+            sr = New StreamReader(myStream)
+            Return sr.ReadToEnd()
+        Finally
+            MyWebResponse.Close()
+        End Try
 	End Function
     Private Function GetDescription2(ByVal Dasmos As String, ByVal CountryID As String) As String
         Dim url = "http://ec.europa.eu/taxation_customs/dds2/taric/taric_consultation.jsp?Lang=el&redirectionDate="
@@ -199,8 +203,8 @@ Module modMain
 		position = txt.IndexOf("Δασμός τρίτης χώρας")
 		If position > 0 Then
 			position = txt.IndexOf("duty_rate", position)
-			Dim pos1 As Integer = txt.IndexOf("</", position)
 			If position > 0 Then
+				Dim pos1 As Integer = txt.IndexOf("</", position)
 				position += 11
 				st1 = txt.Substring(position, pos1 - position)
 				st = st1
@@ -216,8 +220,8 @@ Module modMain
 		searchstrings(3) = Left(Dasmos, 8) & "00"
 		searchstrings(4) = Left(Dasmos, 10)
 		position = txt.IndexOf("chaptertree =")
-        oldpos = txt.IndexOf("];", position)
         If position > 0 Then
+            oldpos = txt.IndexOf("];", position)
             For i As Integer = 0 To 4
                 position = txt.IndexOf(searchstrings(i), position)
                 ' The search stops at the end of the chaptertree array.
@@ -240,7 +244,7 @@ Module modMain
 		Dim st As String = "", text As String, temp As String
 		Dim position1 As Integer
 		Dim position2 As Integer
-		Dim url As String = "http://ec.europa.eu/taxation_customs/dds/cgi-bin/tarduty?ProdLine=80&Type=0&Action=1&Lang=EL&SimDate"
+		Dim url As String = "http://ec.europa.eu/taxation_customs/dds/cgi-bin/tarduty?ProdLine=80&Type=0&Action=1&Lang=EL&SimDate="
 		url &= Date.Now.ToString("yyyMMdd")
         url = url & "&YesNo=1&Indent=-1&Flag=1&Test=tarduty&Periodic=0&Download=0&Taric=" & Trim(Dasmos)
 		url = url & "&Country=" & Trim(CountryID)
@@ -283,9 +287,9 @@ Module modMain
 			End If
 		End If
 		If desc2str.Length > 0 Then
-			dasmosstr = desc2str & "~" & desc3str
+			dasmosstr = desc2str & "~"
 			If desc3str.Length > 0 Then
-				dasmosstr &= "~" & desc3str
+				dasmosstr &= desc3str
 			End If
 			Return dasmosstr
 		Else
@@ -303,7 +307,7 @@ Module modMain
 	End Function
 	''' <summary>
 	''' Gives the text between StartString and the next EndString, then moves position past
-	''' EndString. If StartString is not found, position becomes -1, and a match at index 0 also
+	''' EndString. If StartString or EndString is not found, position becomes -1, and a match at index 0 also
 	''' counts as not found.
 	''' </summary>
 	Private Function GetToken(ByVal StartString As String, ByVal EndString As String, ByRef position As Integer, ByVal HTTPString As String)
@@ -319,6 +323,7 @@ Module modMain
 			position = pos2 + EndString.Length
 		Else
 			GetToken = ""
+			position = -1
 		End If
 
 	End Function

@@ -78,10 +78,8 @@ Public Class DasmoiTests
     End Sub
 
     <Fact>
-    Public Sub LookupWithoutCountryEndsInMessageBoxAndWritesNothing()
-        Dim shown = RunMain("1:0101210000")
-        Assert.Equal(1, shown.Count)
-        Assert.NotEqual("frmWeb", shown(0))
+    Public Sub LookupWithoutCountryShowsNothingAndWritesNothing()
+        Assert.Empty(RunMain("1:0101210000"))
         Assert.False(File.Exists(AnswerPath))
     End Sub
 
