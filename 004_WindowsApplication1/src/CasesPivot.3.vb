@@ -63,6 +63,9 @@ Partial Public Class CasesPivot
                 ' the other grids are hidden so only it shows.
                 ActivePivot = LedgerPivot
                 CasePivot.Visible = False
+                WhousePivot.Visible = False
+                CommWHousePivot.Visible = False
+                ParPivot.Visible = False
                 MisaViaPivot.Visible = False
                 DoctorsPivot.Visible = False
 
@@ -93,6 +96,8 @@ Partial Public Class CasesPivot
                 DsTest1.CaseTable.EndLoadData()
                 ActivePivot = CasePivot
                 LedgerPivot.Visible = False
+                WhousePivot.Visible = False
+                ParPivot.Visible = False
                 CommWHousePivot.Visible = False
                 MisaViaPivot.Visible = False
                 DoctorsPivot.Visible = False
@@ -124,6 +129,7 @@ Partial Public Class CasesPivot
                 ActivePivot = WhousePivot
                 CasePivot.Visible = False
                 LedgerPivot.Visible = False
+                ParPivot.Visible = False
                 CommWHousePivot.Visible = False
                 MisaViaPivot.Visible = False
                 DoctorsPivot.Visible = False
@@ -153,6 +159,8 @@ Partial Public Class CasesPivot
                 DsParCases1.ParTable.EndLoadData()
                 ActivePivot = ParPivot
                 LedgerPivot.Visible = False
+                CasePivot.Visible = False
+                WhousePivot.Visible = False
                 CommWHousePivot.Visible = False
                 MisaViaPivot.Visible = False
                 DoctorsPivot.Visible = False
@@ -184,6 +192,7 @@ Partial Public Class CasesPivot
                 CasePivot.Visible = False
                 LedgerPivot.Visible = False
                 WhousePivot.Visible = False
+                ParPivot.Visible = False
                 MisaViaPivot.Visible = False
                 DoctorsPivot.Visible = False
 
@@ -216,6 +225,7 @@ Partial Public Class CasesPivot
                 CasePivot.Visible = False
                 LedgerPivot.Visible = False
                 WhousePivot.Visible = False
+                ParPivot.Visible = False
                 CommWHousePivot.Visible = False
                 DoctorsPivot.Visible = False
 
@@ -246,6 +256,8 @@ Partial Public Class CasesPivot
                 DsDoctors1.Doctors.EndLoadData()
                 ActivePivot = DoctorsPivot
                 CasePivot.Visible = False
+                MisaViaPivot.Visible = False
+                ParPivot.Visible = False
                 LedgerPivot.Visible = False
                 WhousePivot.Visible = False
                 CommWHousePivot.Visible = False
@@ -433,6 +445,7 @@ Partial Public Class CasesPivot
             ' The layout is saved to the file frmLayouts chose. FullLayout stores the grid's
             ' complete state so an Apply can reproduce it later.
             If frmLay.SelectedAction = "Save" Then ActivePivot.SaveLayoutToXml(frmLay.SelectedLayoutFile, DevExpress.Utils.OptionsLayoutBase.FullLayout)
+            frmLay.Dispose()
 
         End If
     End Sub
