@@ -13,7 +13,7 @@ Module ModMain
         frm = New CasesPivot
 
         ' Command() is the whole argument text; it is loaded only if it names an existing file.
-        mFileName = Command()
+        mFileName = Command().Trim(""""c)
 
         If System.IO.File.Exists(mFileName) Then
             frm.LoadData(mFileName)
