@@ -122,9 +122,9 @@ Public Class Main
     End Sub
 
     Private Sub GetXML()
-        Dim xmlF As New StreamReader(xmlFile, System.Text.Encoding.Default)
-
-        ds.ReadXml(xmlF)
+        Using xmlF As New StreamReader(xmlFile, System.Text.Encoding.Default)
+            ds.ReadXml(xmlF)
+        End Using
     End Sub
 
     Private Sub ShowReport()
