@@ -78,9 +78,12 @@ Public Class Form1
 
         Try
             'load grid with warehouses configuration from xml file
-            Dim LReader As New StreamReader(xmlConfigFile)
-            DsConfiguration1.ReadXml(LReader)
-            LReader.Close()
+            Using LReader As New StreamReader(xmlConfigFile)
+                DsConfiguration1.ReadXml(LReader)
+            End Using
+        Catch ex As Exception
+
+        End Try
             ' The grid is not bound to DsConfiguration1: under Mono a bound grid commits blank
             ' rows and mixes up the rows typed into its new row.
             For Each row As DataRow In DsConfiguration1.XMLConfiguration.Rows
@@ -121,9 +124,6 @@ Public Class Form1
             edtMessageType.EndUpdate()
             ' This default must match an entry's text exactly, including the bracketed prefix.
             edtMessageType.Text = "[IE515] ΕΔΕ Εξαγωγής"
-        Catch ex As Exception
-
-        End Try
 
     End Sub
 
@@ -138,7 +138,7 @@ Public Class Form1
             Dim ds As New DataSet()
             ' Infers column types from the chosen file and writes them out as a schema.
             ds.ReadXml(openDlg.FileName, XmlReadMode.InferTypedSchema)
-            ds.WriteXmlSchema("C:\Users\ralraren.HQ\Desktop\315.XML")
+            ds.WriteXmlSchema(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "315.XML"))
         End If
 
     End Sub
