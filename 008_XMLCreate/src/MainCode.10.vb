@@ -78,10 +78,14 @@ Partial Public Class MainCode
             ' A positive SubmitCount is appended so each resubmission gets a different message id,
             ' e.g. "123456" with count 2 becomes "1234562".
             If ToInteger(docD.FrhtDeclaration(0).Item("SubmitCount")) > 0 Then
-                MessageId = MessageId & CStr(docD.FrhtDeclaration(0).Item("SubmitCount"))
+                Dim Suffix As String = CStr(docD.FrhtDeclaration(0).Item("SubmitCount"))
+                If MessageId.Length > 14 - Suffix.Length Then
+                    MessageId = MessageId.Substring(0, Math.Max(0, 14 - Suffix.Length))
+                End If
+                MessageId = MessageId & Suffix
             End If
-            ' Truncation runs after the submit count is appended, so with a base of 14 or more
-            ' characters the count is cut off.
+            ' The base is shortened before the submit count is appended, so the count is kept
+            ' within the 14-character limit.
             If MessageId.Trim.Length > 14 Then
                 MessageId = MessageId.Substring(0, 14)
             End If
@@ -123,10 +127,10 @@ Partial Public Class MainCode
             ' skips (LineType other than 0 or packaging 'CN'), so they need not match the number
             ' of GOODSITEM rows.
             HEADER.TotGroMasHEA307 = FormatNumeric(docD.FrhtDeclarationDetails.Compute("SUM(DSunolikhMikthMazaEmporeumatosStixou)", "DSunolikhMikthMazaEmporeumatosStixou IS NOT NULL"))
-            ' "n0" adds culture group separators, e.g. 1234 becomes "1,234" under en-US.
-            HEADER.TotNumofComGooHEA = ToInteger(docD.FrhtDeclarationDetails.Compute("COUNT(DeclarationId)", "DKwdikosTupouKatastashs = 'C'")).ToString("n0")
+            ' Counts are written as plain digits without group separators.
+            HEADER.TotNumofComGooHEA = ToInteger(docD.FrhtDeclarationDetails.Compute("COUNT(DeclarationId)", "DKwdikosTupouKatastashs = 'C'")).ToString()
             HEADER.TotNumofComPacHEA = FormatNumeric(docD.FrhtDeclarationDetails.Compute("SUM(DDhlwtheisaPosothta)", "DKwdikosTupouKatastashs = 'C'"))
-            HEADER.TotNumOfIteHEA305 = ToInteger(docD.FrhtDeclarationDetails.Compute("COUNT(DeclarationId)", "")).ToString("n0")
+            HEADER.TotNumOfIteHEA305 = ToInteger(docD.FrhtDeclarationDetails.Compute("COUNT(DeclarationId)", "")).ToString()
             HEADER.TotNumOfPacHEA306 = FormatNumeric(docD.FrhtDeclarationDetails.Compute("SUM(DDhlwtheisaPosothta)", ""))
             HEADER.TraModAtBorHEA76 = docD.FrhtDeclaration(0).BTroposMetaforas
             myRet.HEADER.AddHEADERRow(HEADER)
@@ -292,7 +296,7 @@ Partial Public Class MainCode
                     ENSDET.ENSRowParent = ENS
                     ENSDET.GID = ENS.GID
                     ENSDET.DID = 1
-                    ENSDET.GiCusDatRefDetMRN7 = NewDR.ENSItemNumber.ToString("n0")
+                    ENSDET.GiCusDatRefDetMRN7 = NewDR.ENSItemNumber.ToString()
                     myRet.ENSDET.AddENSDETRow(ENSDET)
                 Else
                     'Special Mention
@@ -317,9 +321,9 @@ Partial Public Class MainCode
                     ' The quantity goes to exactly one of number of packages or number of pieces,
                     ' as AllowNumberOfPackages decides for the package kind.
                     If AllowNumberOfPackages(PACKAGES.KinOfPacGS23) Then
-                        PACKAGES.Item("NumOfPacGS24") = NewDR.DDhlwtheisaPosothta.ToString("n0")
+                        PACKAGES.Item("NumOfPacGS24") = NewDR.DDhlwtheisaPosothta.ToString()
                     Else
-                        PACKAGES.Item("NumOfPieGS25") = NewDR.DDhlwtheisaPosothta.ToString("n0")
+                        PACKAGES.Item("NumOfPieGS25") = NewDR.DDhlwtheisaPosothta.ToString()
                     End If
 
                     myRet.PACKAGES.AddPACKAGESRow(PACKAGES)
@@ -436,8 +440,10 @@ Partial Public Class MainCode
         myf1.Columns.Add("EntityData", GetType(String()))
         ' Reads with the system ANSI code page, not UTF-8.
         Dim R As New System.IO.StreamReader(fname, System.Text.Encoding.Default)
+        Try
         Dim StrLine As String = R.ReadLine
-        If StrLine.StartsWith("actor_afm") Then
+        If StrLine IsNot Nothing AndAlso StrLine.StartsWith("actor_afm") Then
+            R.Close()
             Return getMYFDataset(fname)
         Else
             Do Until StrLine Is Nothing
@@ -481,6 +487,9 @@ Partial Public Class MainCode
 
             Return Nothing
         End If
+        Finally
+            R.Close()
+        End Try
     End Function
 
 End Class
