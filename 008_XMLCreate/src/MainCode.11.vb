@@ -56,6 +56,7 @@ Partial Public Class MainCode
                 End If
                 TempString = oSR.ReadLine()
             Loop
+            oSR.Close()
 
             'Get Stuff from new DS
 
@@ -704,6 +705,7 @@ Partial Public Class MainCode
             Dim m As New frmFeedBack
             m.Init(ex.Message & vbCrLf & ex.StackTrace, Nothing, FName, "")
             m.ShowDialog()
+            m.Dispose()
             Return Nothing
         End Try
     End Function
