@@ -16,7 +16,7 @@ Partial Public Class MainCode
         Try
             ' Encoding.Default decodes the file with the machine's ANSI code page, so the Greek
             ' text depends on that setting.
-            Dim reader As New System.IO.StreamReader(Fname, System.Text.Encoding.Default)
+            Using reader As New System.IO.StreamReader(Fname, System.Text.Encoding.Default)
 
             Dim sLine As String = reader.ReadLine
             Dim parts As String(), HeaderParts As String(), itemParts As String()
@@ -125,6 +125,7 @@ Partial Public Class MainCode
 
                 myDC.DAO_Cargoes.AddDAO_CargoesRow(cRow)
             Next
+            End Using
             Return myDC
         Catch ex As Exception
 
@@ -144,7 +145,7 @@ Partial Public Class MainCode
         tablix.Columns.Add("EntityID", GetType(String))
         tablix.Columns.Add("EntityData", GetType(String()))
         Try
-            Dim reader As New System.IO.StreamReader(Fname, System.Text.Encoding.Default)
+            Using reader As New System.IO.StreamReader(Fname, System.Text.Encoding.Default)
 
             Dim sLine As String = reader.ReadLine
             Dim parts As String(), HeaderParts As String(), itemParts As String()
@@ -346,6 +347,7 @@ Partial Public Class MainCode
 
                 myDC.FrhtDeclarationDetails.AddFrhtDeclarationDetailsRow(dRow)
             Next
+            End Using
             Return myDC
         Catch ex As Exception
             Dim fb As New frmFeedBack
@@ -482,9 +484,16 @@ Partial Public Class MainCode
     Private Sub ParseRootTable(ByVal dt As DataTable)
         For Each dr As DataRow In dt.Rows
             For Each dc As DataColumn In dt.Columns
+                If Convert.ToString(dr(dc.ColumnName)).Length > 0 AndAlso Not dc.ExtendedProperties.ContainsKey("EXCLUDE") Then
+                    If dc.ColumnMapping = MappingType.Attribute Then tw.WriteAttributeString(Convert.ToString(dc.ColumnName), Convert.ToString(dr(dc.ColumnName)))
+                End If
+            Next
+        Next
+        For Each dr As DataRow In dt.Rows
+            For Each dc As DataColumn In dt.Columns
                 ' Convert.ToString turns DBNull into "", so null and empty values are not written.
                 ' Columns marked EXCLUDE are also left out.
-                If Convert.ToString(dr(dc.ColumnName)).Length > 0 AndAlso Not dc.ExtendedProperties.ContainsKey("EXCLUDE") Then
+                If Convert.ToString(dr(dc.ColumnName)).Length > 0 AndAlso Not dc.ExtendedProperties.ContainsKey("EXCLUDE") AndAlso dc.ColumnMapping <> MappingType.Attribute Then
                     If UseXMLTags Then
                         ' With UseXMLTags, a column without the tag property is not written as an
                         ' element.
@@ -494,8 +503,6 @@ Partial Public Class MainCode
 
                     End If
 
-
-                    If dc.ColumnMapping = MappingType.Attribute Then tw.WriteAttributeString(Convert.ToString(dc.ColumnName), Convert.ToString(dr(dc.ColumnName)))
 
                 End If
             Next
