@@ -34,7 +34,13 @@ Partial Public Class MainCode
                 End If
 
                 For Each dc As DataColumn In dt.Columns
-                    If Convert.ToString(dr.Item(dc.ColumnName)).Length > 0 AndAlso Not dc.ExtendedProperties.ContainsKey("EXCLUDE") Then
+                    If dc.ColumnMapping = MappingType.Attribute AndAlso Convert.ToString(dr.Item(dc.ColumnName)).Length > 0 AndAlso Not dc.ExtendedProperties.ContainsKey("EXCLUDE") Then
+                        ' Γράφει Επιφάνεια 
+                        tw.WriteAttributeString(Convert.ToString(dc.ColumnName), Convert.ToString(dr.Item(dc.ColumnName)))
+                    End If
+                Next
+                For Each dc As DataColumn In dt.Columns
+                    If Convert.ToString(dr.Item(dc.ColumnName)).Length > 0 AndAlso Not dc.ExtendedProperties.ContainsKey("EXCLUDE") AndAlso dc.ColumnMapping <> MappingType.Attribute Then
                         'Γράφει Κόμβο 
                         If UseXMLTags Then
                             If dc.ExtendedProperties.ContainsKey(PropertyTag) Then
@@ -53,10 +59,6 @@ Partial Public Class MainCode
 
                                 tw.WriteElementString(dc.ColumnName, Convert.ToString(dr.Item(dc.ColumnName)))
                             End If
-                        End If
-                        If dc.ColumnMapping = MappingType.Attribute Then
-                            ' Γράφει Επιφάνεια 
-                            tw.WriteAttributeString(Convert.ToString(dc.ColumnName), Convert.ToString(dr.Item(dc.ColumnName)))
                         End If
                     End If
                 Next
@@ -91,7 +93,7 @@ Partial Public Class MainCode
     Public Function RetrieveMRN(ByVal LRN As String, ByVal domain As gr.gsis.www21.Domains, ByVal MessageType As gr.gsis.www2.MessageType) As String
         Try
             System.Net.ServicePointManager.Expect100Continue = True
-            System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Ssl3
+            System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls12 Or System.Net.SecurityProtocolType.Tls11 Or System.Net.SecurityProtocolType.Tls
             System.Net.ServicePointManager.ServerCertificateValidationCallback = New System.Net.Security.RemoteCertificateValidationCallback(AddressOf ValidateCertificate)
             CheckServerTime()
 
@@ -241,7 +243,7 @@ Partial Public Class MainCode
     Public Function RetrieveXMLResult(ByVal LRN As String, ByVal MessageType As gr.gsis.www2.MessageType) As DataSet
         Try
             System.Net.ServicePointManager.Expect100Continue = True
-            System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Ssl3
+            System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls12 Or System.Net.SecurityProtocolType.Tls11 Or System.Net.SecurityProtocolType.Tls
             System.Net.ServicePointManager.ServerCertificateValidationCallback = New System.Net.Security.RemoteCertificateValidationCallback(AddressOf ValidateCertificate)
             CheckServerTime()
 
@@ -424,6 +426,7 @@ Partial Public Class MainCode
         ds.EnforceConstraints = False
 
         Dim sw As New StreamReader(fname, System.Text.Encoding.Default)
+        Try
         Dim s1 As String
         s1 = sw.ReadLine
 
@@ -482,7 +485,9 @@ Partial Public Class MainCode
 
             s1 = sw.ReadLine
         Loop
-        sw.Close()
+        Finally
+            sw.Close()
+        End Try
         Return ds
 
     End Function
