@@ -87,9 +87,8 @@ Partial Public Class MainCode
                         rrevenue.amount = r.TotalAmount.ToString("n2", Globalization.CultureInfo.GetCultureInfo("el-GR")).Replace(".", "")
                         rrevenue.tax = r.TotalTax.ToString("n2", Globalization.CultureInfo.GetCultureInfo("el-GR")).Replace(".", "")
 
-                        ' This uses the current culture, not el-GR, so its group separator applies
-                        ' to counts of 1000 or more.
-                        rrevenue.invoices = r.TotalInvoices.ToString("n0")
+                        ' The count is written as plain digits, with no group separator.
+                        rrevenue.invoices = r.TotalInvoices.ToString("0", Globalization.CultureInfo.InvariantCulture)
                         rrevenue._date = r.RefDate.ToString("yyyy-MM-dd")
 
                         .revenue.AddrevenueRow(rrevenue)
@@ -135,7 +134,7 @@ Partial Public Class MainCode
                         rexpense.amount = r.TotalAmount.ToString("n2", Globalization.CultureInfo.GetCultureInfo("el-GR")).Replace(".", "")
                         rexpense.tax = r.TotalTax.ToString("n2", Globalization.CultureInfo.GetCultureInfo("el-GR")).Replace(".", "")
 
-                        rexpense.invoices = r.TotalInvoices.ToString("n0")
+                        rexpense.invoices = r.TotalInvoices.ToString("0", Globalization.CultureInfo.InvariantCulture)
                         rexpense._date = r.RefDate.ToString("yyyy-MM-dd")
 
                         ' A null or empty NonObl counts as "0", and any non-zero integer counts as
