@@ -448,8 +448,8 @@ Partial Public Class MainCode
                         ' TaricB "1234.5678" becomes "12345678", giving "1234" and "5678". With 4
                         ' to 7 digits only the first code is filled and the second stays "0000".
                         ' Fewer than 4 digits gives "0000" for both.
-                        goodsCommodityRow.TARICFirstAdditionalCode = IIf(taricb.Length >= 4, taricb.Substring(0, 4), "0000")
-                        goodsCommodityRow.TARICSecondAdditionalCode = IIf(taricb.Length >= 8, taricb.Substring(4, 4), "0000")
+                        goodsCommodityRow.TARICFirstAdditionalCode = If(taricb.Length >= 4, taricb.Substring(0, 4), "0000")
+                        goodsCommodityRow.TARICSecondAdditionalCode = If(taricb.Length >= 8, taricb.Substring(4, 4), "0000")
                         goodsCommodityRow.NationalAdditionalCode = "0000"
                         newDoc.GOODS_COMMODITY.AddGOODS_COMMODITYRow(goodsCommodityRow)
                     End If
@@ -516,7 +516,7 @@ Partial Public Class MainCode
                         ' Only this procedure combination (10 / 00 / F61) builds the short EL-form
                         ' number. All others use the warehouse identification layout below or fall
                         ' back to WarehouseLicense.
-                        If cargoRows.CustomsProcedureKey = "10" And cargoRows.OldCustomsProcedureKey = "00" And cargoRows.Code37bKey = "F61" Then
+                        If cargoRows.CustomsProcedureKey = "10" AndAlso cargoRows.OldCustomsProcedureKey = "00" AndAlso Convert.ToString(cargoRows("Code37bKey")) = "F61" Then
                             Dim savingtax As String = ""
                             Dim taxlic As String = ""
                             Dim svtype As String = ""
