@@ -272,10 +272,11 @@ Partial Public Class MainCode
                 If ToDecimal(.Item("NetMass")) > 0 Then
                     GOODSITEMrow.NetMass = FormatNumeric(.NetMass)
                 End If
-                ' Taric must still have at least 10 characters after dots, underscores and spaces
-                ' are removed, or Substring throws. For example, "8471.30.00.00" becomes
+                ' Taric is cut to at most 10 characters after dots, underscores and spaces are
+                ' removed, and shorter codes are kept whole. For example, "8471.30.00.00" becomes
                 ' "8471300000".
-                GOODSITEMrow.Commodity_code = .Taric.Replace(".", "").Replace("_", "").Replace(" ", "").Substring(0, 10)
+                Dim Taric_ As String = .Taric.Replace(".", "").Replace("_", "").Replace(" ", "")
+                GOODSITEMrow.Commodity_code = Taric_.Substring(0, Math.Min(10, Taric_.Length))
 
                 DocF15A.GOODSITEM.AddGOODSITEMRow(GOODSITEMrow)
             End With
