@@ -32,9 +32,9 @@ Partial Public Class MainCode
         Dim generator As New Random
         Dim randomValue As Object
         randomValue = generator.NextDouble
-        ' Uses the last 14 characters of the random fraction's text. For example,
+        ' Uses the last 14 characters of the random fraction written with 15 decimals. For example,
         ' "0.123456789012345" gives "23456789012345".
-        hr.MessageIdentifier = randomValue.ToString.Substring(randomValue.ToString.Length - 14)
+        hr.MessageIdentifier = CDbl(randomValue).ToString("0.000000000000000").Substring(CDbl(randomValue).ToString("0.000000000000000").Length - 14)
 
         hr.MessageSender = header.MsgSender
         hr.MessageRecipient = header.MsgReceiver
