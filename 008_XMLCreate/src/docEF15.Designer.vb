@@ -451,7 +451,7 @@ Partial Public Class docEF15
             
             ComplementaryConsignees.ExtendedProperties.Add(subtypeTypeSequenceTuple, 3)
             
-            ComplementaryConsigneesContactDetails.ExtendedProperties.Add(xmlTagAttributeName, "ComplementaryConsignees")
+            ComplementaryConsigneesContactDetails.ExtendedProperties.Add(xmlTagAttributeName, "ComplementaryConsigneesContactDetails")
             
             ComplementaryConsigneesContactDetails.ExtendedProperties.Add(subtypeTypeSequenceTuple, 0)
             

@@ -33,7 +33,7 @@ Public Class ExciseAndVehicleToXmlTests
         Assert.Equal("987654321", E(consignee, "ConsigneeIdentification").Value)
         ' A warehouse consignee (type 3) lists each 0109 record with its own contact details.
         Assert.Equal({"1 ALPHA", "0 GAMMA"}, consignee.Elements().Where(Function(c) c.Name.LocalName = "ComplementaryConsignees").
-                     Select(Function(c) E(c, "ExemptionBeneficiaryFlag").Value & " " & E(E(c, "ComplementaryConsignees"), "LastNames").Value))
+                     Select(Function(c) E(c, "ExemptionBeneficiaryFlag").Value & " " & E(E(c, "ComplementaryConsigneesContactDetails"), "LastNames").Value))
         Dim row = E(reg, "ExciseTaxesRow")
         Assert.Equal("2204217900", E(row, "TaricCode").Value)
         Assert.Equal("MARKS 9", E(row, "SymbolNumbers").Value)
