@@ -82,7 +82,7 @@ Partial Public Class docTF15A
             Me.DECLARANT.NameColumn.ExtendedProperties.Add(xmlTemp, "NamTDE1")
             Me.DECLARANT.StreetAndNumberColumn.ExtendedProperties.Add(xmlTemp, "StrAndNumTDE1")
             Me.DECLARANT.PostalCodeColumn.ExtendedProperties.Add(xmlTemp, "PosCodTDE1")
-            Me.DECLARANT.CityColumn.ExtendedProperties.Add(xmlTemp, "CiTDE1")
+            Me.DECLARANT.CityColumn.ExtendedProperties.Add(xmlTemp, "CitTDE1")
             Me.DECLARANT.CountryCodeColumn.ExtendedProperties.Add(xmlTemp, "CouCodTDE1")
             Me.DECLARANT.NADLNGColumn.ExtendedProperties.Add(xmlTemp, "TRADECLNG")
             Me.DECLARANT.TINColumn.ExtendedProperties.Add(xmlTemp, "TINTDE1")
