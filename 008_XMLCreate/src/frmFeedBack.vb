@@ -52,6 +52,8 @@ Public Class frmFeedBack
                 fb = Nothing
             End If
             MessageBox.Show(ex.Message(), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If Not fb Is Nothing Then fb.Dispose()
         End Try
     End Sub
 
