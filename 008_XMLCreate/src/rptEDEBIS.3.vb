@@ -122,7 +122,7 @@ Partial Public Class rptEDEBIS
         Next
         ' The total is computed over every charge row of the cargo, not only the rows displayed.
         ' It stays blank when the cargo has no charges.
-        If rowIndex > 0 Then xrTaxNetValueSum.Text = Convert.ToDecimal(DocEDE1.EDE_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & cargoIndex & " and TaxNetValue is not null")).ToString("n2")
+        If rowIndex > 0 Then xrTaxNetValueSum.Text = ToDecimal(DocEDE1.EDE_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & cargoIndex & " and TaxNetValue is not null")).ToString("n2")
     End Sub
 
     Private Sub xrTaxTable2_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrTaxTable2.BeforePrint
@@ -155,7 +155,7 @@ Partial Public Class rptEDEBIS
             taxTable(rowIndex, 4).Text = Convert.ToString(taxCharges.Item("PaymentTerm"))
             rowIndex += 1
         Next
-        If rowIndex > 0 Then xrTaxNetValueSum2.Text = Convert.ToDecimal(DocEDE1.EDE_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & cargoIndex & " and TaxNetValue is not null")).ToString("n2")
+        If rowIndex > 0 Then xrTaxNetValueSum2.Text = ToDecimal(DocEDE1.EDE_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & cargoIndex & " and TaxNetValue is not null")).ToString("n2")
     End Sub
 
 End Class
