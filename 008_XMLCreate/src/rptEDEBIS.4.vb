@@ -63,7 +63,7 @@ Partial Public Class rptEDEBIS
 
         If iCount > 0 Then
             ' Sums every charge of this cargo, including any past the seventh row.
-            xrTaxNetValueSum3.Text = Convert.ToDecimal(DocEDE1.EDE_TaxCharges.Compute( _
+            xrTaxNetValueSum3.Text = ToDecimal(DocEDE1.EDE_TaxCharges.Compute( _
                                      "SUM(TaxNetValue)", "CargoSeqNr = " & TaxLine _
                                      & " and TaxNetValue is not null")).ToString("n2")
         End If
@@ -109,7 +109,7 @@ Partial Public Class rptEDEBIS
             If Not oDic.ContainsKey(oTaxCharges.TaxID) Then
                 oDic.Add(oTaxCharges.TaxID, ToDecimal(oTaxCharges.Item("TaxNetValue")))
             Else
-                oDic(oTaxCharges.TaxID) = oDic(oTaxCharges.TaxID) + oTaxCharges.TaxNetValue
+                oDic(oTaxCharges.TaxID) = oDic(oTaxCharges.TaxID) + ToDecimal(oTaxCharges.Item("TaxNetValue"))
             End If
         Next
         Dim iCount As Integer = 0
@@ -297,7 +297,7 @@ Partial Public Class rptEDEBIS
         Dim l03Break As Integer = 9999
 
         For l01 = 0 To oMentions.Count - 1
-            If (sSpcMention & " " & oMentions(l01)).Length > 75 Then
+            If If(sSpcMention.Trim.Length = 0, "Ειδ.Μνείες:" & oMentions(l01), sSpcMention & ", " & oMentions(l01)).Length > 75 Then
                 SpMen1 = sSpcMention : l02Break = l01 : Exit For
             Else
                 If sSpcMention.Trim.Length = 0 Then
@@ -312,7 +312,7 @@ Partial Public Class rptEDEBIS
 
         sSpcMention = ""
         For l02 = l02Break To oMentions.Count - 1
-            If (sSpcMention & " " & oMentions(l02)).Length > 95 Then
+            If If(sSpcMention.Trim.Length = 0, oMentions(l02), sSpcMention & ", " & oMentions(l02)).Length > 95 Then
                 SpMen2 = sSpcMention : l03Break = l02 : Exit For
             Else
                 If sSpcMention.Trim.Length = 0 Then
