@@ -36,7 +36,7 @@ Partial Public Class rptEDESecurity
         ' would overflow it, MaxLine1 records that code's index and the second line starts
         ' there.
         For i As Integer = 0 To SMList.Count - 1
-            If (Line1 + " " + (SMList(i))).Length > 75 Then
+            If If(Line1.Trim.Length = 0, "Ειδ.Μνείες:" + SMList(i), Line1 + ", " + SMList(i)).Length > 75 Then
                 Line1_ = Line1
                 MaxLine1 = i
                 Exit For
@@ -56,7 +56,7 @@ Partial Public Class rptEDESecurity
 
         Line2 = ""
         For i As Integer = MaxLine1 To SMList.Count - 1
-            If (Line2 + " " + (SMList(i))).Length > 95 Then
+            If If(Line2.Trim.Length = 0, SMList(i), Line2 + ", " + SMList(i)).Length > 95 Then
                 Line2_ = Line2
                 MaxLine2 = i
                 Exit For
@@ -351,7 +351,7 @@ Partial Public Class rptEDESecurity
     Private Function NotCommonValueToCargoes(ByVal DOC As docT1, ByVal ColumnToCheck As String) As Boolean
         Dim List As New List(Of String)
         For Each Carg As docT1.T1_CargoesRow In DOC.T1_Cargoes.Rows
-            If Not IsEmpty(Carg(ColumnToCheck)) Then
+            If Not IsEmpty(Carg(ColumnToCheck)) AndAlso Convert.ToString(Carg(ColumnToCheck)).Trim().Length > 0 Then
                 If Not List.Contains(Convert.ToString(Carg(ColumnToCheck)).Trim()) Then List.Add(Convert.ToString(Carg(ColumnToCheck)).Trim())
             End If
         Next
