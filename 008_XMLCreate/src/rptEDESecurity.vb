@@ -319,7 +319,7 @@ Partial Public Class rptEDESecurity
         Next
 
         If TaxCount > 0 Then
-            xrTaxNetValueSum.Text = Convert.ToDecimal(DocEDE1.EDE_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = 1 and TaxNetValue is not null")).ToString("n2")
+            xrTaxNetValueSum.Text = ToDecimal(DocEDE1.EDE_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = 1 and TaxNetValue is not null")).ToString("n2")
         End If
 
     End Sub
