@@ -95,9 +95,9 @@ Partial Public Class rptT1BIS
             If rwid = 7 Then Exit For
             grid(rwid, 0).Text = Convert.ToString(drTax_1("TaxID"))
             ' Zero or negative amounts are left blank rather than printed as 0.00.
-            If CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
-            If CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
-            If CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxBaseValue")) AndAlso CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxFactor")) AndAlso CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxNetValue")) AndAlso CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
             ' The payment term is printed even when empty.
             grid(rwid, 4).Text = Convert.ToString(drTax_1("PaymentTerm"))
             rwid += 1
@@ -106,7 +106,7 @@ Partial Public Class rptT1BIS
         ' The total is computed over all of this cargo's charges, including any beyond the seventh
         ' row, but leaves out ChargeType 'α' and 'A' and null net values. So it can differ from
         ' the sum of the visible rows. It is set only when at least one row was printed.
-        If rwid > 0 Then xrTaxNetValueSum.Text = CType(DocT1.T1_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & CargoSeqNr & " and ChargeType <> 'α' and ChargeType <> 'A' and TaxNetValue is not null"), Decimal).ToString("n2") ' Sum
+        If rwid > 0 Then xrTaxNetValueSum.Text = ToDecimal(DocT1.T1_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & CargoSeqNr & " and (ChargeType is null or (ChargeType <> 'α' and ChargeType <> 'A')) and TaxNetValue is not null")).ToString("n2") ' Sum
     End Sub
 
     Private Sub xrTaxTable2_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrTaxTable2.BeforePrint
@@ -141,14 +141,14 @@ Partial Public Class rptT1BIS
             Dim drTax_1 As docT1.T1_TaxChargesRow = CType(drTax(intRow), docT1.T1_TaxChargesRow)
             If rwid = 7 Then Exit For
             grid(rwid, 0).Text = Convert.ToString(drTax_1("TaxID"))
-            If CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
-            If CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
-            If CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxBaseValue")) AndAlso CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxFactor")) AndAlso CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxNetValue")) AndAlso CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
             grid(rwid, 4).Text = Convert.ToString(drTax_1("PaymentTerm"))
             rwid += 1
         Next
 
-        If rwid > 0 Then xrTaxNetValueSum2.Text = CType(DocT1.T1_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & CargoSeqNr & " and ChargeType <> 'α' and ChargeType <> 'A' and TaxNetValue is not null"), Decimal).ToString("n2") ' Sum
+        If rwid > 0 Then xrTaxNetValueSum2.Text = ToDecimal(DocT1.T1_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & CargoSeqNr & " and (ChargeType is null or (ChargeType <> 'α' and ChargeType <> 'A')) and TaxNetValue is not null")).ToString("n2") ' Sum
     End Sub
 
     Private Sub xrTaxTable3_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles xrTaxTable3.BeforePrint
@@ -183,14 +183,14 @@ Partial Public Class rptT1BIS
             Dim drTax_1 As docT1.T1_TaxChargesRow = CType(drTax(intRow), docT1.T1_TaxChargesRow)
             If rwid = 7 Then Exit For
             grid(rwid, 0).Text = Convert.ToString(drTax_1("TaxID"))
-            If CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
-            If CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
-            If CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxBaseValue")) AndAlso CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxFactor")) AndAlso CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
+            If Not IsDBNull(drTax_1("TaxNetValue")) AndAlso CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
             grid(rwid, 4).Text = Convert.ToString(drTax_1("PaymentTerm"))
             rwid += 1
         Next
 
-        If rwid > 0 Then xrTaxNetValueSum3.Text = CType(DocT1.T1_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & CargoSeqNr & " and ChargeType <> 'α' and ChargeType <> 'A' and TaxNetValue is not null"), Decimal).ToString("n2") ' Sum
+        If rwid > 0 Then xrTaxNetValueSum3.Text = ToDecimal(DocT1.T1_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr = " & CargoSeqNr & " and (ChargeType is null or (ChargeType <> 'α' and ChargeType <> 'A')) and TaxNetValue is not null")).ToString("n2") ' Sum
     End Sub
 
 End Class
