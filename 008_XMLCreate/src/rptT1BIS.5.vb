@@ -58,7 +58,7 @@ Partial Public Class rptT1BIS
             If TaxIDsCount > 0 Then
                 ' The filter matches the one used for the per-code sums, plus it skips null
                 ' values. Without any listed code the total stays blank instead of showing 0,00.
-                xrTotalTax.Text = ToDecimal(Me.DocT1.T1_TaxCharges.Compute("SUM(TaxNetValue)", "ChargeType <> 'α' and ChargeType <> 'A' and TaxNetValue is not null")).ToString("n2")
+                xrTotalTax.Text = ToDecimal(Me.DocT1.T1_TaxCharges.Compute("SUM(TaxNetValue)", "(ChargeType is null or (ChargeType <> 'α' and ChargeType <> 'A')) and TaxNetValue is not null")).ToString("n2")
             End If
 
         End If
@@ -178,7 +178,7 @@ Partial Public Class rptT1BIS
 
 
         For i As Integer = 0 To SpecialMentions.Count - 1
-            If (Result & " " & SpecialMentions(i)).Length > 75 Then
+            If If(Result.Trim.Length = 0, "Ειδ.Μνείες:" & SpecialMentions(i), Result & ", " & SpecialMentions(i)).Length > 75 Then
                 Line2 = Result
                 LastCertPosL2 = i
                 Exit For
@@ -193,7 +193,7 @@ Partial Public Class rptT1BIS
         Result = ""
 
         For i As Integer = LastCertPosL2 To SpecialMentions.Count - 1
-            If (Result & " " & SpecialMentions(i)).Length > 95 Then
+            If If(Result.Trim.Length = 0, SpecialMentions(i), Result & ", " & SpecialMentions(i)).Length > 95 Then
                 Line3 = Result
                 LastCertPosL3 = i
                 Exit For
