@@ -71,7 +71,7 @@ Module modMain
 	''' Timeout is in milliseconds, so this is 20 seconds. If setting the proxy throws, the request
 	''' is sent without it.
 	''' </summary>
-	Private Function ServeHHTPRequest(ByVal REST As String) As String
+	Private Function ServeHttpRequest(ByVal REST As String) As String
         Dim MyWebRequest As WebRequest
         Dim MyWebResponse As WebResponse
         Dim myStream As Stream
@@ -188,7 +188,7 @@ Module modMain
 		url = url & "&Area=US"
         url &= "&Taric=" & Trim(Dasmos)
 		url = url & "&Area=US&GoodsText=&MeasText=&MeasType=&OrderNum=&StartPub=&EndPub=&Regulation="
-		txt = ServeHHTPRequest(url)
+		txt = ServeHttpRequest(url)
 		If txt.IndexOf("Πληροφορίες TARIC") < 0 Then
 			' The code is retried shorter by two digits each time: a 10-digit code tries 8 and
 			' then 6. The first non-empty result is thrown as Dasmos so it escapes the recursion.
@@ -249,7 +249,7 @@ Module modMain
         url = url & "&YesNo=1&Indent=-1&Flag=1&Test=tarduty&Periodic=0&Download=0&Taric=" & Trim(Dasmos)
 		url = url & "&Country=" & Trim(CountryID)
 		url = url & "&Day=" & Date.Now.Day & "&Month=" & Date.Now.Month & "&Year=" & Date.Now.Year
-		text = ServeHHTPRequest(url)
+		text = ServeHttpRequest(url)
 		If text.IndexOf("Ο συγκεκριμένος κωδικός TARIC δεν υπάρχει") > 0 Then
 			Do While Dasmos.Length > 6
 				Dasmos = Left(Dasmos, Len(Dasmos) - 2)

@@ -1,7 +1,7 @@
 Namespace My
 
     ''' <summary>
-    ''' The program's settings: HasProxy sends ServeHHTPRequest's requests through the system proxy with
+    ''' The program's settings: HasProxy sends ServeHttpRequest's requests through the system proxy with
     ''' UserName and PassWord. Defaults are in app.config.
     ''' </summary>
     <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
