@@ -15,7 +15,7 @@ Module modMain
                     Dasmoi(argv)
                 ElseIf s = CStr(2) Then
                     argv(0) = Mid(argv(0), 3)
-                    HttpRepeter(argv(0))
+                    OpenAddress(argv(0))
                 End If
             End If
         Catch ex As Exception
@@ -27,7 +27,7 @@ Module modMain
 	''' Process.Start opens the string with the shell's default handler, so an address opens in the
 	''' default browser.
 	''' </summary>
-	Private Sub HttpRepeter(ByVal Argv As String)
+	Private Sub OpenAddress(ByVal Argv As String)
 		Dim Process As New Process
         Process.Start(Argv)
 	End Sub
