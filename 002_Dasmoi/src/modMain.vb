@@ -28,7 +28,6 @@ Module modMain
 	''' default browser.
 	''' </summary>
 	Private Sub OpenAddress(ByVal Argv As String)
-		Dim Process As New Process
         Process.Start(Argv)
 	End Sub
 	Private Sub Dasmoi(ByVal argv As String())
