@@ -10,10 +10,10 @@ Module modMain
 		Try
             If argv.Length > 0 Then
                 Dim s = Left(argv(0), 1)
-                If s = CStr(1) Then
+                If s = "1" Then
                     argv(0) = Mid(argv(0), 3)
                     Dasmoi(argv)
-                ElseIf s = CStr(2) Then
+                ElseIf s = "2" Then
                     argv(0) = Mid(argv(0), 3)
                     OpenAddress(argv(0))
                 End If
