@@ -177,7 +177,6 @@ Module modMain
 	Private Function GetDescription(ByVal Dasmos As String, ByVal CountryID As String) As String
 		Dim st As String = ""
 		Dim ua As String, temp As String
-		Dim st1 As String
 		Dim txt As String
 		Dim position As Integer
 		Dim oldpos As Integer
@@ -205,8 +204,7 @@ Module modMain
 			If position > 0 Then
 				Dim pos1 As Integer = txt.IndexOf("</", position)
 				position += 11
-				st1 = txt.Substring(position, pos1 - position)
-				st = st1
+				st = txt.Substring(position, pos1 - position)
 			End If
 		Else
 			st = "0"
