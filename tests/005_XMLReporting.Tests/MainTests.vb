@@ -44,6 +44,27 @@ Public Class MainTests
         Assert.Matches("Smith Ltd +8", text)
     End Sub
 
+    <Fact>
+    Public Sub DataFileCanBeRewrittenWhileThePreviewIsOpen()
+        Dim xmlFile = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml")
+        File.Copy(Path.Combine(DataDir, "orders.xml"), xmlFile)
+        Dim failure As Exception = Nothing
+        Try
+            Dim rc = RunMain(DataDir, Sub(f)
+                                          Try
+                                              File.WriteAllText(xmlFile, "")
+                                          Catch ex As IOException
+                                              failure = ex
+                                          End Try
+                                          f.Close()
+                                      End Sub, xmlFile, "Orders", "-p")
+            Assert.Equal(0, rc)
+            Assert.Null(failure)
+        Finally
+            File.Delete(xmlFile)
+        End Try
+    End Sub
+
     ' Needs the CUPS queue PDF (printer-driver-cups-pdf), which writes each job to ~/PDF, and
     ' pdftotext (poppler-utils, which cups brings).
     <Fact>
