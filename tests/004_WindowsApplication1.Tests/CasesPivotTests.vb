@@ -122,6 +122,16 @@ Public Class CasesPivotTests
     End Sub
 
     <Fact>
+    Public Sub EachLoadLeavesOnlyItsOwnGridShown()
+        Dim frm = Open()
+        For Each f In Files
+            frm.LoadData(Path.Combine(DataDir, CStr(f(0))))
+            Dim shownNames = frm.Controls.OfType(Of PivotGridControl).Where(Function(p) p.Visible).Select(Function(p) p.Name)
+            Assert.Equal({CStr(f(1))}, shownNames)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub RowsThatDoNotConvertAreSkippedAndCounted()
         Dim message As String = Nothing
         OnDialog(Sub(dlg)
