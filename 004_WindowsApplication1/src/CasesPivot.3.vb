@@ -419,7 +419,7 @@ Partial Public Class CasesPivot
 
 
 
-    Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles brLayout.ItemClick
+    Private Sub brLayout_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles brLayout.ItemClick
         ' ID starts at 0 and stays 0 when no grid has been loaded, which skips the layout dialog
         ' below.
         Dim ID As Integer
