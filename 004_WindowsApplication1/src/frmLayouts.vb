@@ -32,7 +32,7 @@ Public Class frmLayouts
         Dim Guid As Guid
         Dim Description As String
         Dim Dummy As String
-        Dim mDataSet As dsLayouts
+        Dim NewLayout As dsLayouts
         Dim RowLayout As dsLayouts.LayoutsRow
 
         Guid = Guid.NewGuid()
@@ -44,9 +44,9 @@ Public Class frmLayouts
         ' A blank description stores nothing and leaves SelectedAction empty, but the form still
         ' closes.
         If Description.Trim.Length > 0 Then
-            mDataSet = New dsLayouts
-            RowLayout = mDataSet.Layouts.AddLayoutsRow(PivotType, Guid, Description, FileName)
-            DsLayouts1.Merge(mDataSet)
+            NewLayout = New dsLayouts
+            RowLayout = NewLayout.Layouts.AddLayoutsRow(PivotType, Guid, Description, FileName)
+            DsLayouts1.Merge(NewLayout)
             SaveLayouts()
             SelectedAction = "Save"
             ' Only the path is recorded here; this form does not write the layout file itself.
