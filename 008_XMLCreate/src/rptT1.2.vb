@@ -58,13 +58,13 @@ Partial Public Class rptT1
         Dim f1 As Integer = 9999
         Dim f2 As Integer = 9999
         For i = 0 To SpecialMentions.Count - 1
-            If (tmpTEXT & " " & SpecialMentions(i)).Length > 75 Then Line1 = tmpTEXT : f1 = i : Exit For
+            If If(tmpTEXT.Trim.Length = 0, "Ειδ.Μνείες:" & SpecialMentions(i), tmpTEXT & ", " & SpecialMentions(i)).Length > 75 Then Line1 = tmpTEXT : f1 = i : Exit For
             If tmpTEXT.Trim.Length = 0 Then tmpTEXT = "Ειδ.Μνείες:" & SpecialMentions(i) Else tmpTEXT = tmpTEXT & ", " & SpecialMentions(i)
             Line1 = tmpTEXT
         Next
         tmpTEXT = ""
         For i = f1 To SpecialMentions.Count - 1
-            If (tmpTEXT & " " & SpecialMentions(i)).Length > 95 Then Line2 = tmpTEXT : f2 = i : Exit For
+            If If(tmpTEXT.Trim.Length = 0, SpecialMentions(i), tmpTEXT & ", " & SpecialMentions(i)).Length > 95 Then Line2 = tmpTEXT : f2 = i : Exit For
             If tmpTEXT.Trim.Length = 0 Then tmpTEXT = SpecialMentions(i) Else tmpTEXT = tmpTEXT & ", " & SpecialMentions(i)
             Line2 = tmpTEXT
         Next
