@@ -204,7 +204,7 @@ Partial Public Class rptT2L
         Dim L2 As Integer = 9999
 
         For i As Integer = 0 To SpecialMentions.Count - 1
-            If (temp + " " + SpecialMentions.Item(i)).Length > 75 Then
+            If If(temp.Trim.Length = 0, "Ειδ.Μνείες:" + SpecialMentions.Item(i), temp + ", " + SpecialMentions.Item(i)).Length > 75 Then
                 LastLine1 = temp
                 L1 = i
                 Exit For
@@ -219,7 +219,7 @@ Partial Public Class rptT2L
         Next
         temp = ""
         For i As Integer = L1 To SpecialMentions.Count - 1
-            If (temp + " " + SpecialMentions.Item(i)).Length > 95 Then
+            If If(temp.Trim.Length = 0, SpecialMentions.Item(i), temp + ", " + SpecialMentions.Item(i)).Length > 95 Then
                 LastLine2 = temp
                 L2 = i
                 Exit For
