@@ -460,7 +460,7 @@ Partial Public Class MainCode
         Dim values As New List(Of String)
 
         For Each dr As docT1.T1_CargoesRow In DOC.T1_Cargoes.Rows
-            If Not IsEmpty(dr.Item(ColumnToCheck)) Then
+            If Not IsEmpty(dr.Item(ColumnToCheck)) AndAlso Convert.ToString(dr.Item(ColumnToCheck)).Trim.Length > 0 Then
                 If Not values.Contains(Convert.ToString(dr.Item(ColumnToCheck)).Trim) Then
                     values.Add(Convert.ToString(dr.Item(ColumnToCheck)).Trim)
                 End If
