@@ -54,6 +54,7 @@ Public Class TransitToXmlTests
         Assert.Equal("T2L", x.Element("HEAHEA").Element("TypOfDecHEA24").Value)
         Assert.Equal("GR123456789", x.Element("TRADEC").Element("TINTDE1").Value)
         Assert.Equal("BROKER STREET 1", x.Element("TRADEC").Element("StrAndNumTDE1").Value)
+        Assert.Equal("-", x.Element("TRADEC").Element("CitTDE1").Value)
         Assert.Equal("EXPORTER SA", x.Element("TRACONCO1").Element("NamCO17").Value)
         Dim item = x.Elements("GOOITEGDS").Single()
         Assert.Equal("T2L", item.Element("DecTypGDS15").Value)
