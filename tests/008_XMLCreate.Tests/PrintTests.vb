@@ -71,6 +71,16 @@ Public Class PrintTests
         Assert.Equal("B00", pages(1).GetText("xrTaxID1"))
     End Sub
 
+    ' Special mention codes that would bring the main form's first line to 76 characters put the
+    ' last code on the second line: a line holds at most 75.
+    <Fact>
+    Public Sub SpecialMentionsPastTheLineLimitGoOnTheNextLine()
+        Print("ede_mentions.txt")
+
+        Dim text As String = previews.Single().PrintingSystem.Document.Pages.Single().GetText("xrSpecialMentions")
+        Assert.Equal({"Ειδ.Μνείες:DG0, 10100, 10200, 10300, 10400, 10500, DG1, DG2, DG3, DG4", "10600"}, text.Split({vbCrLf}, StringSplitOptions.None))
+    End Sub
+
     ' A T2L file gives the single T2L form: the MRN in its barcode, the signature and document
     ' settings printed, the principal hidden.
     <Fact>
