@@ -14,13 +14,13 @@ namespace convert737
                 return;
             }
 
-            // args[0] is read as UTF-8 input and args[1] is the output, despite the variable
-            // names; swapping arguments would overwrite the input.
-            String filename737 = args[0];
-            String filenameUNI = args[1];
+            // args[0] is read as UTF-8 input and args[1] is the output; swapping arguments would
+            // overwrite the input.
+            String inputFilename = args[0];
+            String outputFilename = args[1];
 
-            FileStream f1 = new FileStream(filename737, FileMode.Open, FileAccess.Read );
-            FileStream f2 = new FileStream(filenameUNI, FileMode.Create, FileAccess.Write );
+            FileStream f1 = new FileStream(inputFilename, FileMode.Open, FileAccess.Read );
+            FileStream f2 = new FileStream(outputFilename, FileMode.Create, FileAccess.Write );
 
             StreamReader r = new StreamReader(f1, Encoding.UTF8);
             // Code page 737 has no Greek-plus-Latin superset, so characters it lacks become its
