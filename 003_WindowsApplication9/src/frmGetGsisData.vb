@@ -6,12 +6,12 @@ Public Class frmGetGsisData
         Dim outmsg As Decimal
         Dim wsError As gr.gsis.www1.GenWsErrorRtUser
 
-        Dim inputParameters As New gr.gsis.www1.RgWsBasStoixN()
+        Dim service As New gr.gsis.www1.RgWsBasStoixN()
         Dim ret As New gr.gsis.www1.RgWsBasStoixNRtUser()
         wsError = New gr.gsis.www1.GenWsErrorRtUser()
         ' The endpoint is set before each call, so requests go to this address.
-        inputParameters.Url = "https://www1.gsis.gr/wsgsis/RgWsBasStoixN/RgWsBasStoixNSoapHttpPort"
-        inputParameters.rgWsBasStoixN(edtVAT.Text, ret, outmsg, wsError)
+        service.Url = "https://www1.gsis.gr/wsgsis/RgWsBasStoixN/RgWsBasStoixNSoapHttpPort"
+        service.rgWsBasStoixN(edtVAT.Text, ret, outmsg, wsError)
 
         ' Only a non-empty error description counts as failure; a missing error object or
         ' description is treated as success and the returned record is shown.
