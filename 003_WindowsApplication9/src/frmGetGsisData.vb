@@ -3,7 +3,7 @@ Imports System.Web.Services.Protocols
 Public Class frmGetGsisData
 
     Private Sub btnGetData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
-        Dim outmsg As Decimal
+        Dim callSeqId As Decimal
         Dim wsError As gr.gsis.www1.GenWsErrorRtUser
 
         Dim service As New gr.gsis.www1.RgWsBasStoixN()
@@ -11,7 +11,7 @@ Public Class frmGetGsisData
         wsError = New gr.gsis.www1.GenWsErrorRtUser()
         ' The endpoint is set before each call, so requests go to this address.
         service.Url = "https://www1.gsis.gr/wsgsis/RgWsBasStoixN/RgWsBasStoixNSoapHttpPort"
-        service.rgWsBasStoixN(edtVAT.Text, ret, outmsg, wsError)
+        service.rgWsBasStoixN(edtVAT.Text, ret, callSeqId, wsError)
 
         ' Only a non-empty error description counts as failure; a missing error object or
         ' description is treated as success and the returned record is shown.
