@@ -61,17 +61,17 @@ Public Class main
 
     Private Sub CreateDataset()
         ' This local DataSet holds the raw XML. Me.ds receives only the expanded label rows.
-        Dim ds As New DataSet
+        Dim xmlData As New DataSet
         Dim settings As New XmlReaderSettings
         ' DTDs are ignored and no resolver is set, so no external entities are fetched.
         settings.DtdProcessing = DtdProcessing.Ignore
         settings.XmlResolver = Nothing
         Using reader As XmlReader = XmlReader.Create(BarCodesFile, settings)
-            ds.ReadXml(reader)
+            xmlData.ReadXml(reader)
         End Using
-        ds.Tables(0).Columns.Add("Valid", GetType(Boolean))
+        xmlData.Tables(0).Columns.Add("Valid", GetType(Boolean))
         Dim dr As DataRow
-        For Each dr In ds.Tables(0).Rows
+        For Each dr In xmlData.Tables(0).Rows
             If IsNumeric(Convert.ToString(dr("BarCode"))) AndAlso _
             Not Convert.ToString(dr("BarCode")).Contains(",") Then
                 dr("Valid") = True
@@ -83,7 +83,7 @@ Public Class main
 
         ' The Boolean Valid column matches 1 in a DataTable filter expression, so this selects the
         ' rows marked True.
-        Dim rows() As DataRow = ds.Tables(0).Select("Valid = 1")
+        Dim rows() As DataRow = xmlData.Tables(0).Select("Valid = 1")
         Dim r As DataRow
         For Each r In rows
             Dim newr As dsLabelTable.LabelTableRow
