@@ -13,12 +13,11 @@ Public Class main
     Dim rpt As rptBarCodes = New rptBarCodes
     <STAThread()> _
     Public Shared Function Main(ByVal argv() As String) As Integer
-        Dim cnt As Integer = argv.Length
         Dim br As New main
         Try
 
             ' A wrong argument count prints usage and still returns 0.
-            If cnt <> 6 Then
+            If argv.Length <> 6 Then
                 br.PrintUsage()
                 Return 0
             Else
