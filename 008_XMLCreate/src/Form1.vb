@@ -26,12 +26,12 @@ Public Class Form1
 		If input.Trim().Length <= 0 Then
 			Return
 		End If
-		Dim MesssageType As String
+		Dim MessageType As String
 		' Keeps only the code inside the brackets, e.g. "[IE515] ΕΔΕ Εξαγωγής" splits to "[IE515",
 		' which becomes "IE515". An empty result skips the lookup.
-		MesssageType = edtMessageType.Text.Split("]")(0).Replace("[", "")
-		If MesssageType.Trim().Length > 0 Then
-			MainCode.RetrieveXML(input, MesssageType)
+		MessageType = edtMessageType.Text.Split("]")(0).Replace("[", "")
+		If MessageType.Trim().Length > 0 Then
+			MainCode.RetrieveXML(input, MessageType)
 		End If
 	End Sub
 
@@ -94,29 +94,29 @@ Public Class Form1
             edtMessageType.BeginUpdate()
 
             ' Only the enum names listed below are offered. Any other name is skipped.
-            For Each MesssageTypeName As String In System.Enum.GetNames(GetType(gr.gsis.www2.MessageType))
-                Select Case MesssageTypeName
+            For Each MessageTypeName As String In System.Enum.GetNames(GetType(gr.gsis.www2.MessageType))
+                Select Case MessageTypeName
                     Case "ECS_IE515"
                         ' Each entry starts with the enum suffix in brackets, e.g. ECS_IE515 gives
                         ' "[IE515]". The retrieve button parses that prefix, so the bracketed part
                         ' must stay first.
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εξαγωγής")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εξαγωγής")
                     Case "ECS_EA15"
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εξαγωγής (ΑΝΕΥ ΣΤΑΤΙΣΤΙΚΉΣ)")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εξαγωγής (ΑΝΕΥ ΣΤΑΤΙΣΤΙΚΉΣ)")
                     Case "IMP_ID15"
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εισαγωγής")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εισαγωγής")
                     Case "IMP_IA15"
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εισαγωγής (ΑΝΕΥ ΣΤΑΤΙΣΤΙΚΉΣ)")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εισαγωγής (ΑΝΕΥ ΣΤΑΤΙΣΤΙΚΉΣ)")
                     Case "EMCS_EF15"
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] Δ.Ε.Φ.Κ.")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] Δ.Ε.Φ.Κ.")
                     Case "EMCS_VA15"
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] ΔΑΟ")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΔΑΟ")
                     Case "NCTS_IE015"
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] ΤX-TIR")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΤX-TIR")
                     Case "NCTS_TF015"
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] T2/Τ2L")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] T2/Τ2L")
                     Case "DCL_DX315"
-                        edtMessageType.Items.Add("[" + MesssageTypeName.ToString.Split("_")(1).ToString + "] Δηλωτικό")
+                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] Δηλωτικό")
                 End Select
 
             Next
