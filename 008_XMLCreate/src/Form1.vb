@@ -100,23 +100,23 @@ Public Class Form1
                         ' Each entry starts with the enum suffix in brackets, e.g. ECS_IE515 gives
                         ' "[IE515]". The retrieve button parses that prefix, so the bracketed part
                         ' must stay first.
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εξαγωγής")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] ΕΔΕ Εξαγωγής")
                     Case "ECS_EA15"
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εξαγωγής (ΑΝΕΥ ΣΤΑΤΙΣΤΙΚΉΣ)")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] ΕΔΕ Εξαγωγής (ΑΝΕΥ ΣΤΑΤΙΣΤΙΚΉΣ)")
                     Case "IMP_ID15"
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εισαγωγής")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] ΕΔΕ Εισαγωγής")
                     Case "IMP_IA15"
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΕΔΕ Εισαγωγής (ΑΝΕΥ ΣΤΑΤΙΣΤΙΚΉΣ)")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] ΕΔΕ Εισαγωγής (ΑΝΕΥ ΣΤΑΤΙΣΤΙΚΉΣ)")
                     Case "EMCS_EF15"
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] Δ.Ε.Φ.Κ.")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] Δ.Ε.Φ.Κ.")
                     Case "EMCS_VA15"
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΔΑΟ")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] ΔΑΟ")
                     Case "NCTS_IE015"
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] ΤX-TIR")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] ΤX-TIR")
                     Case "NCTS_TF015"
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] T2/Τ2L")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] T2/Τ2L")
                     Case "DCL_DX315"
-                        edtMessageType.Items.Add("[" + MessageTypeName.ToString.Split("_")(1).ToString + "] Δηλωτικό")
+                        edtMessageType.Items.Add("[" + MessageTypeName.Split("_")(1) + "] Δηλωτικό")
                 End Select
 
             Next
