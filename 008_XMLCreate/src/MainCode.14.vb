@@ -150,8 +150,8 @@ Partial Public Class MainCode
 
     End Function
     Private Shared Function GetXMLResult(ByVal pr As gr.gsis.www21.MovementRequestResult) As String
-        Dim Madescription As String = ""
-        Dim Reacondescription As String = ""
+        Dim StatusDescription As String = ""
+        Dim ReasonDescription As String = ""
         Dim MRN As String = ""
         If pr Is Nothing Then
             Return Nothing
@@ -160,74 +160,74 @@ Partial Public Class MainCode
         '=== Σφάλματα σύνταξης XML
         Select Case pr.resultState.status
             Case gr.gsis.www21.RequestState.InvalidXml
-                Madescription = "Το μηνυμα δεν ειναι εκγυρο αρχειο XML"
+                StatusDescription = "Το μηνυμα δεν ειναι εκγυρο αρχειο XML"
             Case gr.gsis.www21.RequestState.TooManyFound
-                Madescription = "Τα αποτελέσματα αναζήτησης ξεπερνουν το μέγιστο αριθμό κινήσεων (= 150) "
+                StatusDescription = "Τα αποτελέσματα αναζήτησης ξεπερνουν το μέγιστο αριθμό κινήσεων (= 150) "
             Case gr.gsis.www21.RequestState.InvalidSignature
-                Madescription = "Λάθος ψηφιακή υπογραφή μηνύματος XML (invalid signature)"
+                StatusDescription = "Λάθος ψηφιακή υπογραφή μηνύματος XML (invalid signature)"
             Case gr.gsis.www21.RequestState.NothingFound
-                Madescription = "Δεν βρέθηκαν αποτελέσματα στην αναζητηση σας (NothingFound)"
+                StatusDescription = "Δεν βρέθηκαν αποτελέσματα στην αναζητηση σας (NothingFound)"
             Case gr.gsis.www21.RequestState.NotAuthorized
-                Madescription = "Δεν έχετε εξουσιοδότηση (NotAuthorized)"
+                StatusDescription = "Δεν έχετε εξουσιοδότηση (NotAuthorized)"
             Case gr.gsis.www21.RequestState.OK
-                Madescription = "Η υποβολή του μηνύματος ηταν επιτυχής (ok)"
+                StatusDescription = "Η υποβολή του μηνύματος ηταν επιτυχής (ok)"
             Case gr.gsis.www21.RequestState.OtherError
-                Madescription = "Σφάλμα κατα την υποβολή του μηνύματος (OtherError)"
+                StatusDescription = "Σφάλμα κατα την υποβολή του μηνύματος (OtherError)"
             Case gr.gsis.www21.RequestState.ValError
-                Madescription = "Βρέθηκε συντακτικό λάθος στο μήνυμα σας (ValError)"
+                StatusDescription = "Βρέθηκε συντακτικό λάθος στο μήνυμα σας (ValError)"
             Case gr.gsis.www21.RequestState.WrongState
-                Madescription = "Το LRN δεν είναι μοναδικό ή Το σύστημα αναμένει μήνυμα σε διαφορετική κατάσταση(WrongState)"
+                StatusDescription = "Το LRN δεν είναι μοναδικό ή Το σύστημα αναμένει μήνυμα σε διαφορετική κατάσταση(WrongState)"
         End Select
 
         '=== Σφάλματα περιεχομένου XML
         Select Case pr.resultState.reasonCode
             Case gr.gsis.www21.ReasonCode.WrongUserCredentials
-                Reacondescription = "Λαθος username /password"
+                ReasonDescription = "Λαθος username /password"
             Case gr.gsis.www21.ReasonCode.GeneralError
-                Reacondescription = "Γενικά λάθη , επικοινωνήστε με τον υπεύθυνο του συστήματος"
+                ReasonDescription = "Γενικά λάθη , επικοινωνήστε με τον υπεύθυνο του συστήματος"
             Case gr.gsis.www21.ReasonCode.InvalidMessageContent
-                Reacondescription = "Μη εγκυρο περιεχόμενο μηνύματος( Invalid Message Content)"
+                ReasonDescription = "Μη εγκυρο περιεχόμενο μηνύματος( Invalid Message Content)"
             Case gr.gsis.www21.ReasonCode.InvalidMessageType
-                Reacondescription = "Μη εγκυρος τυπος μηνύματος( Invalid Message Type)"
+                ReasonDescription = "Μη εγκυρος τυπος μηνύματος( Invalid Message Type)"
             Case gr.gsis.www21.ReasonCode.KeyTypeError
-                Reacondescription = "Μη επιτρεπτός συνδυασμός υποσυστηματος -ρολου(Key Type Error)"
+                ReasonDescription = "Μη επιτρεπτός συνδυασμός υποσυστηματος -ρολου(Key Type Error)"
             Case gr.gsis.www21.ReasonCode.NoSignatureFound
-                Reacondescription = "Δεν βρέθηκε ψηφιακή υπογραφή (NoSignatureFound)"
+                ReasonDescription = "Δεν βρέθηκε ψηφιακή υπογραφή (NoSignatureFound)"
             Case gr.gsis.www21.ReasonCode.NoUserAuthorization
-                Reacondescription = "Δεν εχετε εξουσιοδότηση (NoTraderAuthorization)"
+                ReasonDescription = "Δεν εχετε εξουσιοδότηση (NoTraderAuthorization)"
             Case gr.gsis.www21.ReasonCode.NotSupportedDomain
-                Reacondescription = "Το υποσύστημα που έχει δηλωθεί δεν υποστηρίζεται απο την υπηρεσία αναζήτησης (NotSupportedDomain)"
+                ReasonDescription = "Το υποσύστημα που έχει δηλωθεί δεν υποστηρίζεται απο την υπηρεσία αναζήτησης (NotSupportedDomain)"
             Case gr.gsis.www21.ReasonCode.NotSupportedMessageType
-                Reacondescription = "O τύπος μηνύματος που έχει δηλωθεί δεν υποστηρίζεται (NotSupportedMessageType)"
+                ReasonDescription = "O τύπος μηνύματος που έχει δηλωθεί δεν υποστηρίζεται (NotSupportedMessageType)"
             Case gr.gsis.www21.ReasonCode.OutputError
-                Reacondescription = ""
+                ReasonDescription = ""
             Case gr.gsis.www21.ReasonCode.PeriodError
-                Reacondescription = "Η ημερομηνία εναρξης ειναι μεταγενέστερη της ημερομηνίας λήξης (PeriodError)"
+                ReasonDescription = "Η ημερομηνία εναρξης ειναι μεταγενέστερη της ημερομηνίας λήξης (PeriodError)"
             Case gr.gsis.www21.ReasonCode.RoleError
-                Reacondescription = "Το παρόν υποσύστημα δεν συνδέετεαι με τον παρόν ρόλο (RoleError)"
+                ReasonDescription = "Το παρόν υποσύστημα δεν συνδέετεαι με τον παρόν ρόλο (RoleError)"
             Case gr.gsis.www21.ReasonCode.RulesConditionasError
-                Reacondescription = "Βρέθηκαν σφάλματα στους κανόνες του μηνύματος (RulesConditionasError)"
+                ReasonDescription = "Βρέθηκαν σφάλματα στους κανόνες του μηνύματος (RulesConditionasError)"
             Case gr.gsis.www21.ReasonCode.ServiceCodeError
-                Reacondescription = ""
+                ReasonDescription = ""
             Case gr.gsis.www21.ReasonCode.SyntacticValidationError
-                Reacondescription = "Βρέθηκαν συντακτικά λάθη στο μήνυμα (SyntacticValidationError)"
+                ReasonDescription = "Βρέθηκαν συντακτικά λάθη στο μήνυμα (SyntacticValidationError)"
             Case gr.gsis.www21.ReasonCode.TechnicalProblem
-                Reacondescription = "Υπήρξε τεχνικό πρόβλημα (TechnicalProblem)"
+                ReasonDescription = "Υπήρξε τεχνικό πρόβλημα (TechnicalProblem)"
             Case gr.gsis.www21.ReasonCode.WrongCredentials
-                Reacondescription = "Εσφαλμένο UserName ή/και password (WrongCredentials)"
+                ReasonDescription = "Εσφαλμένο UserName ή/και password (WrongCredentials)"
             Case gr.gsis.www21.ReasonCode.WrongDeclaredMessageType
-                Reacondescription = "Λάθος τύπος μηνύματος (WrongDeclaredMessageType)"
+                ReasonDescription = "Λάθος τύπος μηνύματος (WrongDeclaredMessageType)"
             Case gr.gsis.www21.ReasonCode.WrongSignature
-                Reacondescription = "Λάθος ψηφιακή υπογραφή (WrongSignature)"
+                ReasonDescription = "Λάθος ψηφιακή υπογραφή (WrongSignature)"
         End Select
 
         'Search results
         If pr.resultState.status <> gr.gsis.www21.RequestState.OK Then
             Dim strExplanation As String = pr.resultState.explanation
             If strExplanation.Trim.Length > 0 Then
-                Reacondescription += vbCrLf & strExplanation
+                ReasonDescription += vbCrLf & strExplanation
             End If
-            MsgBox(Madescription & vbCrLf & Reacondescription, MsgBoxStyle.Information, "Σφάλμα μηνύματος")
+            MsgBox(StatusDescription & vbCrLf & ReasonDescription, MsgBoxStyle.Information, "Σφάλμα μηνύματος")
         End If
 
         Dim mi As gr.gsis.www21.MovementInfo = pr.movementInfo
@@ -312,8 +312,8 @@ Partial Public Class MainCode
 
     End Function
     Private Shared Function GetIE516Result(ByVal pr As gr.gsis.www21.MovementRequestResult) As DataSet
-        Dim Madescription As String = ""
-        Dim Reacondescription As String = ""
+        Dim StatusDescription As String = ""
+        Dim ReasonDescription As String = ""
 
         Dim ds As New DataSet
         If pr Is Nothing Then
@@ -323,70 +323,70 @@ Partial Public Class MainCode
         '=== Σφάλματα σύνταξης XML
         Select Case pr.resultState.status
             Case gr.gsis.www21.RequestState.InvalidXml
-                Madescription = "Το μηνυμα δεν ειναι εκγυρο αρχειο XML"
+                StatusDescription = "Το μηνυμα δεν ειναι εκγυρο αρχειο XML"
             Case gr.gsis.www21.RequestState.TooManyFound
-                Madescription = "Τα αποτελέσματα αναζήτησης ξεπερνουν το μέγιστο αριθμό κινήσεων (= 150) "
+                StatusDescription = "Τα αποτελέσματα αναζήτησης ξεπερνουν το μέγιστο αριθμό κινήσεων (= 150) "
             Case gr.gsis.www21.RequestState.InvalidSignature
-                Madescription = "Λάθος ψηφιακή υπογραφή μηνύματος XML (invalid signature)"
+                StatusDescription = "Λάθος ψηφιακή υπογραφή μηνύματος XML (invalid signature)"
             Case gr.gsis.www21.RequestState.NothingFound
-                Madescription = "Δεν βρέθηκαν αποτελέσματα στην αναζητηση σας (NothingFound)"
+                StatusDescription = "Δεν βρέθηκαν αποτελέσματα στην αναζητηση σας (NothingFound)"
             Case gr.gsis.www21.RequestState.NotAuthorized
-                Madescription = "Δεν έχετε εξουσιοδότηση (NotAuthorized)"
+                StatusDescription = "Δεν έχετε εξουσιοδότηση (NotAuthorized)"
             Case gr.gsis.www21.RequestState.OK
-                Madescription = "Η υποβολή του μηνύματος ηταν επιτυχής (ok)"
+                StatusDescription = "Η υποβολή του μηνύματος ηταν επιτυχής (ok)"
             Case gr.gsis.www21.RequestState.OtherError
-                Madescription = "Σφάλμα κατα την υποβολή του μηνύματος (OtherError)"
+                StatusDescription = "Σφάλμα κατα την υποβολή του μηνύματος (OtherError)"
             Case gr.gsis.www21.RequestState.ValError
-                Madescription = "Βρέθηκε συντακτικό λάθος στο μήνυμα σας (ValError)"
+                StatusDescription = "Βρέθηκε συντακτικό λάθος στο μήνυμα σας (ValError)"
             Case gr.gsis.www21.RequestState.WrongState
-                Madescription = "Το LRN δεν είναι μοναδικό ή Το σύστημα αναμένει μήνυμα σε διαφορετική κατάσταση(WrongState)"
+                StatusDescription = "Το LRN δεν είναι μοναδικό ή Το σύστημα αναμένει μήνυμα σε διαφορετική κατάσταση(WrongState)"
         End Select
 
         '=== Σφάλματα περιεχομένου XML
         Select Case pr.resultState.reasonCode
             Case gr.gsis.www21.ReasonCode.WrongUserCredentials
-                Reacondescription = "Λαθος username /password"
+                ReasonDescription = "Λαθος username /password"
             Case gr.gsis.www21.ReasonCode.GeneralError
-                Reacondescription = "Γενικά λάθη , επικοινωνήστε με τον υπεύθυνο του συστήματος"
+                ReasonDescription = "Γενικά λάθη , επικοινωνήστε με τον υπεύθυνο του συστήματος"
             Case gr.gsis.www21.ReasonCode.InvalidMessageContent
-                Reacondescription = "Μη εγκυρο περιεχόμενο μηνύματος( Invalid Message Content)"
+                ReasonDescription = "Μη εγκυρο περιεχόμενο μηνύματος( Invalid Message Content)"
             Case gr.gsis.www21.ReasonCode.InvalidMessageType
-                Reacondescription = "Μη εγκυρος τυπος μηνύματος( Invalid Message Type)"
+                ReasonDescription = "Μη εγκυρος τυπος μηνύματος( Invalid Message Type)"
             Case gr.gsis.www21.ReasonCode.KeyTypeError
-                Reacondescription = "Μη επιτρεπτός συνδυασμός υποσυστηματος -ρολου(Key Type Error)"
+                ReasonDescription = "Μη επιτρεπτός συνδυασμός υποσυστηματος -ρολου(Key Type Error)"
             Case gr.gsis.www21.ReasonCode.NoSignatureFound
-                Reacondescription = "Δεν βρέθηκε ψηφιακή υπογραφή (NoSignatureFound)"
+                ReasonDescription = "Δεν βρέθηκε ψηφιακή υπογραφή (NoSignatureFound)"
             Case gr.gsis.www21.ReasonCode.NoUserAuthorization
-                Reacondescription = "Δεν εχετε εξουσιοδότηση (NoTraderAuthorization)"
+                ReasonDescription = "Δεν εχετε εξουσιοδότηση (NoTraderAuthorization)"
             Case gr.gsis.www21.ReasonCode.NotSupportedDomain
-                Reacondescription = "Το υποσύστημα που έχει δηλωθεί δεν υποστηρίζεται απο την υπηρεσία αναζήτησης (NotSupportedDomain)"
+                ReasonDescription = "Το υποσύστημα που έχει δηλωθεί δεν υποστηρίζεται απο την υπηρεσία αναζήτησης (NotSupportedDomain)"
             Case gr.gsis.www21.ReasonCode.NotSupportedMessageType
-                Reacondescription = "O τύπος μηνύματος που έχει δηλωθεί δεν υποστηρίζεται (NotSupportedMessageType)"
+                ReasonDescription = "O τύπος μηνύματος που έχει δηλωθεί δεν υποστηρίζεται (NotSupportedMessageType)"
             Case gr.gsis.www21.ReasonCode.OutputError
-                Reacondescription = ""
+                ReasonDescription = ""
             Case gr.gsis.www21.ReasonCode.PeriodError
-                Reacondescription = "Η ημερομηνία εναρξης ειναι μεταγενέστερη της ημερομηνίας λήξης (PeriodError)"
+                ReasonDescription = "Η ημερομηνία εναρξης ειναι μεταγενέστερη της ημερομηνίας λήξης (PeriodError)"
             Case gr.gsis.www21.ReasonCode.RoleError
-                Reacondescription = "Το παρόν υποσύστημα δεν συνδέετεαι με τον παρόν ρόλο (RoleError)"
+                ReasonDescription = "Το παρόν υποσύστημα δεν συνδέετεαι με τον παρόν ρόλο (RoleError)"
             Case gr.gsis.www21.ReasonCode.RulesConditionasError
-                Reacondescription = "Βρέθηκαν σφάλματα στους κανόνες του μηνύματος (RulesConditionasError)"
+                ReasonDescription = "Βρέθηκαν σφάλματα στους κανόνες του μηνύματος (RulesConditionasError)"
             Case gr.gsis.www21.ReasonCode.ServiceCodeError
-                Reacondescription = ""
+                ReasonDescription = ""
             Case gr.gsis.www21.ReasonCode.SyntacticValidationError
-                Reacondescription = "Βρέθηκαν συντακτικά λάθη στο μήνυμα (SyntacticValidationError)"
+                ReasonDescription = "Βρέθηκαν συντακτικά λάθη στο μήνυμα (SyntacticValidationError)"
             Case gr.gsis.www21.ReasonCode.TechnicalProblem
-                Reacondescription = "Υπήρξε τεχνικό πρόβλημα (TechnicalProblem)"
+                ReasonDescription = "Υπήρξε τεχνικό πρόβλημα (TechnicalProblem)"
             Case gr.gsis.www21.ReasonCode.WrongCredentials
-                Reacondescription = "Εσφαλμένο UserName ή/και password (WrongCredentials)"
+                ReasonDescription = "Εσφαλμένο UserName ή/και password (WrongCredentials)"
             Case gr.gsis.www21.ReasonCode.WrongDeclaredMessageType
-                Reacondescription = "Λάθος τύπος μηνύματος (WrongDeclaredMessageType)"
+                ReasonDescription = "Λάθος τύπος μηνύματος (WrongDeclaredMessageType)"
             Case gr.gsis.www21.ReasonCode.WrongSignature
-                Reacondescription = "Λάθος ψηφιακή υπογραφή (WrongSignature)"
+                ReasonDescription = "Λάθος ψηφιακή υπογραφή (WrongSignature)"
         End Select
 
         'Έρευνα αποτελεσμάτων
         If pr.resultState.status <> gr.gsis.www21.RequestState.OK Then
-            MsgBox(Madescription & vbCrLf & Reacondescription, MsgBoxStyle.Information, "Σφάλμα μηνύματος")
+            MsgBox(StatusDescription & vbCrLf & ReasonDescription, MsgBoxStyle.Information, "Σφάλμα μηνύματος")
         End If
 
         Dim mi As New gr.gsis.www21.MovementInfo
