@@ -722,18 +722,18 @@ Done:
                 ' and "12" otherwise gives IA15A. Any other type gives 515A for a listed key
                 ' and ID15A for the rest.
                 If IsIn(DopCode, "10", "11", "23", "21", "22", "31") Then
-                    Dim doc515A As docEA15A
-                    doc515A = ConvertEdeToDocEA15A(docE)
+                    Dim docEA As docEA15A
+                    docEA = ConvertEdeToDocEA15A(docE)
 
                     ' A converter returning Nothing means no XML is written for this file. The
                     ' same applies when the dialog leaves a blank output name.
-                    If doc515A IsNot Nothing Then
+                    If docEA IsNot Nothing Then
                         Dim fd As New frmDialog
                         fd.OutPutFileName = OutPutFileName
                         fd.Show()
 
                         If fd.OutPutFileName.Trim.Length > 0 Then
-                            CreateXML(doc515A, fd.OutPutFileName)
+                            CreateXML(docEA, fd.OutPutFileName)
                             If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                                 UploadXml(fd.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.ECS_EA15)
                             End If
@@ -742,16 +742,16 @@ Done:
                     End If
 
                 Else
-                    Dim doc515A As docIA15A
-                    doc515A = ConvertEdeToDocIA15A(docE)
+                    Dim docIA As docIA15A
+                    docIA = ConvertEdeToDocIA15A(docE)
 
-                    If doc515A IsNot Nothing Then
+                    If docIA IsNot Nothing Then
                         Dim fd As New frmDialog
                         fd.OutPutFileName = OutPutFileName
                         fd.Show()
 
                         If fd.OutPutFileName.Trim.Length > 0 Then
-                            CreateXML(doc515A, fd.OutPutFileName)
+                            CreateXML(docIA, fd.OutPutFileName)
                             If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                                 UploadXml(fd.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.IMP_IA15)
                             End If
