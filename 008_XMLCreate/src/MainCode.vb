@@ -336,8 +336,8 @@ done:
             ' only. With three cargo rows, the continuation form gets rows two and three. The
             ' row is removed from the caller's dataset, so the dataset no longer holds it
             ' after this method.
-            CType(doc, docEDE).EDE_Cargoes(0).Delete()
-            CType(doc, docEDE).EDE_Cargoes.AcceptChanges()
+            edeDoc.EDE_Cargoes(0).Delete()
+            edeDoc.EDE_Cargoes.AcceptChanges()
 
             Dim reportb As New rptEDEBIS
             reportb.SetDataSource(doc)
@@ -363,8 +363,8 @@ done:
 
             ' This works the same way as the EDE case: the first cargo row is dropped so
             ' rptT1BIS starts at the second item, and the caller's dataset loses that row.
-            CType(doc, docT1).T1_Cargoes(0).Delete()
-            CType(doc, docT1).T1_Cargoes.AcceptChanges()
+            t1doc.T1_Cargoes(0).Delete()
+            t1doc.T1_Cargoes.AcceptChanges()
 
             Dim reportb As New rptT1BIS
             reportb.SetDataSource(doc)
