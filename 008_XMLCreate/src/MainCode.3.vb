@@ -886,9 +886,9 @@ Partial Public Class MainCode
             ' Any exception, including a missing operation row or a failed Substring, opens a
             ' modal feedback dialog with the message and stack trace. The function then returns
             ' Nothing, so callers must check for it.
-            Dim fego As New frmFeedBack
-            fego.Init(ex.Message & vbNewLine & ex.StackTrace, Nothing, Me.AsciiFilePath, "")
-            fego.ShowDialog()
+            Dim fb As New frmFeedBack
+            fb.Init(ex.Message & vbNewLine & ex.StackTrace, Nothing, Me.AsciiFilePath, "")
+            fb.ShowDialog()
 
             Return Nothing
         End Try
