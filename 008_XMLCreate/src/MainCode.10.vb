@@ -176,11 +176,11 @@ Partial Public Class MainCode
             ' non-blank text is entered. The answer is written back into docD, so it stays in the
             ' source dataset after this call.
             If IsEmpty(docD.FrhtDeclaration(0).Item("WarehouseIdentification")) Then
-                Dim mya As String
+                Dim warehouseID As String
                 Do
-                    mya = InputBox("Άποθηκη Προσωρινής Εναπόθεσης", "Δωστε τον αρ.Αποθηκης (11ψηφία)")
-                    If mya.Trim.Length > 0 Then
-                        docD.FrhtDeclaration(0).WarehouseIdentification = mya
+                    warehouseID = InputBox("Άποθηκη Προσωρινής Εναπόθεσης", "Δωστε τον αρ.Αποθηκης (11ψηφία)")
+                    If warehouseID.Trim.Length > 0 Then
+                        docD.FrhtDeclaration(0).WarehouseIdentification = warehouseID
                         Exit Do
                     End If
                 Loop
