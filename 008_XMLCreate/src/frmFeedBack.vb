@@ -85,9 +85,7 @@ Public Class frmFeedBack
             stream.Position = 0
 
             Dim reader As New System.IO.StreamReader(stream)
-            Dim xmlOutput As String = reader.ReadToEnd()
-
-            xmlString = xmlOutput
+            xmlString = reader.ReadToEnd()
         Catch e As System.Xml.XmlException
 
         End Try
