@@ -12,7 +12,7 @@ Partial Public Class MainCode
     ''' row errors, without the window. With no operation row or cargo row, the index access throws.
     ''' </summary>
     Private Function ConvertEdeToDocEA15A(ByVal doc As docEDE) As docEA15A
-        Dim docIE5 As New docEA15A
+        Dim docEA As New docEA15A
         Try
             Dim rowREPRESENATIVE As docEA15A.REPRESENATIVERow
             Dim rowMESSAGE As docEA15A.MESSAGERow
@@ -36,7 +36,7 @@ Partial Public Class MainCode
             Dim rowDECLARANT As docEA15A.DECLARANTRow
 
             With doc.EDE_Operation(0)
-                rowMESSAGE = docIE5.MESSAGE.NewMESSAGERow
+                rowMESSAGE = docEA.MESSAGE.NewMESSAGERow
                 rowMESSAGE.MessageSender = .MsgSender
                 rowMESSAGE.MessageRecipient = .MsgReceiver
                 rowMESSAGE.TimeOfPreparation = .MsgDateTime.ToString("HHmm")
@@ -48,11 +48,11 @@ Partial Public Class MainCode
                 rowMESSAGE.SyntaxIdentifier = "UNOC"
                 rowMESSAGE.TestIndicator = "0"
 
-                docIE5.MESSAGE.AddMESSAGERow(rowMESSAGE)
+                docEA.MESSAGE.AddMESSAGERow(rowMESSAGE)
             End With
 
             With doc.EDE_Operation(0)
-                rowHEADER = docIE5.HEADER.NewHEADERRow
+                rowHEADER = docEA.HEADER.NewHEADERRow
                 ' Typed properties such as .LRN throw on DBNull, so those columns must be filled.
                 ' Assignments through .Item copy DBNull through instead.
                 rowHEADER.ReferenceNumber = .LRN
@@ -94,11 +94,11 @@ Partial Public Class MainCode
                 rowHEADER("ManualEntryNumber") = .Item("ManualEntryNumber")
                 rowHEADER("ManualEntryYear") = .Item("ManualEntryYear")
 
-                docIE5.HEADER.AddHEADERRow(rowHEADER)
+                docEA.HEADER.AddHEADERRow(rowHEADER)
             End With
 
             With doc.EDE_Operation(0)
-                rowEXPORTER = docIE5.EXPORTER.NewEXPORTERRow
+                rowEXPORTER = docEA.EXPORTER.NewEXPORTERRow
 
                 rowEXPORTER("Name") = .Item("ConsignorName")
                 ' Blank or whitespace-only address parts become "-", so these fields are never
@@ -129,14 +129,14 @@ Partial Public Class MainCode
                     If Not IsEmpty(.Item("ConsignorTINType")) Then rowEXPORTER("TinType") = Convert.ToString(.Item("ConsignorTINType"))
                 End If
 
-                docIE5.EXPORTER.AddEXPORTERRow(rowEXPORTER)
+                docEA.EXPORTER.AddEXPORTERRow(rowEXPORTER)
             End With
 
             With doc.EDE_Operation(0)
                 ' A consignee row is added only when a name or a TIN is present. With both empty,
                 ' no consignee is sent.
                 If Not (IsEmpty(.Item("ConsigneeName")) And IsEmpty(.Item("ConsigneeTIN"))) Then
-                    rowCONSIGNEE = docIE5.CONSIGNEE.NewCONSIGNEERow
+                    rowCONSIGNEE = docEA.CONSIGNEE.NewCONSIGNEERow
 
                     rowCONSIGNEE("Name") = .Item("ConsigneeName")
                     rowCONSIGNEE.StreetAndNumber = IIf(Convert.ToString(.Item("ConsigneeAddressStreet")).Trim.Length > 0, Convert.ToString(.Item("ConsigneeAddressStreet")), "-")
@@ -159,13 +159,13 @@ Partial Public Class MainCode
                         End If
                     End If
 
-                    docIE5.CONSIGNEE.AddCONSIGNEERow(rowCONSIGNEE)
+                    docEA.CONSIGNEE.AddCONSIGNEERow(rowCONSIGNEE)
                 End If
             End With
 
             With doc.EDE_Operation(0)
                 If Not IsEmpty(.Item("MsgReceiver")) Then
-                    rowEXPORTCUSTOMSOFFICE = docIE5.EXPORTCUSTOMSOFFICE.NewEXPORTCUSTOMSOFFICERow
+                    rowEXPORTCUSTOMSOFFICE = docEA.EXPORTCUSTOMSOFFICE.NewEXPORTCUSTOMSOFFICERow
                     ' A 4-character office code is expanded, for example "1234" to "GR001234". Any
                     ' other length is copied unchanged.
                     If .MsgReceiver.Length = 4 Then
@@ -173,27 +173,27 @@ Partial Public Class MainCode
                     Else
                         rowEXPORTCUSTOMSOFFICE.ReferenceNumber = .MsgReceiver
                     End If
-                    docIE5.EXPORTCUSTOMSOFFICE.AddEXPORTCUSTOMSOFFICERow(rowEXPORTCUSTOMSOFFICE)
+                    docEA.EXPORTCUSTOMSOFFICE.AddEXPORTCUSTOMSOFFICERow(rowEXPORTCUSTOMSOFFICE)
                 End If
             End With
 
             With doc.EDE_Operation(0)
                 If Not IsEmpty(.Item("DepartureCustom")) Then
-                    rowEXITCUSTOMSOFFICE = docIE5.EXITCUSTOMSOFFICE.NewEXITCUSTOMSOFFICERow
+                    rowEXITCUSTOMSOFFICE = docEA.EXITCUSTOMSOFFICE.NewEXITCUSTOMSOFFICERow
                     If .DepartureCustom.Length = 4 Then
                         rowEXITCUSTOMSOFFICE.ReferenceNumber = "GR00" & .DepartureCustom
                     Else
                         rowEXITCUSTOMSOFFICE.ReferenceNumber = .DepartureCustom
                     End If
 
-                    docIE5.EXITCUSTOMSOFFICE.AddEXITCUSTOMSOFFICERow(rowEXITCUSTOMSOFFICE)
+                    docEA.EXITCUSTOMSOFFICE.AddEXITCUSTOMSOFFICERow(rowEXITCUSTOMSOFFICE)
                 End If
             End With
 
             ' CurrentRows skips deleted cargoes, and sorting by CargoSeqNr emits goods items in
             ' ascending item order.
             For Each EDE_CargoesRow As docEDE.EDE_CargoesRow In doc.EDE_Cargoes.Select("", "CargoSeqNr ASC", DataViewRowState.CurrentRows)
-                rowGOODSITEM = docIE5.GOODSITEM.NewGOODSITEMRow
+                rowGOODSITEM = docEA.GOODSITEM.NewGOODSITEMRow
 
                 With EDE_CargoesRow
                     rowGOODSITEM.ItemNumber = .CargoSeqNr
@@ -223,12 +223,12 @@ Partial Public Class MainCode
                     total = doc.EDE_TaxCharges.Compute("SUM(TaxNetValue)", "CargoSeqNr =" & EDE_CargoesRow.CargoSeqNr.ToString)
                     If IsNumeric(total) Then rowGOODSITEM.TotalItemTaxesAmount = FormatNumeric(total)
 
-                    docIE5.GOODSITEM.AddGOODSITEMRow(rowGOODSITEM)
+                    docEA.GOODSITEM.AddGOODSITEMRow(rowGOODSITEM)
                 End With
 
                 For Each EDE_PreviousDocumentsRow As docEDE.EDE_PreviousDocumentsRow In EDE_CargoesRow.GetEDE_PreviousDocumentsRows
                     With EDE_PreviousDocumentsRow
-                        rowGOODS_PREVIOUSADMINISTRATIVEREFERENCES = docIE5.GOODS_PREVIOUSADMINISTRATIVEREFERENCES.NewGOODS_PREVIOUSADMINISTRATIVEREFERENCESRow
+                        rowGOODS_PREVIOUSADMINISTRATIVEREFERENCES = docEA.GOODS_PREVIOUSADMINISTRATIVEREFERENCES.NewGOODS_PREVIOUSADMINISTRATIVEREFERENCESRow
 
                         rowGOODS_PREVIOUSADMINISTRATIVEREFERENCES("PreviousDocumentCategory") = .Item("DocumentType")
                         rowGOODS_PREVIOUSADMINISTRATIVEREFERENCES("PreviousDocumentType") = .Item("DocumentTypeKey")
@@ -289,13 +289,13 @@ Partial Public Class MainCode
                         ' parent row already exists in the data set.
                         rowGOODS_PREVIOUSADMINISTRATIVEREFERENCES.GOODSITEMRow = rowGOODSITEM
 
-                        docIE5.GOODS_PREVIOUSADMINISTRATIVEREFERENCES.AddGOODS_PREVIOUSADMINISTRATIVEREFERENCESRow(rowGOODS_PREVIOUSADMINISTRATIVEREFERENCES)
+                        docEA.GOODS_PREVIOUSADMINISTRATIVEREFERENCES.AddGOODS_PREVIOUSADMINISTRATIVEREFERENCESRow(rowGOODS_PREVIOUSADMINISTRATIVEREFERENCES)
                     End With
                 Next
 
                 For Each EDE_CertificatesRow As docEDE.EDE_CertificatesRow In EDE_CargoesRow.GetEDE_CertificatesRows
                     With EDE_CertificatesRow
-                        rowGOODS_PRODUCEDDOCUMENTSCERTIFICATES = docIE5.GOODS_PRODUCEDDOCUMENTSCERTIFICATES.NewGOODS_PRODUCEDDOCUMENTSCERTIFICATESRow
+                        rowGOODS_PRODUCEDDOCUMENTSCERTIFICATES = docEA.GOODS_PRODUCEDDOCUMENTSCERTIFICATES.NewGOODS_PRODUCEDDOCUMENTSCERTIFICATESRow
 
                         rowGOODS_PRODUCEDDOCUMENTSCERTIFICATES.DocumentType = .DocumentType
                         rowGOODS_PRODUCEDDOCUMENTSCERTIFICATES.GOODSITEMRow = rowGOODSITEM
@@ -307,7 +307,7 @@ Partial Public Class MainCode
                             rowGOODS_PRODUCEDDOCUMENTSCERTIFICATES("DocumentReference") = .Item("DocumentReference")
                         End If
                         rowGOODS_PRODUCEDDOCUMENTSCERTIFICATES.DocumentReferenceLNG = CheckLanguage(Convert.ToString(.Item("DocumentReference")))
-                        docIE5.GOODS_PRODUCEDDOCUMENTSCERTIFICATES.AddGOODS_PRODUCEDDOCUMENTSCERTIFICATESRow(rowGOODS_PRODUCEDDOCUMENTSCERTIFICATES)
+                        docEA.GOODS_PRODUCEDDOCUMENTSCERTIFICATES.AddGOODS_PRODUCEDDOCUMENTSCERTIFICATESRow(rowGOODS_PRODUCEDDOCUMENTSCERTIFICATES)
                     End With
                 Next
 
@@ -317,7 +317,7 @@ Partial Public Class MainCode
                     ' "8471.30.00.00" becomes "8471300000", giving combined nomenclature
                     ' "84713000" and TARIC code "00".
                     If ToString(.Item("Taric")).Trim.Length > 0 Then
-                        rowGOODS_COMMODITY = docIE5.GOODS_COMMODITY.NewGOODS_COMMODITYRow
+                        rowGOODS_COMMODITY = docEA.GOODS_COMMODITY.NewGOODS_COMMODITYRow
 
                         rowGOODS_COMMODITY.GOODSITEMRow = rowGOODSITEM
                         rowGOODS_COMMODITY.CombinedNomenclature = Convert.ToString(.Item("Taric")).Replace(".", "").Substring(0, 8)
@@ -340,13 +340,13 @@ Partial Public Class MainCode
                         End If
                         rowGOODS_COMMODITY.NationalAdditionalCode = IIf(srt.Length >= 12, srt.Substring(8, 4), "1000")
 
-                        docIE5.GOODS_COMMODITY.AddGOODS_COMMODITYRow(rowGOODS_COMMODITY)
+                        docEA.GOODS_COMMODITY.AddGOODS_COMMODITYRow(rowGOODS_COMMODITY)
                     End If
                 End With
 
                 For Each EDE_TaxChargesRow As docEDE.EDE_TaxChargesRow In EDE_CargoesRow.GetEDE_TaxChargesRows
                     With EDE_TaxChargesRow
-                        rowGOODS_TAXES = docIE5.GOODS_TAXES.NewGOODS_TAXESRow
+                        rowGOODS_TAXES = docEA.GOODS_TAXES.NewGOODS_TAXESRow
 
                         rowGOODS_TAXES.GOODSITEMRow = rowGOODSITEM
                         rowGOODS_TAXES.TypeOfTax = .TaxID
@@ -369,13 +369,13 @@ Partial Public Class MainCode
                         End If
                         rowGOODS_TAXES("MethodOfPayment") = .Item("PaymentTerm")
 
-                        docIE5.GOODS_TAXES.AddGOODS_TAXESRow(rowGOODS_TAXES)
+                        docEA.GOODS_TAXES.AddGOODS_TAXESRow(rowGOODS_TAXES)
                     End With
                 Next
 
                 For Each EDE_PackagesRow As docEDE.EDE_PackagesRow In EDE_CargoesRow.GetEDE_PackagesRows
                     With EDE_PackagesRow
-                        rowGOODS_PACKAGES = docIE5.GOODS_PACKAGES.NewGOODS_PACKAGESRow
+                        rowGOODS_PACKAGES = docEA.GOODS_PACKAGES.NewGOODS_PACKAGESRow
 
                         rowGOODS_PACKAGES.GOODSITEMRow = rowGOODSITEM
                         ' Empty marks are replaced by a fixed text, and the language is then
@@ -394,7 +394,7 @@ Partial Public Class MainCode
                         If AllowNumberOfPackages(Convert.ToString(.Item("PackingCode"))) Then rowGOODS_PACKAGES.NumberOfPackages = ToInteger(.Item("Quantity"))
                         If AllowNumberOfPieces(Convert.ToString(.Item("PackingCode"))) Then rowGOODS_PACKAGES.NumberOfPieces = ToInteger(.Item("Quantity"))
 
-                        docIE5.GOODS_PACKAGES.AddGOODS_PACKAGESRow(rowGOODS_PACKAGES)
+                        docEA.GOODS_PACKAGES.AddGOODS_PACKAGESRow(rowGOODS_PACKAGES)
                     End With
                 Next
             Next
@@ -404,7 +404,7 @@ Partial Public Class MainCode
             With doc.EDE_Cargoes(0)
                 If IsIn(.OldCustomsProcedureKey, "71", "76", "77", "78") Or IsIn(.CustomsProcedureKey, "71", "76", "77", "78") Then
                     If Not IsEmpty(.Item("SavingWarehouseType")) Then
-                        obWarehouse = docIE5.WAREHOUSE.NewWAREHOUSERow
+                        obWarehouse = docEA.WAREHOUSE.NewWAREHOUSERow
                         obWarehouse.WarehouseType = .SavingWarehouseType
                         obWarehouse("AuthorizationCountry") = .Item("SavingWarehouseCountry")
                         ' A licence longer than 13 characters after trimming is taken as a
@@ -423,7 +423,7 @@ Partial Public Class MainCode
                         Else
                             obWarehouse("WarehouseIdentification") = .Item("SavingWarehouseLicense")
                         End If
-                        docIE5.WAREHOUSE.AddWAREHOUSERow(obWarehouse)
+                        docEA.WAREHOUSE.AddWAREHOUSERow(obWarehouse)
                     End If
                 End If
             End With
@@ -431,14 +431,14 @@ Partial Public Class MainCode
                 ' The postpone row is added only when DeferredPaymentID is present. Its code comes
                 ' from DeferredPaymentKey.
                 If Not IsEmpty(.Item("DeferredPaymentID")) Then
-                    rowPOSTPONE = docIE5.POSTPONE.NewPOSTPONERow
+                    rowPOSTPONE = docEA.POSTPONE.NewPOSTPONERow
                     rowPOSTPONE.PostponeCode = .DeferredPaymentKey
-                    docIE5.POSTPONE.AddPOSTPONERow(rowPOSTPONE)
+                    docEA.POSTPONE.AddPOSTPONERow(rowPOSTPONE)
                 End If
             End With
 
             With doc.EDE_Operation(0)
-                rowDECLARANT = docIE5.DECLARANT.NewDECLARANTRow
+                rowDECLARANT = docEA.DECLARANT.NewDECLARANTRow
 
                 ' The declarant is the message sender, the city is the declaration place, and the
                 ' postal code is always "-".
@@ -457,16 +457,16 @@ Partial Public Class MainCode
                 rowDECLARANT.NADLNG = "EL"
                 If .BrokerType = "1" Then rowDECLARANT.SpecialMention = "00400" 'Χωρίς αντιπρόσωπο
 
-                docIE5.DECLARANT.AddDECLARANTRow(rowDECLARANT)
+                docEA.DECLARANT.AddDECLARANTRow(rowDECLARANT)
             End With
 
             ' A representative row is always added, with its status set from BrokerType, including
             ' when BrokerType is "1".
-            rowREPRESENATIVE = docIE5.REPRESENATIVE.NewREPRESENATIVERow
+            rowREPRESENATIVE = docEA.REPRESENATIVE.NewREPRESENATIVERow
             rowREPRESENATIVE.RepresentativeStatusCode = doc.EDE_Operation(0).BrokerType
-            docIE5.REPRESENATIVE.AddREPRESENATIVERow(rowREPRESENATIVE)
+            docEA.REPRESENATIVE.AddREPRESENATIVERow(rowREPRESENATIVE)
 
-            If Not (docIE5.HasErrors = True) Then Return docIE5
+            If Not (docEA.HasErrors = True) Then Return docEA
         Catch ex As Exception
             ' The partly built data set is discarded, and the caller receives Nothing after the
             ' modal window closes.
