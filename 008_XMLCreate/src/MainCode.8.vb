@@ -53,9 +53,7 @@ Partial Public Class MainCode
         ha.DAOID = header.DAOID
         ha.VehicleArrivalDeclarationRegistrationRow = hr3
 
-        ' The "n0" format adds culture-specific group separators. For example, 1500 becomes
-        ' "1,500" under en-US.
-        ha("DurationInDays") = ToInteger(header("Days")).ToString("n0")
+        ha("DurationInDays") = ToInteger(header("Days")).ToString()
 
         ha("FallbackDocumentReference") = header("ManualEntryReference")
 
