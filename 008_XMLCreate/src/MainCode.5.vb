@@ -530,10 +530,10 @@ Partial Public Class MainCode
                     If NotCommonValueToCargoes(doc, "CommercialReference") Then goodItemRow.Item("CommercialReferenceNumber") = .Item("CommercialReference")
                     goodItemRow.Item("UNDangerousGoodsCode") = .Item("UNDangerousGoodsCode")
                 End If
-                ' Dots, underscores and spaces are stripped, then exactly 10 characters are taken.
-                ' At least 10 must remain, or Substring throws ArgumentOutOfRangeException.
-                ' Example: "8471.30.00.00" becomes "8471300000".
-                goodItemRow.Commodity_code = .Taric.Replace(".", "").Replace("_", "").Replace(" ", "").Substring(0, 10)
+                ' Dots, underscores and spaces are stripped, then at most 10 characters are taken;
+                ' a shorter code is kept whole. Example: "8471.30.00.00" becomes "8471300000".
+                Dim Taric_ As String = .Taric.Replace(".", "").Replace("_", "").Replace(" ", "")
+                goodItemRow.Commodity_code = Taric_.Substring(0, Math.Min(10, Taric_.Length))
                 docIE15B.GOODSITEM.AddGOODSITEMRow(goodItemRow)
             End With
 
