@@ -277,7 +277,7 @@ Partial Public Class MainCode
                         Else
                             rowCommodity.TARICSecondAdditionalCode = "0000"
                         End If
-                        rowCommodity.NationalAdditionalCode = IIf(additionalCodesString.Length >= 12, additionalCodesString.Substring(8, 4), "1000")
+                        rowCommodity.NationalAdditionalCode = If(additionalCodesString.Length >= 12, additionalCodesString.Substring(8, 4), "1000")
                         docMsg.GOODS_COMMODITY.AddGOODS_COMMODITYRow(rowCommodity)
                     End If
                 End With
