@@ -338,7 +338,7 @@ Partial Public Class MainCode
                         Else
                             rowGOODS_COMMODITY.TARICSecondAdditionalCode = "0000"
                         End If
-                        rowGOODS_COMMODITY.NationalAdditionalCode = IIf(srt.Length >= 12, srt.Substring(8, 4), "1000")
+                        rowGOODS_COMMODITY.NationalAdditionalCode = If(srt.Length >= 12, srt.Substring(8, 4), "1000")
 
                         docEA.GOODS_COMMODITY.AddGOODS_COMMODITYRow(rowGOODS_COMMODITY)
                     End If
