@@ -133,6 +133,17 @@ Public Class SettingsTests
         Assert.Equal("ELB0056780077", XDocument.Load("efk.xml").Descendants().Single(Function(x) x.Name.LocalName = "TaxOrVehicleWarehouseReference").Value)
     End Sub
 
+    ' On a first start, before any warehouse is saved, Form1 offers retrieve's message types.
+    <Fact>
+    Public Sub MessageTypesAreOfferedBeforeAnyWarehouseIsSaved()
+        Using f As New Form1()
+            f.Show()
+            Dim types = CType(Box(f, "edtMessageType"), ComboBox)
+            Assert.Equal(9, types.Items.Count)
+            Assert.Equal("[IE515] ΕΔΕ Εξαγωγής", types.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SavedSettingsShowAfterARestart()
         Dim oldData = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
