@@ -63,6 +63,18 @@ Public Class TransitToXmlTests
         Assert.Equal("INV-1", item.Element("PRODOCDC2").Element("DocRefDC23").Value)
     End Sub
 
+    ' An eight-digit commodity code (the 0007 record's field 5) goes out whole.
+    <Theory>
+    <InlineData("t1.txt", "CC015B")>
+    <InlineData("t2l.txt", "TF015A")>
+    Public Sub EightDigitCommodityCodeIsSentWhole(file As String, root As String)
+        Dim sample = Path.Combine(Path.GetDirectoryName(GetType(TransitToXmlTests).Assembly.Location), "Transit", file)
+        IO.File.WriteAllText(Path.Combine(outDir, file), IO.File.ReadAllText(sample).Replace("~8471.30.00.00~", "~8471.30.00~"))
+        Dim x = Convert(outDir, file)
+        Assert.Equal(root, x.Name.LocalName)
+        Assert.Equal("84713000", x.Elements("GOOITEGDS").Single().Element("ComCodTarCodGDS10").Value)
+    End Sub
+
     ' The total number of items in the 0005 record is required: the loader refuses the file
     ' with the feedback window, and no XML is written.
     <Fact>
