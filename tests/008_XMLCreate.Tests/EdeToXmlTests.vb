@@ -40,6 +40,20 @@ Public Class EdeToXmlTests
         Assert.Equal({"Να γινει upload ;"}, dialogs.Messages)
     End Sub
 
+    ' A product (3122 record) of an item without a national procedure code (3118 fields 22-23)
+    ' goes out with the item, under the saving warehouse of 3118 fields 27-30.
+    <Fact>
+    Public Sub ProductOfAnItemWithoutNationalProcedureIsSent()
+        Dim sample = Path.Combine(Path.GetDirectoryName(GetType(EdeToXmlTests).Assembly.Location), "Ede", "ede_515a.txt")
+        Dim warehouse = {"20200501", "1234", "42", "A"}
+        IO.File.WriteAllLines(Path.Combine(outDir, "ede.txt"), IO.File.ReadAllLines(sample).Select(
+            Function(line) If(line.StartsWith("3118~"), String.Join("~", line.Split("~"c).Select(Function(v, i) If(i >= 27 AndAlso i <= 30, warehouse(i - 27), v))), line)).
+            Concat({"3122~~1~1~W200~5"}))
+        Dim product = Convert(outDir, "ede.txt").Element("GOOITEGDS").Element("NATPRO")
+        Assert.Equal("W200", product.Element("ProIdNP1017").Value)
+        Assert.Equal("20GR00001234CWA00042", product.Element("WarNumNP1016").Value)
+    End Sub
+
     ' The declaration header record (3116) must reach field 59: a shorter one is refused by the
     ' loader with the feedback window, and no XML is written.
     <Fact>
