@@ -47,6 +47,15 @@ Public Class ManifestAndMyfTests
         Assert.Equal({"Να γινει upload ;"}, dialogs.Messages)
     End Sub
 
+    ' A goods line of 1500 packages gives its count as plain digits.
+    <Fact>
+    Public Sub ManifestPackageCountHasNoGroupSeparator()
+        IO.File.WriteAllText(Path.Combine(outDir, "manifest.txt"), Manifest.Replace("~PK~10~", "~PK~1500~"))
+        dialogs.InputText = "12345678901"
+        Dim x = Convert(outDir, "manifest.txt")
+        Assert.Equal("1500", x.Element("GOOITEGDS").Element("PACGS2").Element("NumOfPacGS24").Value)
+    End Sub
+
     ' Header, then type;VAT;kind;name;yyMMdd;invoices;amount;tax with Greek decimals. VAT 999999999
     ' rows are cash-register sales (issued) and other expenses (received).
     Private Const Myf As String =
