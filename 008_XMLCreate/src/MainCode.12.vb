@@ -622,6 +622,7 @@ Partial Public Class MainCode
             Dim myFeedbackForm As New frmFeedBack
             myFeedbackForm.Init(ex.Message & vbNewLine & ex.StackTrace, Nothing, FName, "")
             myFeedbackForm.ShowDialog()
+            myFeedbackForm.Dispose()
             Return Nothing
         End Try
     End Function
