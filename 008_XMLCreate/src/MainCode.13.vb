@@ -134,6 +134,7 @@ Partial Public Class MainCode
             Dim fb As New frmFeedBack
             fb.Init(ex.Message & vbNewLine & ex.StackTrace, Nothing, Fname, "")
             fb.ShowDialog()
+            fb.Dispose()
             Return Nothing
         End Try
 
@@ -353,6 +354,7 @@ Partial Public Class MainCode
             Dim fb As New frmFeedBack
             fb.Init(ex.Message & vbNewLine & ex.StackTrace, Nothing, Fname, "")
             fb.ShowDialog()
+            fb.Dispose()
             Return Nothing
         End Try
 
