@@ -337,6 +337,7 @@ Partial Public Class MainCode
             Dim m As New frmFeedBack
             m.Init(ex.Message & vbCrLf & ex.StackTrace, Nothing, FName, "")
             m.ShowDialog()
+            m.Dispose()
             Return Nothing
         End Try
     End Function
