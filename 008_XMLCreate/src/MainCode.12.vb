@@ -52,6 +52,7 @@ Partial Public Class MainCode
                 End If
                 S = sr.ReadLine
             End While
+            sr.Close()
 
             ' One Guid is created per file and set as EFKID on every row in every table, tying the
             ' rows to this declaration.
