@@ -617,9 +617,9 @@ Done:
         Try
 
             dsConfiguration.Clear()
-            Dim readstream As New StreamReader(xmlConfigFile)
-            dsConfiguration.ReadXml(readstream)
-            readstream.Close()
+            Using readstream As New StreamReader(xmlConfigFile)
+                dsConfiguration.ReadXml(readstream)
+            End Using
         Catch ex As Exception
             dsConfiguration.Clear()
         End Try
