@@ -29,14 +29,14 @@ Partial Public Class MainCode
                 ' Μεταφορά
                 Dim docTF As docTF15A = ConvertT2LToDocTF15A(docT)
                 If Not docTF Is Nothing Then
-                    Dim myfrmDialod As New frmDialog
-                    myfrmDialod.OutPutFileName = OutPutFileName
-                    myfrmDialod.Show()
+                    Dim myfrmDialog As New frmDialog
+                    myfrmDialog.OutPutFileName = OutPutFileName
+                    myfrmDialog.Show()
                     ' A blank file name skips both writing and upload.
-                    If myfrmDialod.OutPutFileName.Trim.Length > 0 Then
-                        CreateXML(docTF, myfrmDialod.OutPutFileName)
+                    If myfrmDialog.OutPutFileName.Trim.Length > 0 Then
+                        CreateXML(docTF, myfrmDialog.OutPutFileName)
                         If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                            UploadXml(myfrmDialod.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.NCTS_TF015)
+                            UploadXml(myfrmDialog.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.NCTS_TF015)
                         End If
                     End If
                 End If
@@ -45,13 +45,13 @@ Partial Public Class MainCode
                 ' Εξαγωγή
                 Dim docIE As docIE15B = ConvertT1ToDocIE15B(docT)
                 If Not docIE Is Nothing Then
-                    Dim myfrmDialod As New frmDialog
-                    myfrmDialod.OutPutFileName = OutPutFileName
-                    myfrmDialod.Show()
-                    If myfrmDialod.OutPutFileName.Trim.Length > 0 Then
-                        CreateXML(docIE, myfrmDialod.OutPutFileName)
+                    Dim myfrmDialog As New frmDialog
+                    myfrmDialog.OutPutFileName = OutPutFileName
+                    myfrmDialog.Show()
+                    If myfrmDialog.OutPutFileName.Trim.Length > 0 Then
+                        CreateXML(docIE, myfrmDialog.OutPutFileName)
                         If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                            UploadXml(myfrmDialod.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.NCTS_IE015)
+                            UploadXml(myfrmDialog.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.NCTS_IE015)
                         End If
                     End If
                 End If
@@ -368,13 +368,13 @@ Partial Public Class MainCode
             Dim docEF15 As docEF15 = ConvertEFKToDocEF15(docE)
             If Not docEF15 Is Nothing Then
 
-                Dim myfrmDialod As New frmDialog
-                myfrmDialod.OutPutFileName = OutPutFileName
-                myfrmDialod.Show()
-                If myfrmDialod.OutPutFileName.Trim.Length > 0 Then
-                    CreateXML(docEF15, myfrmDialod.OutPutFileName)
+                Dim myfrmDialog As New frmDialog
+                myfrmDialog.OutPutFileName = OutPutFileName
+                myfrmDialog.Show()
+                If myfrmDialog.OutPutFileName.Trim.Length > 0 Then
+                    CreateXML(docEF15, myfrmDialog.OutPutFileName)
                     If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                        UploadXml(myfrmDialod.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.EMCS_EF15)
+                        UploadXml(myfrmDialog.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.EMCS_EF15)
                     End If
                 End If
             End If
@@ -388,13 +388,13 @@ Partial Public Class MainCode
             Dim docVA15 As docVA15 = ConvertDAOToDocVA15(docD)
             If Not docVA15 Is Nothing Then
 
-                Dim myfrmDialod As New frmDialog
-                myfrmDialod.OutPutFileName = OutPutFileName
-                myfrmDialod.Show()
-                If myfrmDialod.OutPutFileName.Trim.Length > 0 Then
-                    CreateXML(docVA15, myfrmDialod.OutPutFileName)
+                Dim myfrmDialog As New frmDialog
+                myfrmDialog.OutPutFileName = OutPutFileName
+                myfrmDialog.Show()
+                If myfrmDialog.OutPutFileName.Trim.Length > 0 Then
+                    CreateXML(docVA15, myfrmDialog.OutPutFileName)
                     If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                        UploadXml(myfrmDialod.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.EMCS_VA15)
+                        UploadXml(myfrmDialog.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.EMCS_VA15)
                     End If
                 End If
             End If
@@ -408,13 +408,13 @@ Partial Public Class MainCode
             Dim docDX315 As docDX315A = ConvertDCLToDocDX315(docD)
             If Not docDX315 Is Nothing Then
 
-                Dim myfrmDialod As New frmDialog
-                myfrmDialod.OutPutFileName = OutPutFileName
-                myfrmDialod.Show()
-                If myfrmDialod.OutPutFileName.Trim.Length > 0 Then
-                    CreateXML(docDX315, myfrmDialod.OutPutFileName)
+                Dim myfrmDialog As New frmDialog
+                myfrmDialog.OutPutFileName = OutPutFileName
+                myfrmDialog.Show()
+                If myfrmDialog.OutPutFileName.Trim.Length > 0 Then
+                    CreateXML(docDX315, myfrmDialog.OutPutFileName)
                     If MsgBox("Να γινει upload ;", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                        UploadXml(myfrmDialod.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.DCL_DX315)
+                        UploadXml(myfrmDialog.OutPutFileName, XMLCreate.gr.gsis.www2.MessageType.DCL_DX315)
                     End If
                 End If
             End If
