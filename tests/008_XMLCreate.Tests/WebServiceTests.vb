@@ -18,7 +18,7 @@ Public Class WebServiceTests
 
     Public Sub New()
         Directory.CreateDirectory(workDir)
-        ' Form1 fills its message types once it has read .\xmlCreate_warehouses.cfg.
+        ' Form1 reads its warehouses from .\xmlCreate_warehouses.cfg at start.
         File.WriteAllText(Path.Combine(workDir, "xmlCreate_warehouses.cfg"), "<dsConfiguration />")
         Environment.CurrentDirectory = workDir
         Settings("WSUSERID") = "wsuser"
