@@ -34,7 +34,8 @@ Partial Public Class MainCode
         randomValue = generator.NextDouble
         ' Uses the last 14 characters of the random fraction written with 15 decimals. For example,
         ' "0.123456789012345" gives "23456789012345".
-        hr.MessageIdentifier = CDbl(randomValue).ToString("0.000000000000000").Substring(CDbl(randomValue).ToString("0.000000000000000").Length - 14)
+        Dim randomText As String = CDbl(randomValue).ToString("0.000000000000000")
+        hr.MessageIdentifier = randomText.Substring(randomText.Length - 14)
 
         hr.MessageSender = header.MsgSender
         hr.MessageRecipient = header.MsgReceiver
