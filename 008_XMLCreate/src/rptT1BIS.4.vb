@@ -95,9 +95,9 @@ Partial Public Class rptT1BIS
             If rwid = 7 Then Exit For
             grid(rwid, 0).Text = Convert.ToString(drTax_1("TaxID"))
             ' Zero or negative amounts are left blank rather than printed as 0.00.
-            If Not IsDBNull(drTax_1("TaxBaseValue")) AndAlso CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
-            If Not IsDBNull(drTax_1("TaxFactor")) AndAlso CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
-            If Not IsDBNull(drTax_1("TaxNetValue")) AndAlso CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxBaseValue")) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxFactor")) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxNetValue")) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
             ' The payment term is printed even when empty.
             grid(rwid, 4).Text = Convert.ToString(drTax_1("PaymentTerm"))
             rwid += 1
@@ -141,9 +141,9 @@ Partial Public Class rptT1BIS
             Dim drTax_1 As docT1.T1_TaxChargesRow = CType(drTax(intRow), docT1.T1_TaxChargesRow)
             If rwid = 7 Then Exit For
             grid(rwid, 0).Text = Convert.ToString(drTax_1("TaxID"))
-            If Not IsDBNull(drTax_1("TaxBaseValue")) AndAlso CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
-            If Not IsDBNull(drTax_1("TaxFactor")) AndAlso CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
-            If Not IsDBNull(drTax_1("TaxNetValue")) AndAlso CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxBaseValue")) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxFactor")) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxNetValue")) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
             grid(rwid, 4).Text = Convert.ToString(drTax_1("PaymentTerm"))
             rwid += 1
         Next
@@ -183,9 +183,9 @@ Partial Public Class rptT1BIS
             Dim drTax_1 As docT1.T1_TaxChargesRow = CType(drTax(intRow), docT1.T1_TaxChargesRow)
             If rwid = 7 Then Exit For
             grid(rwid, 0).Text = Convert.ToString(drTax_1("TaxID"))
-            If Not IsDBNull(drTax_1("TaxBaseValue")) AndAlso CType(drTax_1("TaxBaseValue"), Decimal) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
-            If Not IsDBNull(drTax_1("TaxFactor")) AndAlso CType(drTax_1("TaxFactor"), Decimal) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
-            If Not IsDBNull(drTax_1("TaxNetValue")) AndAlso CType(drTax_1("TaxNetValue"), Decimal) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxBaseValue")) > 0 Then grid(rwid, 1).Text = CType(drTax_1("TaxBaseValue"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxFactor")) > 0 Then grid(rwid, 2).Text = CType(drTax_1("TaxFactor"), Decimal).ToString("n2")
+            If ToDecimal(drTax_1("TaxNetValue")) > 0 Then grid(rwid, 3).Text = CType(drTax_1("TaxNetValue"), Decimal).ToString("n2")
             grid(rwid, 4).Text = Convert.ToString(drTax_1("PaymentTerm"))
             rwid += 1
         Next
