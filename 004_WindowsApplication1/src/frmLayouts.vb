@@ -121,7 +121,7 @@ Public Class frmLayouts
                 ' A read error is only shown; loading then goes on with whatever rows were read.
                 mDataSet.ReadXml(mFileName)
             Catch ex As System.Exception
-                MsgBox(ex)
+                MsgBox(ex.Message)
             End Try
 
             DsLayouts1.Layouts.BeginLoadData()

@@ -208,6 +208,31 @@ Public Class CasesPivotTests
     End Sub
 
     <Fact>
+    Public Sub UnreadableLayoutsFileIsReportedAndTheDialogStillOpens()
+        Dim layouts = Path.Combine(Application.StartupPath, "Layouts.xml")
+        Dim kept As Byte() = If(File.Exists(layouts), File.ReadAllBytes(layouts), Nothing)
+        File.WriteAllText(layouts, "<dsLayouts><Layouts>")
+        Dim message As String = Nothing
+        Dim opened = False
+        Try
+            Dim frm = Open("ledger.xml")
+            ' The layouts dialog is shown first; the message box that its Load opens is the last form.
+            OnDialog(Sub(dlg)
+                         Dim box = Application.OpenForms.Cast(Of Form).Last()
+                         message = CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
+                         opened = TypeOf dlg Is frmLayouts
+                         box.Close()
+                         dlg.BeginInvoke(New MethodInvoker(AddressOf dlg.Close))
+                     End Sub)
+            ClickMenu(frm, "Προβολή", "Layout")
+            Assert.False(String.IsNullOrEmpty(message))
+            Assert.True(opened)
+        Finally
+            If kept Is Nothing Then File.Delete(layouts) Else File.WriteAllBytes(layouts, kept)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ExportWritesAnXlsThatReadsBackWithTheShownValues()
         Dim frm = Open("ledger.xml")
         Dim target = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xls")
