@@ -157,8 +157,8 @@ Partial Public Class MainCode
             exporterRow.NADLNG = CheckLanguage(Convert.ToString(.Item("ConsignorName")))
             If Not IsEmpty(.Item("ConsignorTIN")) Then
                 ' The leading country prefix is removed here, which assumes a two-letter country
-                ' code. A consignor TIN without the prefix is kept as stored.
-                If Convert.ToString(.Item("ConsignorTIN")).StartsWith(Convert.ToString(.Item("ConsignorCountryID"))) Then
+                ' code. A TIN without the prefix, or with no country stored, is kept as stored.
+                If Not IsEmpty(.Item("ConsignorCountryID")) AndAlso Convert.ToString(.Item("ConsignorTIN")).StartsWith(Convert.ToString(.Item("ConsignorCountryID"))) Then
                     exporterRow.TIN = Convert.ToString(.Item("ConsignorTIN")).Substring(2)
                 Else
                     exporterRow.Item("TIN") = .Item("ConsignorTIN")
@@ -236,7 +236,7 @@ Partial Public Class MainCode
             If Not IsEmpty(.Item("ConsigneeCountryID")) Then consigneeRow.CountryCode = .ConsigneeCountryID
             consigneeRow.NADLNG = CheckLanguage(Convert.ToString(.Item("ConsigneeName")))
             If Not IsEmpty(.Item("ConsigneeTIN")) Then
-                If Convert.ToString(.Item("ConsigneeTIN")).StartsWith(Convert.ToString(.Item("ConsigneeCountryID"))) Then
+                If Not IsEmpty(.Item("ConsigneeCountryID")) AndAlso Convert.ToString(.Item("ConsigneeTIN")).StartsWith(Convert.ToString(.Item("ConsigneeCountryID"))) Then
                     consigneeRow.TIN = Convert.ToString(.Item("ConsigneeTIN")).Substring(2)
                 Else
                     consigneeRow.Item("TIN") = .Item("ConsigneeTIN")

@@ -75,6 +75,16 @@ Public Class TransitToXmlTests
         Assert.Equal("84713000", x.Elements("GOOITEGDS").Single().Element("ComCodTarCodGDS10").Value)
     End Sub
 
+    ' A party TIN stored without a country code is sent as stored.
+    <Fact>
+    Public Sub TinWithoutCountryIsSentWhole()
+        Dim sample = Path.Combine(Path.GetDirectoryName(GetType(TransitToXmlTests).Assembly.Location), "Transit", "t1.txt")
+        IO.File.WriteAllText(Path.Combine(outDir, "t1.txt"), IO.File.ReadAllText(sample).Replace("GR123456789~STREET 2~10432~ATHENS~GR", "123456789~STREET 2~10432~ATHENS~").Replace("DE999888777~STRASSE 3~80331~MUENCHEN~DE", "999888777~STRASSE 3~80331~MUENCHEN~"))
+        Dim x = Convert(outDir, "t1.txt")
+        Assert.Equal("123456789", x.Element("TRACONCO1").Element("TINCO159").Value)
+        Assert.Equal("999888777", x.Element("TRACONCE1").Element("TINCE159").Value)
+    End Sub
+
     ' The total number of items in the 0005 record is required: the loader refuses the file
     ' with the feedback window, and no XML is written.
     <Fact>
