@@ -88,7 +88,7 @@ Partial Public Class MainCode
 
     Public Sub UploadXML515()
 
-        Dim mt As MessageType
+        Dim mt As MessageType = CType(-1, MessageType)
 
         LoadXMLSettings()
 

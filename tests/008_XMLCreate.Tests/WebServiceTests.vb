@@ -125,6 +125,13 @@ Public Class WebServiceTests
     End Sub
 
     <Fact>
+    Public Sub FileOfNoKnownMessageTypeIsNotSent()
+        Submit("<CC999A><HEAHEA><RefNumHEA4>XX/2024/00025</RefNumHEA4></HEAHEA></CC999A>")
+        Assert.Equal({"Το αρχείο XML δεν ανήκει στους αποδεκτούς τύπους"}, dialogs.Messages)
+        Assert.Equal("", DataFile("messages.xml"))
+    End Sub
+
+    <Fact>
     Public Sub ClockMoreThanAMinuteOffIsRefusedBeforeSending()
         PointServicesAt(StartServer(5, "late"), timeOnly:=True)
         Submit("<DX315A><HEAHEA><RefNumHEA4>MF/2024/00024</RefNumHEA4></HEAHEA></DX315A>")
