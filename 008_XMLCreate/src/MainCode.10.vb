@@ -440,7 +440,6 @@ Partial Public Class MainCode
         myf1.Columns.Add("EntityData", GetType(String()))
         ' Reads with the system ANSI code page, not UTF-8.
         Dim R As New System.IO.StreamReader(fname, System.Text.Encoding.Default)
-        Try
         Dim StrLine As String = R.ReadLine
         If StrLine IsNot Nothing AndAlso StrLine.StartsWith("actor_afm") Then
             R.Close()
@@ -487,9 +486,6 @@ Partial Public Class MainCode
 
             Return Nothing
         End If
-        Finally
-            R.Close()
-        End Try
     End Function
 
 End Class
